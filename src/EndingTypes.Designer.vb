@@ -1,0 +1,108 @@
+Partial Public Class EndingTypes
+    Inherits swFrmStandard.swFrmStandard
+
+#Region " Windows Form Designer generated code "
+
+    Friend WithEvents pbEdit As Melralin.Solutions.swWindowControls.swButtonGeneric
+    Friend WithEvents pbNew As Melralin.Solutions.swWindowControls.swButtonGeneric
+    Friend WithEvents lvEndingTypes As Melralin.Solutions.swWindowControls.swListView
+    Friend WithEvents ColumnHeader3 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents ColumnHeader1 As System.Windows.Forms.ColumnHeader
+
+    'Form overrides dispose to clean up the component list.
+    Protected Overloads Overrides Sub Dispose(ByVal disposing As Boolean)
+        If disposing Then
+            If Not (components Is Nothing) Then
+                components.Dispose()
+            End If
+        End If
+        MyBase.Dispose(disposing)
+    End Sub
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+
+    'NOTE: The following procedure is required by the Windows Form Designer
+    'It can be modified using the Windows Form Designer.  
+    'Do not modify it using the code editor.
+    <System.Diagnostics.DebuggerStepThrough()> Private Sub InitializeComponent()
+        Me.pbEdit = New Melralin.Solutions.swWindowControls.swButtonGeneric
+        Me.pbNew = New Melralin.Solutions.swWindowControls.swButtonGeneric
+        Me.lvEndingTypes = New Melralin.Solutions.swWindowControls.swListView
+        Me.ColumnHeader1 = New System.Windows.Forms.ColumnHeader
+        Me.ColumnHeader3 = New System.Windows.Forms.ColumnHeader
+        Me.pnlStandard.SuspendLayout()
+        CType(Me.MyDataset, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.SuspendLayout()
+        '
+        'pnlStandard
+        '
+        Me.pnlStandard.Controls.Add(Me.pbEdit)
+        Me.pnlStandard.Controls.Add(Me.pbNew)
+        Me.pnlStandard.Name = "pnlStandard"
+        Me.pnlStandard.Controls.SetChildIndex(Me.swButtonClose, 0)
+        Me.pnlStandard.Controls.SetChildIndex(Me.pbNew, 0)
+        Me.pnlStandard.Controls.SetChildIndex(Me.pbEdit, 0)
+        '
+        'swButtonClose
+        '
+        Me.swButtonClose.Name = "swButtonClose"
+        '
+        'pbEdit
+        '
+        Me.pbEdit.FlatStyle = System.Windows.Forms.FlatStyle.System
+        Me.pbEdit.Location = New System.Drawing.Point(8, 175)
+        Me.pbEdit.Name = "pbEdit"
+        Me.pbEdit.TabIndex = 4
+        Me.pbEdit.Text = "Edit"
+        '
+        'pbNew
+        '
+        Me.pbNew.FlatStyle = System.Windows.Forms.FlatStyle.System
+        Me.pbNew.Location = New System.Drawing.Point(8, 103)
+        Me.pbNew.Name = "pbNew"
+        Me.pbNew.TabIndex = 3
+        Me.pbNew.Text = "New"
+        '
+        'lvEndingTypes
+        '
+        Me.lvEndingTypes.Columns.AddRange(New System.Windows.Forms.ColumnHeader() {Me.ColumnHeader1, Me.ColumnHeader3})
+        Me.lvEndingTypes.FullRowSelect = True
+        Me.lvEndingTypes.GridLines = True
+        Me.lvEndingTypes.HideSelection = False
+        Me.lvEndingTypes.Location = New System.Drawing.Point(88, 8)
+        Me.lvEndingTypes.MultiSelect = False
+        Me.lvEndingTypes.Name = "lvEndingTypes"
+        Me.lvEndingTypes.Size = New System.Drawing.Size(464, 328)
+        Me.lvEndingTypes.TabIndex = 2
+        Me.lvEndingTypes.View = System.Windows.Forms.View.Details
+        Me.lvEndingTypes.ZAllowDelete = False
+        '
+        'ColumnHeader1
+        '
+        Me.ColumnHeader1.Width = 0
+        '
+        'ColumnHeader3
+        '
+        Me.ColumnHeader3.Text = "Type"
+        Me.ColumnHeader3.Width = 435
+        '
+        'EndingTypes
+        '
+        Me.AutoScaleBaseSize = New System.Drawing.Size(7, 17)
+        Me.CancelButton = Nothing
+        Me.ClientSize = New System.Drawing.Size(562, 342)
+        Me.Controls.Add(Me.lvEndingTypes)
+        Me.Name = "EndingTypes"
+        Me.Text = "Ending Types"
+        Me.Controls.SetChildIndex(Me.pnlStandard, 0)
+        Me.Controls.SetChildIndex(Me.lvEndingTypes, 0)
+        Me.pnlStandard.ResumeLayout(False)
+        CType(Me.MyDataset, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.ResumeLayout(False)
+
+    End Sub
+
+#End Region
+
+End Class

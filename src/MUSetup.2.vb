@@ -1,0 +1,4 @@
+Partial Class MUSetup
+    Inherits melralin.solutions.swfrmStandardSave.swfrmStandardSave
+
+End Class
