@@ -18,7 +18,7 @@ Public Class DuressItemsEdit
         ' The status list must be loaded before LoadComplete sets "Active".
         cmbStatus.LoadComboBox()
 
-        If pnLevelId = 0 Then
+        If pnItemId = 0 Then
             Me.Text = "Add New Item"
         Else
             Me.Text = "Edit Existing Item"

@@ -45,7 +45,7 @@ Partial Public Class EndingTypes
         sql = "select Ending_type_id, description from Ending_types order by 2"
         rs = ExecuteReader(gDBConnection1, CommandType.Text, sql)
         Do While rs.Read
-            lvi = New ListViewItem(rs.Item("Ending_type_id"))
+            lvi = New ListViewItem(CStr(rs.Item("Ending_type_id")))
             lvi.SubItems.Add(rs.Item("description"))
             lvEndingTypes.AddRow(lvi)
         Loop

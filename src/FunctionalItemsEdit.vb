@@ -16,7 +16,7 @@ Public Class FunctionalItemsEdit
         ' combo only shows text that matches an item.
         Me.cmbStatus.LoadComboBox()
 
-        If pnFunctionalSubLevelId = 0 Then
+        If pnFunctionalItemId = 0 Then
             Me.Text = "Add New Functional Item"
         Else
             Me.Text = "Edit Existing Functional Item"

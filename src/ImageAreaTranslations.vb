@@ -127,7 +127,7 @@ Public Class ImageAreaTranslations
         End If
     End Sub
 
-    Private Sub lvLanguages_DoubleClick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub lvLanguages_DoubleClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lvLanguages.DoubleClick
         pbConfig.PerformClick()
     End Sub
 

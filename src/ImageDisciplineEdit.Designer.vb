@@ -136,7 +136,7 @@ Partial Class ImageDisciplineEdit
         'SwFileOpen1
         '
         Me.SwFileOpen1.Location = New System.Drawing.Point(624, 48)
-        Me.SwFileOpen1.MyFieldToUpdate = Nothing
+        Me.SwFileOpen1.MyFieldToUpdate = Me.SwTextBox1
         Me.SwFileOpen1.Name = "SwFileOpen1"
         Me.SwFileOpen1.Size = New System.Drawing.Size(32, 23)
         Me.SwFileOpen1.TabIndex = 14

@@ -302,9 +302,9 @@ Partial Public Class MUSetup
     End Sub
 
     Private Sub SwTabControl1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SwTabControl1.SelectedIndexChanged
-        ' Each time the fourth tab is shown, the samples are restored and, once an id exists, the
+        ' Each time the HealthVault tab is shown, the samples are restored and, once an id exists, the
         ' same locking as after generation is applied again.
-        If SwTabControl1.SelectedIndex = 3 Then
+        If SwTabControl1.SelectedIndex = 4 Then
             SetDomainExample()
             SetFromNameExample()
             If txtAppId.Text <> "" Then
@@ -331,7 +331,7 @@ Partial Public Class MUSetup
     End Sub
 
     Private Sub SetFromNameExample()
-        If txtFromName.Text = vbNullString Or txtDomain.Text = "JohnSmith" Then
+        If txtFromName.Text = vbNullString Or txtFromName.Text = "JohnSmith" Then
             txtFromName.Text = "JohnSmith"
             txtFromName.ForeColor = Color.Gray
         End If

@@ -1,0 +1,36 @@
+Namespace My
+
+    ' The program's settings: the connection string of the SQL Server database.
+    <Global.System.Configuration.SettingsProvider(GetType(Global.System.Configuration.LocalFileSettingsProvider))> _
+    Partial Friend NotInheritable Class MySettings
+        Inherits Global.System.Configuration.ApplicationSettingsBase
+
+        Private Shared defaultInstance As MySettings = CType(Global.System.Configuration.ApplicationSettingsBase.Synchronized(New MySettings), MySettings)
+
+        Public Shared ReadOnly Property [Default]() As MySettings
+            Get
+                Return defaultInstance
+            End Get
+        End Property
+
+        <Global.System.Configuration.UserScopedSettingAttribute(), _
+         Global.System.Configuration.DefaultSettingValueAttribute("Data Source=127.0.0.1,14330;Initial Catalog=admin;User ID=sa;Password=sa;Pooling=false")> _
+        Public Property ConnectionString() As String
+            Get
+                Return CType(Me("ConnectionString"), String)
+            End Get
+            Set(ByVal value As String)
+                Me("ConnectionString") = value
+            End Set
+        End Property
+    End Class
+
+    <Global.Microsoft.VisualBasic.HideModuleName()> _
+    Friend Module MySettingsProperty
+        Friend ReadOnly Property Settings() As Global.melralin.solutions.chirowrite.administration2.My.MySettings
+            Get
+                Return Global.melralin.solutions.chirowrite.administration2.My.MySettings.Default
+            End Get
+        End Property
+    End Module
+End Namespace
