@@ -1,5 +1,3 @@
-Imports System.Data.SqlClient
-
 Namespace Melralin.Solutions.globals
 
     ''' <summary>
@@ -12,9 +10,9 @@ Namespace Melralin.Solutions.globals
 
         ' The program's start opens these before any screen is built. Each nesting depth of open
         ' readers uses its own connection.
-        Public gDBConnection1 As SqlConnection
-        Public gDBConnection2 As SqlConnection
-        Public gDBConnection3 As SqlConnection
+        Public gDBConnection1 As SqlClient.SqlConnection
+        Public gDBConnection2 As SqlClient.SqlConnection
+        Public gDBConnection3 As SqlClient.SqlConnection
 
         ' The text box last in focus; the phrase screens insert placeholders into it.
         Public gLastControl As Control
@@ -95,7 +93,7 @@ Namespace Melralin.Solutions.globals
             Dim lastKey As Integer = 0
             Dim bFound As Boolean = False
             OpenConnection(gDBConnection1)
-            Using cmd As New SqlCommand("SELECT last_key FROM key_increment WHERE LOWER(table_name) = LOWER(@table_name) AND LOWER(column_name) = LOWER(@column_name)", gDBConnection1)
+            Using cmd As New SqlClient.SqlCommand("SELECT last_key FROM key_increment WHERE LOWER(table_name) = LOWER(@table_name) AND LOWER(column_name) = LOWER(@column_name)", gDBConnection1)
                 cmd.Parameters.AddWithValue("@table_name", tableName)
                 cmd.Parameters.AddWithValue("@column_name", columnName)
                 Dim value As Object = cmd.ExecuteScalar()
@@ -111,7 +109,7 @@ Namespace Melralin.Solutions.globals
             Else
                 sql = "INSERT INTO key_increment (table_name, column_name, last_key) VALUES (@table_name, @column_name, @last_key)"
             End If
-            Using cmd As New SqlCommand(sql, gDBConnection1)
+            Using cmd As New SqlClient.SqlCommand(sql, gDBConnection1)
                 cmd.Parameters.AddWithValue("@table_name", tableName)
                 cmd.Parameters.AddWithValue("@column_name", columnName)
                 cmd.Parameters.AddWithValue("@last_key", newKey)
@@ -131,12 +129,12 @@ Namespace Melralin.Solutions.globals
         ' Runs a one-value query on the main connection; a null result counts as 0.
         Private Function ScalarInt(ByVal sql As String) As Integer
             OpenConnection(gDBConnection1)
-            Using cmd As New SqlCommand(sql, gDBConnection1)
+            Using cmd As New SqlClient.SqlCommand(sql, gDBConnection1)
                 Return intNullToEmpty(cmd.ExecuteScalar())
             End Using
         End Function
 
-        Friend Sub OpenConnection(ByVal connection As SqlConnection)
+        Friend Sub OpenConnection(ByVal connection As SqlClient.SqlConnection)
             If connection.State <> ConnectionState.Open Then
                 connection.Open()
             End If
@@ -205,7 +203,7 @@ Namespace Melralin.Solutions.globals
                                ByVal oldValue As String, ByVal newValue As String, ByVal fieldName As String, _
                                ByVal description As String, ByVal actionType As String)
             Dim auditId As Integer = GetKey("audit_log", "audit_id")
-            Using cmd As New SqlCommand("INSERT INTO audit_log (audit_id, screen_id, patient_id, case_id, visit_id, old_value, new_value, field_name, description, action_type, employee_id, audit_date) " & _
+            Using cmd As New SqlClient.SqlCommand("INSERT INTO audit_log (audit_id, screen_id, patient_id, case_id, visit_id, old_value, new_value, field_name, description, action_type, employee_id, audit_date) " & _
                                         "VALUES (@audit_id, @screen_id, @patient_id, @case_id, @visit_id, @old_value, @new_value, @field_name, @description, @action_type, @employee_id, @audit_date)", gDBConnection1)
                 cmd.Parameters.AddWithValue("@audit_id", auditId)
                 cmd.Parameters.AddWithValue("@screen_id", CInt(screenId))

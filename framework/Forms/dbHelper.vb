@@ -1,5 +1,3 @@
-Imports System.Data.SqlClient
-
 Namespace Melralin.Solutions.swdbhelper
 
     ''' <summary>
@@ -12,23 +10,23 @@ Namespace Melralin.Solutions.swdbhelper
         ''' Returns a reader over the query's rows. The caller closes the reader before the next
         ''' command runs on the same connection.
         ''' </summary>
-        Public Shared Function ExecuteReader(ByVal connection As SqlConnection, ByVal commandType As CommandType, ByVal commandText As String, ByVal ParamArray parameters() As SqlParameter) As SqlDataReader
-            Dim cmd As SqlCommand = CreateCommand(connection, commandType, commandText, parameters)
+        Public Shared Function ExecuteReader(ByVal connection As SqlClient.SqlConnection, ByVal commandType As CommandType, ByVal commandText As String, ByVal ParamArray parameters() As SqlClient.SqlParameter) As SqlClient.SqlDataReader
+            Dim cmd As SqlClient.SqlCommand = CreateCommand(connection, commandType, commandText, parameters)
             Return cmd.ExecuteReader()
         End Function
 
         ''' <summary>
         ''' Runs a statement and returns the number of rows it changed. Errors reach the caller.
         ''' </summary>
-        Public Shared Function ExecuteNonQuery(ByVal connection As SqlConnection, ByVal commandType As CommandType, ByVal commandText As String, ByVal ParamArray parameters() As SqlParameter) As Integer
-            Using cmd As SqlCommand = CreateCommand(connection, commandType, commandText, parameters)
+        Public Shared Function ExecuteNonQuery(ByVal connection As SqlClient.SqlConnection, ByVal commandType As CommandType, ByVal commandText As String, ByVal ParamArray parameters() As SqlClient.SqlParameter) As Integer
+            Using cmd As SqlClient.SqlCommand = CreateCommand(connection, commandType, commandText, parameters)
                 Return cmd.ExecuteNonQuery()
             End Using
         End Function
 
-        Private Shared Function CreateCommand(ByVal connection As SqlConnection, ByVal commandType As CommandType, ByVal commandText As String, ByVal parameters() As SqlParameter) As SqlCommand
+        Private Shared Function CreateCommand(ByVal connection As SqlClient.SqlConnection, ByVal commandType As CommandType, ByVal commandText As String, ByVal parameters() As SqlClient.SqlParameter) As SqlClient.SqlCommand
             globals.swglobals.OpenConnection(connection)
-            Dim cmd As New SqlCommand(commandText, connection)
+            Dim cmd As New SqlClient.SqlCommand(commandText, connection)
             cmd.CommandType = commandType
             If parameters IsNot Nothing Then
                 cmd.Parameters.AddRange(parameters)

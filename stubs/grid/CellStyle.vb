@@ -88,7 +88,7 @@ Namespace C1.Win.C1FlexGrid
             If s._border.StyleValue.HasValue Then _border.StyleValue = s._border.StyleValue
         End Sub
 
-        ''' <summary>Sets one property from its definition-string form; keys it does not draw are ignored.</summary>
+        ''' <summary>Sets one property from its definition-string form; keys and values it does not draw are ignored.</summary>
         Friend Sub ApplyProperty(ByVal key As String, ByVal value As String)
             Select Case key.ToLowerInvariant()
                 Case "font"
@@ -98,11 +98,13 @@ Namespace C1.Win.C1FlexGrid
                 Case "backcolor"
                     _backColor = ParseColor(value)
                 Case "textalign"
-                    Align = CType([Enum].Parse(GetType(TextAlignEnum), value, True), TextAlignEnum)
+                    Dim align As TextAlignEnum
+                    If [Enum].TryParse(value, True, align) Then Me.Align = align
                 Case "wordwrap"
                     Wrap = CBool(value)
                 Case "border"
-                    _border.StyleValue = CType([Enum].Parse(GetType(BorderStyleEnum), value.Split(","c)(0).Trim(), True), BorderStyleEnum)
+                    Dim style As BorderStyleEnum
+                    If [Enum].TryParse(value.Split(","c)(0).Trim(), True, style) Then _border.StyleValue = style
             End Select
         End Sub
 
@@ -147,13 +149,15 @@ Namespace C1.Win.C1FlexGrid
             Dim parts() As String = value.Split(","c)
             Dim size As Single = 8.25!
             Dim fontStyle As FontStyle = FontStyle.Regular
-            If parts.Length > 1 Then
-                size = Single.Parse(parts(1).Trim().Replace("pt", ""), Globalization.CultureInfo.InvariantCulture)
+            Dim parsed As Single
+            If parts.Length > 1 AndAlso Single.TryParse(parts(1).Trim().Replace("pt", ""), Globalization.NumberStyles.Float, Globalization.CultureInfo.InvariantCulture, parsed) AndAlso parsed > 0 Then
+                size = parsed
             End If
             For i As Integer = 2 To parts.Length - 1
                 Dim s As String = parts(i).Trim()
                 If s.StartsWith("style=", StringComparison.OrdinalIgnoreCase) Then s = s.Substring(6)
-                fontStyle = fontStyle Or CType([Enum].Parse(GetType(FontStyle), s, True), FontStyle)
+                Dim oneStyle As FontStyle
+                If [Enum].TryParse(s, True, oneStyle) Then fontStyle = fontStyle Or oneStyle
             Next
             Return New Font(parts(0).Trim(), size, fontStyle)
         End Function

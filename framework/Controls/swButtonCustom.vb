@@ -1,0 +1,44 @@
+Namespace Melralin.Solutions.swWindowControls
+
+    ''' <summary>
+    ''' One button of a custom screen. It only holds the button's settings; the screen copies
+    ''' MyButtonText and MyColor into Text and BackColor itself.
+    ''' </summary>
+    Public Class swButtonCustom
+        Inherits Button
+
+        Private _buttonId As Integer
+
+        ''' <summary>
+        ''' The button's id on its screen, set by the designer.
+        ''' </summary>
+        Public Property ZButtonId As Integer
+            Get
+                Return _buttonId
+            End Get
+            Set(ByVal value As Integer)
+                _buttonId = value
+            End Set
+        End Property
+
+        ''' <summary>
+        ''' The same id as ZButtonId, under the name the screen code reads.
+        ''' </summary>
+        Public Property MyButtonId As Integer
+            Get
+                Return _buttonId
+            End Get
+            Set(ByVal value As Integer)
+                _buttonId = value
+            End Set
+        End Property
+
+        Public Property MyButtonText As String
+        Public Property MyPhrase As String
+        Public Property MyCategory As String
+        Public Property MyColor As System.Drawing.Color
+        Public Property MyAllowPhraseEdit As Boolean
+
+    End Class
+
+End Namespace
