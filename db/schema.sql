@@ -23,6 +23,23 @@ CREATE TABLE alert_types (
     PRIMARY KEY (alert_type_id)
 );
 
+-- The framework's audit trail (swglobals.AuditInsert).
+CREATE TABLE audit_log (
+    audit_id int NOT NULL,
+    screen_id int,
+    patient_id int,
+    case_id int,
+    visit_id int,
+    old_value ntext,
+    new_value ntext,
+    field_name nvarchar(128),
+    description nvarchar(255),
+    action_type nvarchar(1),
+    employee_id int,
+    audit_date datetime,
+    PRIMARY KEY (audit_id)
+);
+
 CREATE TABLE categories (
     category_id int NOT NULL,
     description nvarchar(100),

@@ -4,7 +4,8 @@ Imports System.Net.Sockets
 ' Starts the SQL Server stand-in on its own port with a fresh database, then the program through its own start.
 <SetUpFixture>
 Public Class TestHost
-    Public Const Port As Integer = 14331
+    ' ADMIN_TEST_PORT and ADMIN_REPO let several test runs share a machine.
+    Public Shared ReadOnly Port As Integer = CInt(If(Environment.GetEnvironmentVariable("ADMIN_TEST_PORT"), "14331"))
     Public Shared Main As MainWindow
     Private Shared _server As Process
 
@@ -15,7 +16,7 @@ Public Class TestHost
     End Property
 
     Private Shared Function RepoRoot() As String
-        Dim dir As String = AppDomain.CurrentDomain.BaseDirectory
+        Dim dir As String = If(Environment.GetEnvironmentVariable("ADMIN_REPO"), AppDomain.CurrentDomain.BaseDirectory)
         While Not File.Exists(Path.Combine(dir, "db", "schema.sql"))
             dir = Path.GetDirectoryName(dir.TrimEnd(Path.DirectorySeparatorChar))
         End While
