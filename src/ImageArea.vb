@@ -111,8 +111,7 @@ Public Class ImageArea
                     optiontype = ""
                     strSQL = "select option_type from image_option_types where option_type_id = " & _OptionTypeId(num).ToString
                     dr = dbHelper.ExecuteReader(gDBConnection1, CommandType.Text, strSQL)
-                    dr.Read()
-                    optiontype = sNullToEmpty(dr(0)).Trim
+                    If dr.Read() Then optiontype = sNullToEmpty(dr(0)).Trim
                     dr.Close()
                     If optiontype <> "" Then
                         optionTypeId = 0
@@ -120,8 +119,7 @@ Public Class ImageArea
                         ' still forms a valid SQL string literal.
                         strSQL = "select option_id from image_areas_options where image_id = " & _ImageId.ToString & " and image_areas_id = " & lvi.SubItems(0).Text & " and option_type = '" & optiontype.Replace("'", "''") & "'"
                         dr = dbHelper.ExecuteReader(gDBConnection1, CommandType.Text, strSQL)
-                        dr.Read()
-                        optionTypeId = intNullToEmpty(dr(0))
+                        If dr.Read() Then optionTypeId = intNullToEmpty(dr(0))
                         dr.Close()
                         ' Only areas that already have an option of this type, with a positive
                         ' option_id, receive the link. Other areas are skipped.

@@ -45,6 +45,37 @@ Public Class ImageAreaOptionCopy
     End Sub
 
     Private Sub pbCopy_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pbCopy.Click
-
+        If cmbFrom.SelectedIndex < 0 Or cmbTo.SelectedIndex < 0 Then
+            MessageBox.Show("Please select a From and a To area before pressing Copy")
+            Exit Sub
+        End If
+        Try
+            ' The From area's options are read first, so the connection is free for the inserts.
+            Dim OptionIds As New ArrayList
+            Dim Descriptions As New ArrayList
+            Dim OptionTypes As New ArrayList
+            Dim rdr As SqlDataReader
+            rdr = ExecuteReader(gDBConnection1, CommandType.Text, "select option_id, description, option_type from image_areas_options where image_id = 1 and image_areas_id = @from_id", _
+                                New SqlParameter("@from_id", ImageAreasId(cmbFrom.SelectedIndex)))
+            While rdr.Read
+                OptionIds.Add(rdr("option_id"))
+                Descriptions.Add(rdr("description"))
+                OptionTypes.Add(rdr("option_type"))
+            End While
+            rdr.Close()
+            ' Each option gets a new option_id in the To area and keeps its option types in their order.
+            For i As Integer = 0 To OptionIds.Count - 1
+                Dim nOptionId As Integer = GetKey("image_areas_options", "option_id")
+                ExecuteNonQuery(gDBConnection1, CommandType.Text, "insert into image_areas_options (image_id, image_areas_id, option_id, description, option_type) values (1, @to_id, @option_id, @description, @option_type)", _
+                                New SqlParameter("@to_id", ImageAreasId(cmbTo.SelectedIndex)), New SqlParameter("@option_id", nOptionId), _
+                                New SqlParameter("@description", Descriptions(i)), New SqlParameter("@option_type", OptionTypes(i)))
+                ExecuteNonQuery(gDBConnection1, CommandType.Text, "insert into image_areas_options_types (option_id, option_type_id, sequence_no, row_version) " & _
+                                "select @option_id, option_type_id, sequence_no, 1 from image_areas_options_types where option_id = @from_option_id", _
+                                New SqlParameter("@option_id", nOptionId), New SqlParameter("@from_option_id", OptionIds(i)))
+            Next
+            MessageBox.Show(OptionIds.Count.ToString & " option(s) copied.")
+        Catch ex As Exception
+            MessageBox.Show(ex.Message)
+        End Try
     End Sub
 End Class

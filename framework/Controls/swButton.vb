@@ -18,6 +18,13 @@ Namespace Melralin.Solutions.swWindowControls
 
         Public Property ZControlId As Long
 
+        ' The side-panel buttons whose designers set no Size are 64 square, like those that do.
+        Protected Overrides ReadOnly Property DefaultSize As Size
+            Get
+                Return New Size(64, 64)
+            End Get
+        End Property
+
     End Class
 
 End Namespace

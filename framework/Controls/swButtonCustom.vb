@@ -7,30 +7,18 @@ Namespace Melralin.Solutions.swWindowControls
     Public Class swButtonCustom
         Inherits Button
 
-        Private _buttonId As Integer
-
         ''' <summary>
         ''' The button's id on its screen, set by the designer.
         ''' </summary>
         Public Property ZButtonId As Integer
-            Get
-                Return _buttonId
-            End Get
-            Set(ByVal value As Integer)
-                _buttonId = value
-            End Set
-        End Property
 
         ''' <summary>
         ''' The same id as ZButtonId, under the name the screen code reads.
         ''' </summary>
-        Public Property MyButtonId As Integer
+        Public ReadOnly Property MyButtonId As Integer
             Get
-                Return _buttonId
+                Return ZButtonId
             End Get
-            Set(ByVal value As Integer)
-                _buttonId = value
-            End Set
         End Property
 
         Public Property MyButtonText As String

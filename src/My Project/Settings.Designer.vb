@@ -13,15 +13,12 @@ Namespace My
             End Get
         End Property
 
-        <Global.System.Configuration.UserScopedSettingAttribute(), _
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(), _
          Global.System.Configuration.DefaultSettingValueAttribute("Data Source=127.0.0.1,14330;Initial Catalog=admin;User ID=sa;Password=sa;Pooling=false")> _
-        Public Property ConnectionString() As String
+        Public ReadOnly Property ConnectionString() As String
             Get
                 Return CType(Me("ConnectionString"), String)
             End Get
-            Set(ByVal value As String)
-                Me("ConnectionString") = value
-            End Set
         End Property
     End Class
 
