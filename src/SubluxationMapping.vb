@@ -115,6 +115,7 @@ Public Class SubluxationMapping
         ' Both lists are reloaded even after an error, so they show what the database now holds.
         PopulateSelected()
         PopulateAvailable()
+        RaiseEvent Populate()
     End Sub
     Private Sub btnUnSelect_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnUnSelect.Click
         Dim s As Short
@@ -142,6 +143,7 @@ Public Class SubluxationMapping
         End Try
         PopulateSelected()
         PopulateAvailable()
+        RaiseEvent Populate()
 
     End Sub
 
