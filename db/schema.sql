@@ -726,7 +726,7 @@ INSERT INTO mu_setup (import_export_id, mu_from_dt, mu_to_dt, MUStage, registry_
 VALUES (1, '2024-01-01T00:00:00', '2024-12-31T00:00:00', 'Stage 2', 'State Immunization Registry', 'C:\ClinicData\Surveillance', 'C:\ClinicData\Immunization', 'C:\ClinicData\CCR', 'C:\ClinicData\PQRI', 'C:\ClinicData\Images', 'C:\ClinicData\LabResults', 'C:\ClinicData\logo.bmp', 'N', 'Y', 'N', 'N', 'N');
 
 INSERT INTO post_signature_settings (post_signature_settings_id, show_cpt_code, signature_pad_type, opening_instructions1, opening_instructions2, terms_and_agreements1, terms_and_agreements2, post_message1, post_message2, post_message3)
-VALUES (1, 'Y', '4x3', 'Please review the services listed below', 'and sign in the box provided.', 'I certify that I received the services', 'listed on this page today.', 'Thank you for your visit.', 'Please see the front desk', 'to schedule your next appointment.');
+VALUES (1, 'Y', '4x5', 'Please review the services listed below', 'and sign in the box provided.', 'I certify that I received the services', 'listed on this page today.', 'Thank you for your visit.', 'Please see the front desk', 'to schedule your next appointment.');
 
 INSERT INTO waiting_room_settings (waiting_room_id, welcome_msg, sound_on_update, num_rows_displayed, dont_show_not_assigned, custom_sound_file_path)
 VALUES (1, 'Welcome to our office. You will be called shortly.', 'Y', 10, 'N', NULL);

@@ -200,7 +200,7 @@ Partial Public Class MUSetup
                     txtDomain.ReadOnly = True
                     txtFromName.ReadOnly = True
                     txtLogoPath.ReadOnly = True
-                    SwFileOpen5.Enabled = False
+                    SwFileOpen6.Enabled = False
 
                 Else
                     pbGenerateNewId.Enabled = True
@@ -314,7 +314,7 @@ Partial Public Class MUSetup
                 txtFromName.ReadOnly = True
                 pbGenerateNewId.Enabled = False
                 txtLogoPath.ReadOnly = True
-                SwFileOpen5.Enabled = False
+                SwFileOpen6.Enabled = False
             End If
         End If
     End Sub

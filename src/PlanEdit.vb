@@ -84,9 +84,12 @@ Partial Public Class PlanEdit
             fgSelectedTreatments.Item(frw.Index, 4) = globals.swglobals.sNullToEmpty(frdr("freq_time"))
             fgSelectedTreatments.Item(frw.Index, 5) = globals.swglobals.sNullToEmpty(frdr("freq_duration"))
             fgSelectedTreatments.Item(frw.Index, 6) = globals.swglobals.sNullToEmpty(frdr("freq_duration_span"))
-            ' diagnostic_id is not selected above, so column 7 starts empty and the display text
-            ' for loaded rows has no diagnosis line.
-            fgSelectedTreatments.Item(frw.Index, 7) = ""
+            ' The stored diagnosis link goes into column 7, so a save writes it back.
+            Dim diagdr As SqlDataReader = melralin.solutions.swdbhelper.dbHelper.ExecuteReader(globals.swglobals.gDBConnection2, CommandType.Text, _
+                "select diagnostic_id from plan_treatments where plan_id = @plan_id and treatment_id = @treatment_id", _
+                New SqlParameter("@plan_id", CInt(txtPlanId.Text)), New SqlParameter("@treatment_id", frdr("treatment_id")))
+            fgSelectedTreatments.Item(frw.Index, 7) = If(diagdr.Read(), globals.swglobals.sNullToEmpty(diagdr(0)), "")
+            diagdr.Close()
             fgSelectedTreatments.Item(frw.Index, 8) = globals.swglobals.sNullToEmpty(frdr("purpose"))
             fgSelectedTreatments.Item(frw.Index, 0) = FormatSelectedTreatment _
                           (globals.swglobals.sNullToEmpty(frdr("description")), CStr(fgSelectedTreatments.Item(frw.Index, 2)), _
@@ -463,8 +466,8 @@ Partial Public Class PlanEdit
             melralin.solutions.swdbhelper.dbHelper.ExecuteNonQuery(globals.swglobals.gDBConnection1, CommandType.Text, sts)
 
             For Each fgRow In fgSelectedTreatments.Rows
-                ' An empty column 7 compares equal to Nothing. Rows without a diagnosis, including
-                ' every row loaded in LoadComplete, are therefore written with diagnostic_id null.
+                ' An empty column 7 compares equal to Nothing. Rows without a diagnosis are therefore
+                ' written with diagnostic_id null.
                 If fgSelectedTreatments.Item(fgRow.Index, 7) <> Nothing Then
                     strDiagnosticId = CType(fgSelectedTreatments.Item(fgRow.Index, 7), String)
                 Else

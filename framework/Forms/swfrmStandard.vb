@@ -25,6 +25,8 @@ Namespace Melralin.Solutions.swfrmStandard
             myDataset = New System.Data.DataSet
             pnlStandard.SuspendLayout()
             Me.SuspendLayout()
+            ' The screens were laid out in this font: their AutoScaleBaseSize of 7 x 17 is its size.
+            Me.Font = New Font("Microsoft Sans Serif", 9.75!)
             pnlStandard.Name = "pnlStandard"
             pnlStandard.Dock = DockStyle.Left
             pnlStandard.Width = 80
