@@ -11,8 +11,7 @@ Public Module Program
 
     ' Opens gDBConnection1 to 3 on the given connection string and builds the main MDI window.
     Public Function Start(ByVal connectionString As String) As MainWindow
-        gApplicationExeDirectory = AppDomain.CurrentDomain.BaseDirectory
-        If Not gApplicationExeDirectory.EndsWith(IO.Path.DirectorySeparatorChar) Then gApplicationExeDirectory &= IO.Path.DirectorySeparatorChar
+        gEnableKioskLanguageSelect = My.Settings.EnableKioskLanguageSelect
         gDBConnection1 = New SqlConnection(connectionString)
         gDBConnection2 = New SqlConnection(connectionString)
         gDBConnection3 = New SqlConnection(connectionString)

@@ -20,6 +20,15 @@ Namespace My
                 Return CType(Me("ConnectionString"), String)
             End Get
         End Property
+
+        ' Shows the Lang buttons that open the kiosk-language translations.
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(), _
+         Global.System.Configuration.DefaultSettingValueAttribute("True")> _
+        Public ReadOnly Property EnableKioskLanguageSelect() As Boolean
+            Get
+                Return CType(Me("EnableKioskLanguageSelect"), Boolean)
+            End Get
+        End Property
     End Class
 
     <Global.Microsoft.VisualBasic.HideModuleName()> _
