@@ -13,13 +13,20 @@ Public Class NoteTypeEdit
         ' -1 marks a new record, and that value is also written to the hidden key box.
         If pnScreenPartId = -1 Then
             Me.Text = "Add New Note Type"
-            Me.cmbStatus.Text = "Active"
         Else
             Me.Text = "Edit Existing Note Type "
         End If
         Me.cmbStatus.LoadComboBox()
         Me.txtScreenPartId.Text = pnScreenPartId.ToString()
     End Sub
+
+    Public Overrides Function LoadComplete(ByVal bnew As Boolean) As Boolean
+        ' New records default to Active once the status list is loaded and bound.
+        If bnew Then
+            Me.cmbStatus.Text = "Active"
+        End If
+        Return True
+    End Function
 
     Public Overrides Function GetNewKey() As Boolean
         ' Stores the new key in the current row of the bound table before it is saved.
