@@ -2,17 +2,6 @@
 ' opened by the lists' buttons, triggers set through the report designer dialog, rules assigned to security groups.
 Public Class ClinicalDecisionsTests
 
-    Private Shared Sub SelectId(ByVal lv As ListView, ByVal id As Object)
-        lv.SelectedItems.Clear()
-        For Each item As ListViewItem In lv.Items
-            item.Selected = (item.Text = CStr(id))
-        Next
-    End Sub
-
-    Private Shared Function Ids(ByVal lv As ListView) As List(Of String)
-        Return lv.Items.Cast(Of ListViewItem)().Select(Function(i) i.Text).ToList()
-    End Function
-
     Private Shared Function Column(ByVal grid As C1.Win.C1FlexGrid.C1FlexGrid, ByVal col As Integer) As List(Of String)
         Dim values As New List(Of String)
         For r As Integer = 1 To grid.Rows.Count - 1
@@ -32,10 +21,6 @@ Public Class ClinicalDecisionsTests
 
     Private Shared Function Count(ByVal sql As String) As Integer
         Return CInt(Scalar(sql))
-    End Function
-
-    Private Shared Function SaveForm(ByVal f As Melralin.Solutions.swfrmStandardSave.swfrmStandardSave) As List(Of String)
-        Return Answering(DialogResult.OK, Sub() f.Save())
     End Function
 
     Private Shared Sub AddRule(ByVal id As Integer, ByVal name As String, ByVal ruleType As String)

@@ -21,10 +21,6 @@ Public Class EducationAndPlansTests
         Return lv.Items.Cast(Of ListViewItem)().Select(Function(i) i.SubItems(column).Text).ToList()
     End Function
 
-    Private Shared Function P(ByVal name As String, ByVal value As Object) As SqlParameter
-        Return New SqlParameter(name, value)
-    End Function
-
 #Region " Alerts "
 
     <Test>

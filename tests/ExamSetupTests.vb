@@ -3,28 +3,8 @@
 ' way the list opens them, and the rows read back.
 Public Class ExamSetupTests
 
-    Private Shared Function P(ByVal name As String, ByVal value As Object) As SqlParameter
-        Return New SqlParameter(name, value)
-    End Function
-
-    ' Selects the one list row whose first (hidden id) column holds id.
-    Private Shared Sub SelectId(ByVal lv As ListView, ByVal id As Object)
-        lv.SelectedItems.Clear()
-        For Each item As ListViewItem In lv.Items
-            item.Selected = (item.Text = CStr(id))
-        Next
-    End Sub
-
-    Private Shared Function Ids(ByVal lv As ListView) As List(Of String)
-        Return lv.Items.Cast(Of ListViewItem)().Select(Function(i) i.Text).ToList()
-    End Function
-
     Private Shared Function Row(ByVal lv As ListView, ByVal id As Object) As ListViewItem
         Return lv.Items.Cast(Of ListViewItem)().First(Function(i) i.Text = CStr(id))
-    End Function
-
-    Private Shared Function SaveForm(ByVal f As Melralin.Solutions.swfrmStandardSave.swfrmStandardSave) As List(Of String)
-        Return Answering(DialogResult.OK, Sub() f.Save())
     End Function
 
 #Region " Exercises (jobs 74-79) "

@@ -12,10 +12,6 @@ Public Class ImageTests
 
 #Region " Helpers "
 
-    Private Shared Function P(ByVal name As String, ByVal value As Object) As SqlParameter
-        Return New SqlParameter(name, value)
-    End Function
-
     Private Shared Sub AddArea(ByVal id As Integer, ByVal description As String)
         Scalar("insert into image_areas (image_id, image_areas_id, description, status, body_side) values (1, @id, @d, 'Active', 'Left')", P("@id", id), P("@d", description))
     End Sub

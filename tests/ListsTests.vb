@@ -2,27 +2,6 @@
 ' form opened the way the list opens it, saved with the base Save, and the rows read back.
 Public Class ListsTests
 
-    ' Selects the one list row whose first (hidden id) column holds id.
-    Private Shared Sub SelectId(ByVal lv As ListView, ByVal id As Object)
-        lv.SelectedItems.Clear()
-        For Each item As ListViewItem In lv.Items
-            item.Selected = (item.Text = CStr(id))
-        Next
-    End Sub
-
-    Private Shared Function Ids(ByVal lv As ListView) As List(Of String)
-        Return lv.Items.Cast(Of ListViewItem)().Select(Function(i) i.Text).ToList()
-    End Function
-
-    Private Shared Function P(ByVal name As String, ByVal value As Object) As SqlParameter
-        Return New SqlParameter(name, value)
-    End Function
-
-    ' Saves an edit form as its Save button does; returns the messages shown.
-    Private Shared Function SaveForm(ByVal f As Melralin.Solutions.swfrmStandardSave.swfrmStandardSave) As List(Of String)
-        Return Answering(DialogResult.OK, Sub() f.Save())
-    End Function
-
     ' --- Languages (jobs 156-160) ---
 
     <Test>

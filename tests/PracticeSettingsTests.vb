@@ -1,15 +1,6 @@
 ' Practice settings: MU setup, post signature settings, waiting room settings, external entities (facilities), rooms.
 Public Class PracticeSettingsTests
 
-    Private Shared Function P(ByVal name As String, ByVal value As Object) As SqlParameter
-        Return New SqlParameter(name, value)
-    End Function
-
-    ' Clicks the edit screen's Save, answering OK to any message; returns the messages shown.
-    Private Shared Function Save(ByVal frm As Melralin.Solutions.swfrmStandardSave.swfrmStandardSave) As List(Of String)
-        Return Answering(DialogResult.OK, Sub() frm.Save())
-    End Function
-
     Private Shared Function TempFile(ByVal name As String) As String
         Return IO.Path.Combine(IO.Path.GetTempPath(), "practice-" & Process.GetCurrentProcess().Id & "-" & name)
     End Function
@@ -44,7 +35,7 @@ Public Class PracticeSettingsTests
         edit.txtFacility.Text = "PS Imaging Centre"
         edit.txtDescription.Text = "MRI"
         edit.rbImplicit.Checked = True
-        Assert.IsEmpty(Save(edit))
+        Assert.IsEmpty(SaveForm(edit))
         Dim id As Object = Scalar("select facility_id from external_entities where facility_name = @n", P("@n", "PS Imaging Centre"))
         Assert.That(CInt(id), [Is].GreaterThan(0))
         Assert.AreEqual(rbText(edit.rbImplicit), Scalar("select ftp_secure_ssl from external_entities where facility_id = @id", P("@id", id)))
@@ -73,7 +64,7 @@ Public Class PracticeSettingsTests
         Assert.IsTrue(edit.rbNone.Checked)
         edit.txtDescription.Text = "General hospital"
         edit.rbExplicit.Checked = True
-        Assert.IsEmpty(Save(edit))
+        Assert.IsEmpty(SaveForm(edit))
         Assert.AreEqual("General hospital", Scalar("select facility_description from external_entities where facility_id = 9002"))
         Assert.AreEqual(edit.rbExplicit.Text, Scalar("select ftp_secure_ssl from external_entities where facility_id = 9002"))
         Assert.AreEqual("General hospital", CStr(list.fgFacilities(FacilityRow(list, "PS Hospital"), 2)))
@@ -87,7 +78,7 @@ Public Class PracticeSettingsTests
         list.pbNew.PerformClick()
         Dim edit As FacilitiesEdit = Newest(Of FacilitiesEdit)()
         edit.txtDescription.Text = "PS nameless facility"
-        CollectionAssert.AreEqual({"Please enter a facility name"}, Save(edit))
+        CollectionAssert.AreEqual({"Please enter a facility name"}, SaveForm(edit))
         Assert.AreEqual(0, CInt(Scalar("select count(*) from external_entities where facility_description = 'PS nameless facility'")))
         edit.Close()
         list.Close()
@@ -117,7 +108,7 @@ Public Class PracticeSettingsTests
         Assert.AreEqual("Add New Room Code", edit.Text)
         edit.txtCode.Text = "PSX-1"
         edit.txtDescription.Text = "Exam room 1"
-        Assert.IsEmpty(Save(edit))
+        Assert.IsEmpty(SaveForm(edit))
         Dim id As Object = Scalar("select room_id from rooms where room_code = 'PSX-1'")
         Assert.That(CInt(id), [Is].GreaterThan(0))
         Assert.AreEqual("Exam room 1", RoomItem(list, "PSX-1").SubItems(2).Text)
@@ -135,7 +126,7 @@ Public Class PracticeSettingsTests
         Dim edit As RoomsEdit = Newest(Of RoomsEdit)()
         Assert.AreEqual("Before", edit.txtDescription.Text)
         edit.txtDescription.Text = "After"
-        Assert.IsEmpty(Save(edit))
+        Assert.IsEmpty(SaveForm(edit))
         Assert.AreEqual("After", Scalar("select description from rooms where room_id = 9111"))
         Assert.AreEqual("After", RoomItem(list, "PSE-1").SubItems(2).Text)
         edit.Close()
@@ -157,12 +148,12 @@ Public Class PracticeSettingsTests
         Dim list As Rooms = OpenFromMenu(Of Rooms)(TestHost.Main.miRooms)
         list.pbNew.PerformClick()
         Dim edit As RoomsEdit = Newest(Of RoomsEdit)()
-        Dim shown As List(Of String) = Save(edit)
+        Dim shown As List(Of String) = SaveForm(edit)
         Assert.AreEqual(1, shown.Count)
         StringAssert.Contains("Please enter a value for the Code field.", shown(0))
         StringAssert.Contains("Please enter a value for the Description field.", shown(0))
         edit.txtDescription.Text = "PS codeless room"
-        Save(edit)
+        SaveForm(edit)
         Assert.AreEqual(0, CInt(Scalar("select count(*) from rooms where description = 'PS codeless room'")))
         edit.Close()
         list.Close()
@@ -199,7 +190,7 @@ Public Class PracticeSettingsTests
         Assert.IsTrue(If(stored = frm.rb4x3.Text, frm.rb4x3, frm.rb4x5).Checked)
         frm.rb4x5.Checked = True
         frm.txtPostMessage1.Text = "PS thanks for visiting"
-        Assert.IsEmpty(Save(frm))
+        Assert.IsEmpty(SaveForm(frm))
         Assert.AreEqual("4x5", Scalar("select signature_pad_type from post_signature_settings where post_signature_settings_id = 1"))
         Assert.AreEqual("PS thanks for visiting", Scalar("select post_message1 from post_signature_settings where post_signature_settings_id = 1"))
         frm.Close()
@@ -222,7 +213,7 @@ Public Class PracticeSettingsTests
         Answering(DialogResult.Yes, Sub() frm.rb4x3.Checked = True)
         Assert.AreEqual(text35.Substring(0, 29), frm.txtTerms1.Text)
         Assert.AreEqual(29, frm.txtTerms1.MaxLength)
-        Assert.IsEmpty(Save(frm))
+        Assert.IsEmpty(SaveForm(frm))
         Assert.AreEqual("4x3", Scalar("select signature_pad_type from post_signature_settings where post_signature_settings_id = 1"))
         Assert.AreEqual(text35.Substring(0, 29), Scalar("select terms_and_agreements1 from post_signature_settings where post_signature_settings_id = 1"))
         frm.Close()
@@ -235,7 +226,7 @@ Public Class PracticeSettingsTests
         Assert.IsTrue(frm.rb4x3.Checked)
         Assert.AreEqual(29, frm.txtInstructions1.MaxLength)
         frm.txtInstructions1.Text = "PS sign below"
-        Assert.IsEmpty(Save(frm))
+        Assert.IsEmpty(SaveForm(frm))
         Assert.AreEqual("4x3", Scalar("select signature_pad_type from post_signature_settings where post_signature_settings_id = 1"))
         Assert.AreEqual("PS sign below", Scalar("select opening_instructions1 from post_signature_settings where post_signature_settings_id = 1"))
         frm.Close()
@@ -263,7 +254,7 @@ Public Class PracticeSettingsTests
         Assert.IsTrue(frm.SwFileOpen1.AllFiles)
         frm.SwTextBox1.Text = "PS welcome"
         frm.txtCustomSoundFilePath.Text = "/sounds/PS-chime.wav"
-        Assert.IsEmpty(Save(frm))
+        Assert.IsEmpty(SaveForm(frm))
         Assert.AreEqual("PS welcome", Scalar("select welcome_msg from waiting_room_settings where waiting_room_id = 1"))
         Assert.AreEqual("/sounds/PS-chime.wav", Scalar("select custom_sound_file_path from waiting_room_settings where waiting_room_id = 1"))
         frm.Close()
@@ -274,7 +265,7 @@ Public Class PracticeSettingsTests
         Scalar("delete from waiting_room_settings")
         Dim frm As WaitingRoomSettings = OpenFromMenu(Of WaitingRoomSettings)(TestHost.Main.miWaitingRoom)
         frm.SwTextBox1.Text = "PS first welcome"
-        Assert.IsEmpty(Save(frm))
+        Assert.IsEmpty(SaveForm(frm))
         Assert.AreEqual(1, CInt(Scalar("select waiting_room_id from waiting_room_settings where welcome_msg = 'PS first welcome'")))
         frm.Close()
     End Sub
@@ -322,7 +313,7 @@ Public Class PracticeSettingsTests
         frm.dtpMuFromDt.Checked = True
         frm.dtpMuFromDt.Value = New Date(2025, 3, 1)
         frm.dtpMuToDt.Checked = False
-        Assert.IsEmpty(Save(frm))
+        Assert.IsEmpty(SaveForm(frm))
         Assert.AreEqual(New Date(2025, 3, 1), CDate(Scalar("select mu_from_dt from mu_setup where import_export_id = 1")).Date)
         Assert.IsTrue(IsDBNull(Scalar("select mu_to_dt from mu_setup where import_export_id = 1")))
         Assert.IsTrue(IsDBNull(Scalar("select domain from mu_setup where import_export_id = 1")))

@@ -46,4 +46,26 @@ Public Module Ui
         End Using
     End Function
 
+    Public Function P(ByVal name As String, ByVal value As Object) As SqlParameter
+        Return New SqlParameter(name, value)
+    End Function
+
+    ' Selects the one list row whose first (hidden id) column holds id.
+    Public Sub SelectId(ByVal lv As ListView, ByVal id As Object)
+        lv.SelectedItems.Clear()
+        For Each item As ListViewItem In lv.Items
+            item.Selected = (item.Text = CStr(id))
+        Next
+    End Sub
+
+    ' The ids (first, hidden column) of a list's rows, in order.
+    Public Function Ids(ByVal lv As ListView) As List(Of String)
+        Return lv.Items.Cast(Of ListViewItem)().Select(Function(i) i.Text).ToList()
+    End Function
+
+    ' Saves an edit screen as its Save button does, answering OK to any message; returns the messages shown.
+    Public Function SaveForm(ByVal f As Melralin.Solutions.swfrmStandardSave.swfrmStandardSave) As List(Of String)
+        Return Answering(DialogResult.OK, Sub() f.Save())
+    End Function
+
 End Module
