@@ -8,6 +8,11 @@ Namespace Melralin.Solutions.swWindowControls
 
         Public Property ZControlId As Long
 
+        ' A button grows to its caption, which Mono does not draw in a button too low for it.
+        Public Sub New()
+            AutoSize = True
+        End Sub
+
     End Class
 
     ''' <summary>
@@ -17,6 +22,10 @@ Namespace Melralin.Solutions.swWindowControls
         Inherits Button
 
         Public Property ZControlId As Long
+
+        Public Sub New()
+            AutoSize = True
+        End Sub
 
         ' The side-panel buttons whose designers set no Size are 64 square, like those that do.
         Protected Overrides ReadOnly Property DefaultSize As Size
