@@ -1,8 +1,7 @@
 Namespace Melralin.Solutions.swWindowControls
 
     ''' <summary>
-    ''' Date picker bound to a date column through Value. While bInitializing is set, value
-    ''' changes raise no ValueChanged.
+    ''' Date picker bound to a date column through Value.
     ''' </summary>
     Public Class swDateTimePicker
         Inherits DateTimePicker
@@ -15,13 +14,6 @@ Namespace Melralin.Solutions.swWindowControls
         Public Property ZTableName As String
         Public Property ZIsKey As Boolean
         Public Property ZControlId As Long
-
-        Protected Overrides Sub OnValueChanged(ByVal eventargs As EventArgs)
-            If bInitializing Then
-                Return
-            End If
-            MyBase.OnValueChanged(eventargs)
-        End Sub
 
     End Class
 

@@ -14,16 +14,13 @@ Namespace Melralin.Solutions.swWindowControls
         ''' <summary>
         ''' The list's context menu, created when first asked for.
         ''' </summary>
-        Public Property ZMyContextMenu As ContextMenu
+        Public ReadOnly Property ZMyContextMenu As ContextMenu
             Get
                 If Me.ContextMenu Is Nothing Then
                     Me.ContextMenu = New ContextMenu
                 End If
                 Return Me.ContextMenu
             End Get
-            Set(ByVal value As ContextMenu)
-                Me.ContextMenu = value
-            End Set
         End Property
 
         ''' <summary>

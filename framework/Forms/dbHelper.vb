@@ -28,9 +28,7 @@ Namespace Melralin.Solutions.swdbhelper
             globals.swglobals.OpenConnection(connection)
             Dim cmd As New SqlClient.SqlCommand(commandText, connection)
             cmd.CommandType = commandType
-            If parameters IsNot Nothing Then
-                cmd.Parameters.AddRange(parameters)
-            End If
+            cmd.Parameters.AddRange(parameters)
             Return cmd
         End Function
 

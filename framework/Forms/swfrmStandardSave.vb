@@ -173,7 +173,7 @@ Namespace Melralin.Solutions.swfrmStandardSave
                     Return "Text"
                 End If
                 Return "SelectedValue"
-            ElseIf TypeOf ctl Is swWindowControls.swCheckBox OrElse TypeOf ctl Is swWindowControls.swCheckBoxCustom OrElse TypeOf ctl Is swWindowControls.swRadioButton Then
+            ElseIf TypeOf ctl Is swWindowControls.swCheckBox OrElse TypeOf ctl Is swWindowControls.swRadioButton Then
                 Return "ZDatabaseValue"
             ElseIf TypeOf ctl Is swWindowControls.swDateTimePicker Then
                 Return "Value"

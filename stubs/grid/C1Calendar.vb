@@ -28,29 +28,20 @@ Namespace C1.Win.C1Schedule
             End Get
         End Property
 
-        Public Property BoldedDates() As Date()
-            Get
-                Return _month.BoldedDates
-            End Get
+        Public WriteOnly Property BoldedDates() As Date()
             Set(ByVal value As Date())
                 _month.BoldedDates = value
             End Set
         End Property
 
         ''' <summary>The number of months shown in a row.</summary>
-        Public Property CalendarDimensions() As Integer
-            Get
-                Return _month.CalendarDimensions.Width
-            End Get
+        Public WriteOnly Property CalendarDimensions() As Integer
             Set(ByVal value As Integer)
                 _month.CalendarDimensions = New Size(value, 1)
             End Set
         End Property
 
-        Public Property ShowWeekNumbers() As Boolean
-            Get
-                Return _month.ShowWeekNumbers
-            End Get
+        Public WriteOnly Property ShowWeekNumbers() As Boolean
             Set(ByVal value As Boolean)
                 _month.ShowWeekNumbers = value
             End Set

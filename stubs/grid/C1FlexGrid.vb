@@ -218,12 +218,11 @@ Namespace C1.Win.C1FlexGrid
             _rows.Add()(0) = text
         End Sub
 
+        ''' <summary>Clears every row's UserData, the one thing ClearFlags names.</summary>
         Public Sub Clear(ByVal flags As ClearFlags)
-            If (flags And ClearFlags.UserData) <> 0 Then
-                For Each r As Row In _rows.List
-                    r.UserData = Nothing
-                Next
-            End If
+            For Each r As Row In _rows.List
+                r.UserData = Nothing
+            Next
         End Sub
 
         ''' <summary>Fits each row's height to its cells' text, wrapped where the style wraps.</summary>

@@ -9,9 +9,6 @@ Namespace C1.Win.C1FlexGrid
     ''' </summary>
     Public Class CellStyle
         Private ReadOnly _name As String
-        Private _font As Font
-        Private _foreColor As Color = Color.Empty
-        Private _backColor As Color = Color.Empty
         Friend Align As Nullable(Of TextAlignEnum)
         Friend Wrap As Nullable(Of Boolean)
         Private ReadOnly _border As New CellBorder()
@@ -27,31 +24,8 @@ Namespace C1.Win.C1FlexGrid
         End Property
 
         Public Property Font() As Font
-            Get
-                Return _font
-            End Get
-            Set(ByVal value As Font)
-                _font = value
-            End Set
-        End Property
-
         Public Property ForeColor() As Color
-            Get
-                Return _foreColor
-            End Get
-            Set(ByVal value As Color)
-                _foreColor = value
-            End Set
-        End Property
-
         Public Property BackColor() As Color
-            Get
-                Return _backColor
-            End Get
-            Set(ByVal value As Color)
-                _backColor = value
-            End Set
-        End Property
 
         Public Property TextAlign() As TextAlignEnum
             Get
@@ -80,9 +54,9 @@ Namespace C1.Win.C1FlexGrid
         ''' <summary>Copies every property that s sets over this style's.</summary>
         Friend Sub MergeFrom(ByVal s As CellStyle)
             If s Is Nothing Then Return
-            If s._font IsNot Nothing Then _font = s._font
-            If Not s._foreColor.IsEmpty Then _foreColor = s._foreColor
-            If Not s._backColor.IsEmpty Then _backColor = s._backColor
+            If s.Font IsNot Nothing Then Font = s.Font
+            If Not s.ForeColor.IsEmpty Then ForeColor = s.ForeColor
+            If Not s.BackColor.IsEmpty Then BackColor = s.BackColor
             If s.Align.HasValue Then Align = s.Align
             If s.Wrap.HasValue Then Wrap = s.Wrap
             If s._border.StyleValue.HasValue Then _border.StyleValue = s._border.StyleValue
@@ -92,11 +66,11 @@ Namespace C1.Win.C1FlexGrid
         Friend Sub ApplyProperty(ByVal key As String, ByVal value As String)
             Select Case key.ToLowerInvariant()
                 Case "font"
-                    _font = ParseFont(value)
+                    Font = ParseFont(value)
                 Case "forecolor"
-                    _foreColor = ParseColor(value)
+                    ForeColor = ParseColor(value)
                 Case "backcolor"
-                    _backColor = ParseColor(value)
+                    BackColor = ParseColor(value)
                 Case "textalign"
                     Dim align As TextAlignEnum
                     If [Enum].TryParse(value, True, align) Then Me.Align = align

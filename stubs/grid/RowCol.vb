@@ -4,16 +4,7 @@ Namespace C1.Win.C1FlexGrid
 
     ''' <summary>What rows have in common: an object the caller attaches.</summary>
     Public Class RowCol
-        Private _userData As Object
-
         Public Property UserData() As Object
-            Get
-                Return _userData
-            End Get
-            Set(ByVal value As Object)
-                _userData = value
-            End Set
-        End Property
     End Class
 
     ''' <summary>One grid row: its cells, height, style and, in a tree, its node.</summary>
@@ -128,7 +119,7 @@ Namespace C1.Win.C1FlexGrid
                 If value = _collapsed Then Return
                 _collapsed = value
                 _row.Grid.Changed()
-                _row.Grid.OnAfterCollapse(New RowColEventArgs(_row.Idx, _row.Grid.Tree.Column))
+                _row.Grid.OnAfterCollapse(New RowColEventArgs(_row.Grid.Tree.Column))
             End Set
         End Property
 
@@ -378,7 +369,6 @@ Namespace C1.Win.C1FlexGrid
     Public Class GridTree
         Private ReadOnly _grid As C1FlexGrid
         Private _column As Integer
-        Private _style As TreeStyleFlags
         Private _lineColor As Color = Color.Gray
 
         Friend Sub New(ByVal grid As C1FlexGrid)
@@ -395,14 +385,8 @@ Namespace C1.Win.C1FlexGrid
             End Set
         End Property
 
+        ''' <summary>Held only: the boxes are drawn the same for every style.</summary>
         Public Property Style() As TreeStyleFlags
-            Get
-                Return _style
-            End Get
-            Set(ByVal value As TreeStyleFlags)
-                _style = value
-            End Set
-        End Property
 
         ''' <summary>The colour of the expand/collapse boxes.</summary>
         Public Property LineColor() As Color
@@ -435,7 +419,7 @@ Namespace C1.Win.C1FlexGrid
         Inherits EventArgs
         Private ReadOnly _col As Integer
 
-        Public Sub New(ByVal row As Integer, ByVal col As Integer)
+        Public Sub New(ByVal col As Integer)
             _col = col
         End Sub
 
@@ -472,7 +456,6 @@ Namespace C1.Win.C1FlexGrid
         Private ReadOnly _row, _col As Integer
         Private ReadOnly _bounds As Rectangle
         Private ReadOnly _style As CellStyle
-        Private _handled As Boolean
 
         Friend Sub New(ByVal grid As C1FlexGrid, ByVal graphics As Graphics, ByVal row As Integer, ByVal col As Integer, ByVal bounds As Rectangle, ByVal style As CellStyle)
             _grid = grid
@@ -514,13 +497,6 @@ Namespace C1.Win.C1FlexGrid
         End Property
 
         Public Property Handled() As Boolean
-            Get
-                Return _handled
-            End Get
-            Set(ByVal value As Boolean)
-                _handled = value
-            End Set
-        End Property
 
         Public Sub DrawCell(ByVal flags As DrawCellFlags)
             If (flags And DrawCellFlags.Background) <> 0 Then _grid.PaintBackground(_graphics, _bounds, _style)
@@ -529,7 +505,6 @@ Namespace C1.Win.C1FlexGrid
     End Class
 
     Public Enum SelectionModeEnum
-        [Default]
         Row
     End Enum
 
@@ -559,7 +534,6 @@ Namespace C1.Win.C1FlexGrid
     End Enum
 
     Public Enum AllowMergingEnum
-        None
         Spill
     End Enum
 

@@ -44,11 +44,10 @@ Module Program
         End Using
     End Sub
 
-    ' A SQLite connection with the functions the program calls that SQLite lacks.
+    ' A SQLite connection with the function the program calls that SQLite lacks.
     Private Function OpenDatabase() As SqliteConnection
         Dim cn As New SqliteConnection(connectionString)
         cn.Open()
-        cn.CreateFunction("getdate", Function() Date.Now.ToString("yyyy-MM-ddTHH:mm:ss.fff"))
         ' dbo.offsetdate(hours): the current time shifted by the practice's time offset.
         cn.CreateFunction("offsetdate", Function(hours As Double) Date.Now.AddHours(hours).ToString("yyyy-MM-ddTHH:mm:ss.fff"))
         Return cn

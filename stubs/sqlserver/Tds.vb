@@ -240,7 +240,7 @@ Public Class TdsReader
         U8() ' status
         Dim type As Byte = U8()
         Select Case type
-            Case &H26, &H68, &H6D, &H6F, &H6E, &H24 ' INTN, BITN, FLTN, DATETIMN, MONEYN, GUID
+            Case &H26, &H68, &H6D, &H6F ' INTN, BITN, FLTN, DATETIMN
                 U8()
                 Dim n As Integer = U8()
                 If n = 0 Then Return DBNull.Value
@@ -255,26 +255,11 @@ Public Class TdsReader
                         End Select
                     Case &H68 : Return v(0) <> 0
                     Case &H6D : Return If(n = 4, CDbl(BitConverter.ToSingle(v, 0)), BitConverter.ToDouble(v, 0))
-                    Case &H6F
-                        If n = 4 Then Return TokenWriter.FromTdsDate(BitConverter.ToUInt16(v, 0), BitConverter.ToUInt16(v, 2) * 18000L)
-                        Return TokenWriter.FromTdsDate(BitConverter.ToInt32(v, 0), BitConverter.ToUInt32(v, 4))
-                    Case &H6E
-                        If n = 4 Then Return BitConverter.ToInt32(v, 0) / 10000D
-                        Return ((CLng(BitConverter.ToInt32(v, 0)) << 32) Or BitConverter.ToUInt32(v, 4)) / 10000D
-                    Case Else : Return New Guid(v)
+                    Case Else : Return TokenWriter.FromTdsDate(BitConverter.ToInt32(v, 0), BitConverter.ToUInt32(v, 4))
                 End Select
-            Case &H6A, &H6C ' DECIMALN, NUMERICN: sign byte, then the magnitude
-                U8() : U8()
-                Dim scale As Byte = U8()
-                Dim n As Integer = U8()
-                If n = 0 Then Return DBNull.Value
-                Dim positive As Boolean = U8() = 1
-                Dim m(15) As Byte
-                Array.Copy(Bytes(n - 1), m, n - 1)
-                Return New Decimal(BitConverter.ToInt32(m, 0), BitConverter.ToInt32(m, 4), BitConverter.ToInt32(m, 8), Not positive, scale)
-            Case &HE7, &HEF, &HA7, &HAF, &HA5, &HAD ' n/var/char, var/binary
+            Case &HE7, &HA5 ' nvarchar, varbinary
                 Dim maxLen As Integer = U16()
-                Dim isText As Boolean = type <> &HA5 AndAlso type <> &HAD
+                Dim isText As Boolean = type = &HE7
                 If isText Then Bytes(5)
                 Dim v() As Byte
                 If maxLen = &HFFFF Then
@@ -285,7 +270,7 @@ Public Class TdsReader
                 End If
                 If v Is Nothing Then Return DBNull.Value
                 If Not isText Then Return v
-                Return If(type = &HE7 OrElse type = &HEF, Encoding.Unicode.GetString(v), Encoding.Latin1.GetString(v))
+                Return Encoding.Unicode.GetString(v)
             Case Else
                 Throw New NotSupportedException("The stand-in does not take parameters of TDS type 0x" & Hex(type) & ".")
         End Select

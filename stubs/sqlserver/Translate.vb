@@ -1,7 +1,6 @@
 ' Stand-in for SQL Server: splits a T-SQL batch into statements and changes only what SQLite can't run of the
-' SQL the program sends: numbers glued to the next word (5and), N'..' literals, dbo. prefixes, the old *= outer
-' join, isnull/len/top, + next to a string literal, and text columns of CREATE TABLE (made COLLATE NOCASE so text
-' compares without case, as under SQL Server's default collation).
+' SQL the program sends: numbers glued to the next word (5and), dbo. prefixes, the old *= outer join, and text
+' columns of CREATE TABLE (made COLLATE NOCASE so text compares without case, as under SQL Server's default collation).
 
 Public Class Tok
     Public Text As String
@@ -32,7 +31,6 @@ Public Module Translate
                 i = If(e < 0, n, e + 2) : space = True : Continue While
             End If
             Dim kind As Char
-            If (c = "N"c OrElse c = "n"c) AndAlso at(i + 1) = "'"c Then i += 1 : c = "'"c
             Dim start As Integer = i
             If c = "'"c Then
                 kind = "s"c : i += 1
@@ -49,16 +47,7 @@ Public Module Translate
                 i = If(e < 0, n, e + 1)
             ElseIf Char.IsDigit(c) OrElse (c = "."c AndAlso Char.IsDigit(at(i + 1))) Then
                 kind = "n"c
-                If c = "0"c AndAlso (at(i + 1) = "x"c OrElse at(i + 1) = "X"c) Then
-                    i += 2
-                    While Uri.IsHexDigit(at(i)) : i += 1 : End While
-                Else
-                    While Char.IsDigit(at(i)) OrElse at(i) = "."c : i += 1 : End While
-                    If (at(i) = "e"c OrElse at(i) = "E"c) AndAlso (Char.IsDigit(at(i + 1)) OrElse ((at(i + 1) = "-"c OrElse at(i + 1) = "+"c) AndAlso Char.IsDigit(at(i + 2)))) Then
-                        i += 2
-                        While Char.IsDigit(at(i)) : i += 1 : End While
-                    End If
-                End If
+                While Char.IsDigit(at(i)) OrElse at(i) = "."c : i += 1 : End While
             ElseIf Char.IsLetter(c) OrElse c = "_"c OrElse c = "@"c OrElse c = "#"c Then
                 kind = If(c = "@"c, "v"c, "w"c)
                 i += 1
@@ -140,22 +129,11 @@ Public Module Translate
     Public Function ToSqlite(stmt As List(Of Tok)) As String
         Dim s As New List(Of Tok)
         Dim isCreate As Boolean = stmt.Count > 1 AndAlso stmt(0).U() = "CREATE" AndAlso stmt(1).U() = "TABLE"
-        Dim limit As String = Nothing
         For i As Integer = 0 To stmt.Count - 1
             Dim t As Tok = stmt(i)
             Dim nextText As String = If(i + 1 < stmt.Count, stmt(i + 1).Text, "")
             Dim u As String = t.U()
             If t.Kind = "w"c AndAlso u = "DBO" AndAlso nextText = "." Then i += 1 : Continue For
-            If t.Kind = "w"c AndAlso nextText = "(" AndAlso (u = "ISNULL" OrElse u = "LEN") Then
-                s.Add(New Tok With {.Text = If(u = "LEN", "length", "ifnull"), .Kind = "w"c, .Space = t.Space}) : Continue For
-            End If
-            If t.Kind = "w"c AndAlso u = "TOP" AndAlso s.Count > 0 AndAlso (s(s.Count - 1).U() = "SELECT" OrElse s(s.Count - 1).U() = "DISTINCT") Then
-                If nextText = "(" Then limit = stmt(i + 2).Text : i += 3 Else limit = nextText : i += 1
-                Continue For
-            End If
-            If t.Text = "+" AndAlso ((s.Count > 0 AndAlso s(s.Count - 1).Kind = "s"c) OrElse (i + 1 < stmt.Count AndAlso stmt(i + 1).Kind = "s"c)) Then
-                s.Add(New Tok With {.Text = "||", .Kind = "p"c, .Space = True}) : Continue For
-            End If
             If isCreate AndAlso t.Kind = "w"c AndAlso Array.IndexOf({"NVARCHAR", "VARCHAR", "NCHAR", "CHAR", "NTEXT", "TEXT"}, u) >= 0 Then
                 If nextText = "(" AndAlso i + 3 < stmt.Count AndAlso stmt(i + 2).U() = "MAX" Then
                     s.Add(New Tok With {.Text = "ntext", .Kind = "w"c, .Space = t.Space}) : i += 3
@@ -169,9 +147,7 @@ Public Module Translate
             s.Add(t)
         Next
         If s.Exists(Function(t) t.Text = "*=") Then s = OuterJoin(s)
-        Dim sql As String = Render(s)
-        If limit IsNot Nothing Then sql &= " LIMIT " & limit
-        Return sql
+        Return Render(s)
     End Function
 
     ' Old outer join: FROM t1 a, t2 b WHERE ... a.x *= b.y ... becomes FROM t1 a LEFT JOIN t2 b ON a.x = b.y AND
