@@ -217,8 +217,8 @@ Namespace Melralin.Solutions.swfrmStandardSave
         End Sub
 
         ''' <summary>
-        ''' Validates the screen and reports any messages; then takes a key for a new record, runs
-        ''' SaveBegin, writes the row and runs SaveComplete. Manual-save screens write nothing here.
+        ''' Validates the screen and reports any messages; then runs SaveBegin, takes a key for a new
+        ''' record, writes the row and runs SaveComplete. Manual-save screens write nothing here.
         ''' </summary>
         Public Sub Save()
             Dim bWriteRow As Boolean = Not bManualSave AndAlso Not String.IsNullOrEmpty(ZTableName) AndAlso myDataset.Tables.Contains(ZTableName)
@@ -241,14 +241,14 @@ Namespace Melralin.Solutions.swfrmStandardSave
                 End If
 
                 Dim before As List(Of Object) = ControlValues()
-                If bWriteRow AndAlso _bNew AndAlso Not GetNewKey() Then
-                    Return
-                End If
                 If Not SaveBegin() Then
                     Return
                 End If
+                If bWriteRow AndAlso _bNew AndAlso Not GetNewKey() Then
+                    Return
+                End If
                 If bWriteRow Then
-                    ' Values GetNewKey and SaveBegin wrote straight into the row stay, unless they
+                    ' Values SaveBegin and GetNewKey wrote straight into the row stay, unless they
                     ' changed a bound control, whose new value is then taken.
                     PullValues(manager, before)
                     WriteRow(CType(manager.Current, DataRowView).Row)
