@@ -8,10 +8,14 @@ Namespace Melralin.Solutions.swWindowControls
 
         Public Property ZControlId As Long
 
-        ' A button grows to its caption, which Mono does not draw in a button too low for it.
+        ' A button grows as high as its caption, which Mono does not draw in a button too low for it.
         Public Sub New()
             AutoSize = True
         End Sub
+
+        Public Overrides Function GetPreferredSize(ByVal proposedSize As Size) As Size
+            Return New Size(Width, Math.Max(Height, MyBase.GetPreferredSize(proposedSize).Height))
+        End Function
 
     End Class
 
@@ -26,6 +30,10 @@ Namespace Melralin.Solutions.swWindowControls
         Public Sub New()
             AutoSize = True
         End Sub
+
+        Public Overrides Function GetPreferredSize(ByVal proposedSize As Size) As Size
+            Return New Size(Width, Math.Max(Height, MyBase.GetPreferredSize(proposedSize).Height))
+        End Function
 
         ' The side-panel buttons whose designers set no Size are 64 square, like those that do.
         Protected Overrides ReadOnly Property DefaultSize As Size
