@@ -168,6 +168,7 @@ Public Class ClinicalDecisionsEdit2
         'Open the report designer passing the where structured array
         oreportdesigner = New SchedulerShared.ReportDesigner(False, True, arlWhereData, arlUsed)
         oreportdesigner.ShowDialog()
+        oreportdesigner.Dispose()
 
         'The query is returned
         If arlUsed.Count = 0 Then

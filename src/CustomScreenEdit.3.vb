@@ -17,8 +17,9 @@ Partial Public Class CustomScreenEdit
     ''' </summary>
     Private Sub SwButtonCustom_click(ByVal sender As Object, ByVal e As System.EventArgs) Handles SwButtonCustom2.Click, SwButtonCustom3.Click, SwButtonCustom4.Click, SwButtonCustom5.Click, SwButtonCustom6.Click, SwButtonCustom7.Click, SwButtonCustom8.Click, SwButtonCustom9.Click, SwButtonCustom10.Click, SwButtonCustom11.Click, SwButtonCustom12.Click, SwButtonCustom13.Click, SwButtonCustom14.Click, SwButtonCustom15.Click, SwButtonCustom16.Click, SwButtonCustom17.Click, SwButtonCustom18.Click, SwButtonCustom19.Click, SwButtonCustom20.Click, SwButtonCustom21.Click, SwButtonCustom22.Click, SwButtonCustom23.Click, SwButtonCustom40.Click, SwButtonCustom41.Click, SwButtonCustom1.Click, SwButtonCustom24.Click, SwButtonCustom25.Click, SwButtonCustom26.Click, SwButtonCustom27.Click, SwButtonCustom28.Click, SwButtonCustom29.Click, SwButtonCustom30.Click, SwButtonCustom31.Click, SwButtonCustom32.Click, SwButtonCustom33.Click, SwButtonCustom34.Click, SwButtonCustom35.Click, SwButtonCustom36.Click, SwButtonCustom37.Click, SwButtonCustom38.Click, SwButtonCustom39.Click, SwButtonCustom42.Click, SwButtonCustom43.Click, SwButtonCustom44.Click, SwButtonCustom45.Click, SwButtonCustom46.Click, SwButtonCustom47.Click, SwButtonCustom48.Click
         Dim tmpSwButtonCustom As swButtonCustom = CType(sender, swButtonCustom)
-        Dim custForm As New CustomScreenEditOptions(_ScreenId, tmpSwButtonCustom)
-        custForm.ShowDialog()
+        Using custForm As New CustomScreenEditOptions(_ScreenId, tmpSwButtonCustom)
+            custForm.ShowDialog()
+        End Using
         If Not tmpSwButtonCustom.MyButtonText = "" Then
             tmpSwButtonCustom.Text = tmpSwButtonCustom.MyButtonText
             tmpSwButtonCustom.BackColor = tmpSwButtonCustom.MyColor
@@ -102,7 +103,7 @@ Partial Public Class CustomScreenEdit
                             If btn.ZButtonId = rs.GetInt32(0) Then
                                 btn.MyButtonText = rs.Item(1).ToString
                                 btn.MyPhrase = rs.Item(2).ToString
-                                If Not rs.Item(5).ToString.Substring(0, 2) = "FF" Then
+                                If Not rs.Item(5).ToString.Substring(0, 2).ToUpper = "FF" Then
                                     btn.MyColor = Color.FromName(rs.Item(5).ToString)
                                 Else
                                     btn.MyColor = Color.FromArgb(CInt(rs.Item(3)))

@@ -34,6 +34,8 @@ Public Class ImageOptionTypesEdit
         'This call is required by the Windows Form Designer.
         InitializeComponent()
 
+        Me.cmbOptions.LoadComboBox()
+
         ' An option type id of 0 means a new record; any other id edits an existing one.
         If pnOptionTypeId = 0 Then
             Me.Text = "Add New Option Type"
@@ -56,8 +58,6 @@ Public Class ImageOptionTypesEdit
 
         ' This hidden id also gives a translation row its key in GetNewKey.
         Me.txtOptionTypeId.Text = pnOptionTypeId.ToString
-
-        Me.cmbOptions.LoadComboBox()
 
     End Sub
 

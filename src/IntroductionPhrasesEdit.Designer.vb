@@ -719,7 +719,7 @@ Partial Class IntroductionPhrasesEdit
         Me.SwLabel11.Name = "SwLabel11"
         Me.SwLabel11.Size = New System.Drawing.Size(160, 20)
         Me.SwLabel11.TabIndex = 84
-        Me.SwLabel11.Text = "his/her (lower case)"
+        Me.SwLabel11.Text = "him/her (lower case)"
         Me.SwLabel11.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         '
         'IntroductionPhrasesEdit

@@ -36,10 +36,11 @@ Public Class WaitingRoomSettings
 
             Try
                 soundFilePath = txtCustomSoundFilePath.Text
-                ' SoundPlayer reads only WAV data; a missing or non-WAV file throws from Play and
-                ' reaches the catch below.
+                ' SoundPlayer reads only WAV data. Load reads the file here, so a missing one throws
+                ' and reaches the catch below; Play then plays it on its own thread.
                 player = New SoundPlayer(soundFilePath)
                 player.[Stop]()
+                player.Load()
                 player.Play()
 
             Catch ex As Exception

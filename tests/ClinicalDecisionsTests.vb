@@ -355,6 +355,15 @@ Public Class ClinicalDecisionsTests
     End Sub
 
     <Test>
+    Public Sub DesignerIsDisposedOnceClosed()
+        Dim e As ClinicalDecisionsEdit2 = NewDecisionRule()
+        Dim designer As SchedulerShared.ReportDesigner = Nothing
+        InDesigner(Sub() e.pbConfigure.PerformClick(), Sub(dlg) designer = dlg, "btnCancel")
+        e.Close()
+        Assert.IsTrue(designer.IsDisposed)
+    End Sub
+
+    <Test>
     Public Sub MedlineTypeBoxesAreOneChoice()
         Dim e As ClinicalDecisionsEdit2 = NewDecisionRule()
         e.cbDiagnosis.Checked = True

@@ -149,6 +149,30 @@ Public Class CustomScreenTests
     End Sub
 
     <Test>
+    Public Sub OptionsDialogIsDisposedOnceClosed()
+        Dim editor As CustomScreenEdit = OpenEditor(78)
+        Dim dialog As CustomScreenEditOptions = Nothing
+        WithOptions(Btn(editor, 9), Sub(dlg) dialog = dlg)
+        editor.Close()
+        Assert.IsTrue(dialog.IsDisposed)
+    End Sub
+
+    <Test>
+    Public Sub ArgbColourSurvivesAnEditAndReload()
+        AddRow(77, 10, "Teal", "FF336699", &HFF336699)
+        Dim editor As CustomScreenEdit = OpenEditor(77)
+        WithOptions(Btn(editor, 10), Sub(dlg)
+                                         dlg.txtButtonText.Text = "Teal edited"
+                                         dlg.Save()
+                                     End Sub)
+        editor.Close()
+        Assert.AreEqual("ff336699", Scalar("SELECT button_color_name FROM custom_screens WHERE screen_id = 77 AND button_id = 10"))
+        editor = OpenEditor(77)
+        Assert.AreEqual(&HFF336699, Btn(editor, 10).BackColor.ToArgb())
+        editor.Close()
+    End Sub
+
+    <Test>
     Public Sub OptionsSaveNeedsColourSectionAndPhrase()
         Dim editor As CustomScreenEdit = OpenEditor(162)
         Dim seen As List(Of String) = Nothing, stillOpen As Boolean

@@ -370,6 +370,7 @@ Public Class ImageTests
         langs.pbConfig.PerformClick()
         Dim edit As ImageOptionTypesEdit = Newest(Of ImageOptionTypesEdit)()
         Assert.IsFalse(edit.txtPrint1.Visible)
+        Assert.AreEqual("Radiation", edit.cmbOptions.Text)
         edit.txtTranslation.Text = "h9 sin irradiacion"
         edit.Save()
         Assert.AreEqual("h9 sin irradiacion", Scalar("select description from image_option_translations where option_type_id = 17 and language_id = 2"))

@@ -282,11 +282,15 @@ Public Class PracticeSettingsTests
     End Sub
 
     <Test>
-    Public Sub TestSoundWithoutAFileSaysSo()
+    Public Sub TestSoundWithoutAFileOrWithAMissingOneSaysSo()
         Dim frm As WaitingRoomSettings = OpenFromMenu(Of WaitingRoomSettings)(TestHost.Main.miWaitingRoom)
         frm.txtCustomSoundFilePath.Text = ""
         CollectionAssert.AreEqual({"No audio file selected to be played."}, Answering(DialogResult.OK, Sub() frm.pbTest.PerformClick()))
+        frm.txtCustomSoundFilePath.Text = TempFile("missing.wav")
+        Dim shown As List(Of String) = Answering(DialogResult.OK, Sub() frm.pbTest.PerformClick())
         frm.Close()
+        Assert.AreEqual("Failed to play test sound clip. Please make sure that the file format is (.wav) ", shown(0))
+        StringAssert.Contains("missing.wav", shown(1))
     End Sub
 
     ' ---- MU setup ----
