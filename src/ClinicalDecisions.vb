@@ -85,6 +85,7 @@ Public Class ClinicalDecisions
 
         sSQLQuery = "select decision_id, status, name from clinical_decisions where rule_type ='Decision'"
         drDecisionData = dbHelper.ExecuteReader(gDBConnection1, CommandType.Text, sSQLQuery)
+        Try
         While drDecisionData.Read
             ' The id goes in the first column, which the zero-width "DecisionId" header hides.
             ' Edit and Assign read it back from SubItems(0), so name and status must stay in that
@@ -94,7 +95,9 @@ Public Class ClinicalDecisions
             myLVItem.SubItems.Add(sNullToEmpty(drDecisionData.Item("status")))
             Call lvDecisionList.AddRow(myLVItem)
         End While
-        drDecisionData.Close()
+        Finally
+            drDecisionData.Close()
+        End Try
 
     End Sub
 
@@ -107,13 +110,16 @@ Public Class ClinicalDecisions
 
         sSQLQuery = "select decision_id, status, name from clinical_decisions where rule_type ='Reminder'"
         drDecisionData = dbHelper.ExecuteReader(gDBConnection1, CommandType.Text, sSQLQuery)
+        Try
         While drDecisionData.Read
             myLVItem = New ListViewItem(CStr(drDecisionData.Item("decision_id")))
             myLVItem.SubItems.Add(sNullToEmpty(drDecisionData.Item("name")))
             myLVItem.SubItems.Add(sNullToEmpty(drDecisionData.Item("status")))
             Call lvDecisionList.AddRow(myLVItem)
         End While
-        drDecisionData.Close()
+        Finally
+            drDecisionData.Close()
+        End Try
 
     End Sub
 
