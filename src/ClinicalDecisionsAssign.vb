@@ -102,6 +102,7 @@ Public Class ClinicalDecisionsAssign
 
             ' Reset, because i was used as a row index in the loop above.
             i = 0
+            AuditAfter = ""
 
             ' Loop through Assign grid and pick all items selected as true
             Do While i < fgSecurityAssign.Rows.Count
@@ -121,6 +122,7 @@ Public Class ClinicalDecisionsAssign
             If AuditBefore <> AuditAfter Then
                 PerformAudits()
             End If
+            AuditBefore = AuditAfter
         Catch ex As Exception
             GlobalErrorHandler(ex)
         End Try
