@@ -340,6 +340,9 @@ Partial Public Class ClinicalDecisionsEdit
         ' The blank entry comes last and has no CategoryId element. Selecting it leaves Text
         ' empty, so PopulateAvailableCodes never indexes CategoryId for it.
         Me.cmbCategories.Items.Add("")
+        If defindex >= 0 Then
+            Me.cmbCategories.SelectedIndex = defindex
+        End If
     End Sub
 
     Private Sub cmbCase_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
