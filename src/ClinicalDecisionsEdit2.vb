@@ -179,9 +179,9 @@ Public Class ClinicalDecisionsEdit2
             Me.BindingContext(myDataset, Me.ZTableName).Current("decision_sql") = txtDecisionSql.Text
             'clear the where grid and reload with latest information
             x = 0
-            ' When arlWhereData is empty, the existing grid rows are kept.
+            ' When arlWhereData is empty, only the header row is left in the grid.
+            fgWhere.Rows.RemoveRange(1, fgWhere.Rows.Count - 1)
             If arlWhereData.Count > 0 Then
-                fgWhere.Rows.RemoveRange(1, fgWhere.Rows.Count - 1)
                 Do While x < arlWhereData.Count
                     where_data = arlWhereData(x)
                     dr = fgWhere.Rows.Add
@@ -286,6 +286,7 @@ Public Class ClinicalDecisionsEdit2
             Next
 
             x = 0
+            AuditAfter = ""
             Do While x < fgWhere.Rows.Count
                 If x > 0 Then
                     If Not AuditAfter = "" Then
@@ -301,6 +302,7 @@ Public Class ClinicalDecisionsEdit2
 
 
             PerformAudits()
+            AuditBefore = AuditAfter
         Catch ex As Exception
             GlobalErrorHandler(ex)
         End Try
