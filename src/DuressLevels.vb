@@ -568,7 +568,7 @@ Public Class DuressLevels
         ' The check covers the selected node and all of its descendants. A level is blocked if any
         ' one of its items is in use.
         If IsAlreadyUse(aNode) Then
-            If aNode.Level = 3 Then
+            If aNode.Level = 2 Then
                 MessageBox.Show("You can not remove an item that is already in use.")
             Else
                 MessageBox.Show("One or more of these items is already in use. You can not remove an item that is already in use.")
