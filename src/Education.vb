@@ -86,7 +86,12 @@ Public Class Education
     Private Sub pbLaunch_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pbLaunch.Click
         If Me.lvEducation.SelectedItems.Count > 0 Then
             ' SubItems(3) is the zero-width launch_path column filled in Populate.
-            Process.Start(Me.lvEducation.Items(Me.lvEducation.SelectedIndices(0)).SubItems(3).Text)
+            Dim sLaunchPath As String = Me.lvEducation.Items(Me.lvEducation.SelectedIndices(0)).SubItems(3).Text
+            If String.IsNullOrEmpty(sLaunchPath) Then
+                MessageBox.Show("The selected row has no launch path")
+            Else
+                Process.Start(sLaunchPath)
+            End If
         End If
     End Sub
 

@@ -52,7 +52,12 @@ Namespace Global.melralin.solutions.chirowrite.administration
 
         Private Sub pbLaunch_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pbLaunch.Click
             If Me.lvEducation.SelectedItems.Count > 0 Then
-                Process.Start(Me.lvEducation.Items(Me.lvEducation.SelectedIndices(0)).SubItems(3).Text)
+                Dim sLaunchPath As String = Me.lvEducation.Items(Me.lvEducation.SelectedIndices(0)).SubItems(3).Text
+                If String.IsNullOrEmpty(sLaunchPath) Then
+                    MessageBox.Show("The selected row has no launch path")
+                Else
+                    Process.Start(sLaunchPath)
+                End If
             End If
         End Sub
     End Class
