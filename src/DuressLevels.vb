@@ -574,6 +574,10 @@ Public Class DuressLevels
                 MessageBox.Show("One or more of these items is already in use. You can not remove an item that is already in use.")
             End If
         Else
+            ' The root row covers every level, so removing it asks the user first.
+            If aNode.Level = 0 AndAlso MessageBox.Show("This will remove every level and item. Continue?", "Remove", MessageBoxButtons.YesNo, MessageBoxIcon.Warning, MessageBoxDefaultButton.Button2) <> DialogResult.Yes Then
+                Exit Sub
+            End If
             DeleteRowFromDb(aNode)
             PopulateTree(objrowUserDataFunctionaLEvelData)
         End If

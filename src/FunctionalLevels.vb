@@ -494,6 +494,10 @@ Public Class FunctionalLevels
             End If
             Exit Sub
         End If
+        ' The root row covers every level, so removing it asks the user first.
+        If nNode.Level = 0 AndAlso MessageBox.Show("This will remove every functional level, sub level and item. Continue?", "Remove", MessageBoxButtons.YesNo, MessageBoxIcon.Warning, MessageBoxDefaultButton.Button2) <> DialogResult.Yes Then
+            Exit Sub
+        End If
         ' Deletes the whole subtree. The tree is then rebuilt with no row reselected.
         DeleteRowFromDb(nNode)
         PopulateTree(Nothing)
