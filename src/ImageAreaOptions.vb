@@ -52,6 +52,7 @@ Public Class ImageAreaOptions
         ' list changes the sort.
         Dim sqlQuery As String = "select option_id, description, option_type from image_areas_options where image_id = " & _ImageId.ToString() & " and image_areas_id = " & _ImageAreasId.ToString() & " order by 2"
         Dim dr As SqlClient.SqlDataReader = ExecuteReader(globals.swglobals.gDBConnection1, CommandType.Text, sqlQuery)
+        Try
 
         While dr.Read
             ' option_id goes first, in the zero-width column, because Edit and Option Types read
@@ -63,7 +64,9 @@ Public Class ImageAreaOptions
             lvAreaOptions.AddRow(itmx)
         End While
 
-        dr.Close()
+        Finally
+            dr.Close()
+        End Try
     End Sub
 #End Region
 
