@@ -73,7 +73,7 @@ Public Class ImageAreaTranslations
 
         lvLanguages.Items.Clear()
 
-        sSql = "select language_id, description from language where language_id = 2 order By description ASC"
+        sSql = "select language_id, description from language where language_id <> 1 order By description ASC"
         dr1 = ExecuteReader(gDBConnection1, CommandType.Text, sSql)
 
         Do While dr1.Read()
