@@ -34,6 +34,7 @@ Public Class ImageOptionTypes
         cmd = "select option_type_id, option_type, description from image_option_types where option_type != 'Site' order by 2,3"
         rdr = dbHelper.ExecuteReader(swglobals.gDBConnection1, CommandType.Text, cmd)
 
+        Try
         While rdr.Read()
             ' The id is the item text, shown in a zero-width column, so SubItems(0) gives it back
             ' as a string.
@@ -42,7 +43,9 @@ Public Class ImageOptionTypes
             li.SubItems.Add(rdr("description"))
             Me.lvOptionTypes.AddRow(li)
         End While
-        rdr.Close()
+        Finally
+            rdr.Close()
+        End Try
 
     End Sub
 
