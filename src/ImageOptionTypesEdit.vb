@@ -109,8 +109,9 @@ Public Class ImageOptionTypesEdit
             Me.cmbOptions.SelectedIndex = i
             If Me.cmbOptions.Text.Trim = "Site" Then
                 Me.cmbOptions.Items.RemoveAt(i)
+            Else
+                i += 1
             End If
-            i += 1
         End While
         Me.cmbOptions.SelectedIndex = -1
 
