@@ -57,8 +57,12 @@ Public Class IntroductionPhrasesEdit
     End Sub
 
     Private Sub LnkFirstLastName_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LnkFirstLastName.LinkClicked
-        CType(gLastControl, TextBox).SelectedText = LnkFirstLastName.Text
-        gLastControl.Focus()
+        Try
+            CType(gLastControl, TextBox).SelectedText = LnkFirstLastName.Text
+            gLastControl.Focus()
+        Catch ex As Exception
+
+        End Try
     End Sub
 
     Private Sub LnkTitleLastName_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LnkTitleLastName.LinkClicked
