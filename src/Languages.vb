@@ -32,17 +32,20 @@ Public Class Languages
         lvLanguages.Items.Clear()
         Dim strSQL As String = "select language_id, description, sequence_no, status, iso2_code from language order by sequence_no"
         rdr = melralin.solutions.swdbhelper.dbHelper.ExecuteReader(globals.swglobals.gDBConnection1, CommandType.Text, strSQL)
+        Try
         Do While rdr.Read
             ' Column 0 holds language_id and column 4 holds sequence_no. Both columns have zero
             ' width, and the edit and move handlers read them back with CInt.
             lvItem = New ListViewItem(rdr("language_id").ToString)
-            lvItem.SubItems.Add(rdr("description"))
-            lvItem.SubItems.Add(rdr("iso2_code"))
+            lvItem.SubItems.Add(rdr("description").ToString)
+            lvItem.SubItems.Add(rdr("iso2_code").ToString)
             lvItem.SubItems.Add(rdr("status"))
             lvItem.SubItems.Add(CStr(globals.swglobals.intNullToEmpty(rdr("sequence_no"))))
             lvLanguages.AddRow(lvItem)
         Loop
-        rdr.Close()
+        Finally
+            rdr.Close()
+        End Try
     End Sub
 
     Private Sub pbEdit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pbEdit.Click
