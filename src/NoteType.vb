@@ -26,6 +26,7 @@ Public Class NoteType
         ' "order by 2" sorts by description, the second selected column.
         sSQL = "select screen_part_id, description, status from screen_part where screen_part_id = 0 or screen_part_id >= 100 order by 2"
         reader = melralin.solutions.swdbhelper.dbHelper.ExecuteReader(melralin.solutions.globals.swglobals.gDBConnection1, CommandType.Text, sSQL)
+        Try
         While reader.Read
             ' The id goes in the zero-width first column; pbEdit_Click reads it back with CInt, so
             ' it must stay a whole number.
@@ -34,7 +35,9 @@ Public Class NoteType
             lvItem.SubItems.Add(melralin.solutions.globals.swglobals.sNullToEmpty(reader.Item("status")))
             lvNoteType.AddRow(lvItem)
         End While
-        reader.Close()
+        Finally
+            reader.Close()
+        End Try
 
     End Sub
 
