@@ -36,6 +36,7 @@ Public Class Rooms
         strSql = "select room_id, room_code, description from rooms order by 2"
         Dim r As SqlClient.SqlDataReader
         r = ExecuteReader(gDBConnection1, CommandType.Text, strSql)
+        Try
         While r.Read
             ' The hidden zero-width first column holds room_id, and Edit and Select read the id
             ' back from SubItems(0).
@@ -44,7 +45,9 @@ Public Class Rooms
             myitem.SubItems.Add(r("description"))
             lvRooms.AddRow(myitem)
         End While
-        r.Close()
+        Finally
+            r.Close()
+        End Try
     End Sub
 
     Private Sub pbNew_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pbNew.Click
@@ -68,6 +71,10 @@ Public Class Rooms
             AddHandler myroomsedit.Populate, New RoomsEdit.PopulateEventHandler(AddressOf Me.Populate)
             myroomsedit.Show()
         Else
+            If lvRooms.SelectedItems.Count <= 0 Then
+                MessageBox.Show("Please select a row before pressing Select")
+                Exit Sub
+            End If
             Dim str As String
             ' Stores the chosen room on the patient's checked_in row, raises PopulateCheckin so
             ' the check-in screen reloads, then closes.
