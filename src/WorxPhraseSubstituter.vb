@@ -140,6 +140,7 @@ Public Class WorxPhraseSubstituter
             Next
         Else
             txtValue.Text = ""
+            C1Calendar1.SelectedDates = New Date() {}
         End If
     End Sub
 

@@ -22,10 +22,13 @@ Namespace C1.Win.C1Schedule
             _selectedDates = New Date() {e.Start.Date}
         End Sub
 
-        Public ReadOnly Property SelectedDates() As Date()
+        Public Property SelectedDates() As Date()
             Get
                 Return _selectedDates
             End Get
+            Set(ByVal value As Date())
+                _selectedDates = value
+            End Set
         End Property
 
         Public WriteOnly Property BoldedDates() As Date()
