@@ -24,6 +24,7 @@ Public Class CustomScreen
         strsql = "select screen_id, name from workflow_items where (screen_id in (75,76,77,78,79,80,81) or screen_id between 161 and 174) and language_id=1 order by name"
 
         dr = ExecuteReader(gDBConnection1, CommandType.Text, strsql)
+        Try
 
         Do While dr.Read
             ' The first column has zero width, so the id is kept as the row key without being
@@ -33,7 +34,9 @@ Public Class CustomScreen
             lvi.SubItems.Add(intNullToEmpty(dr.Item("screen_id")).ToString)
             lvScreens.AddRow(lvi)
         Loop
-        dr.Close()
+        Finally
+            dr.Close()
+        End Try
     End Sub
 
     Private Sub pbEdit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pbEdit.Click

@@ -41,6 +41,7 @@ Public Class Education
             "order by status, description"
 
         swDR = ExecuteReader(gDBConnection1, CommandType.Text, sSQL)
+        Try
         While swDR.Read
             ' The item text is education_id, held in the zero-width first column; Edit reads it
             ' back from SubItems(0).
@@ -50,7 +51,9 @@ Public Class Education
             lviTemp.SubItems.Add(sNullToEmpty(swDR("launch_path")))
             Me.lvEducation.AddRow(lviTemp)
         End While
-        swDR.Close()
+        Finally
+            swDR.Close()
+        End Try
     End Sub
 
 #End Region

@@ -50,6 +50,7 @@ Public Class EndingPhrases
                " order by 2")
 
            rsEndingPhrases = melralin.solutions.swdbhelper.dbHelper.ExecuteReader(gDBConnection1, CommandType.Text, sql)
+           Try
 
            Do While rsEndingPhrases.Read()
 
@@ -63,7 +64,9 @@ Public Class EndingPhrases
 
            Loop
 
-           rsEndingPhrases.Close()
+           Finally
+               rsEndingPhrases.Close()
+           End Try
 
        End Sub
 

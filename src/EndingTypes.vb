@@ -44,12 +44,15 @@ Partial Public Class EndingTypes
         ' hides with width 0.
         sql = "select Ending_type_id, description from Ending_types order by 2"
         rs = ExecuteReader(gDBConnection1, CommandType.Text, sql)
+        Try
         Do While rs.Read
             lvi = New ListViewItem(CStr(rs.Item("Ending_type_id")))
             lvi.SubItems.Add(rs.Item("description"))
             lvEndingTypes.AddRow(lvi)
         Loop
-        rs.Close()
+        Finally
+            rs.Close()
+        End Try
         ' This is raised only after the reader is closed and the list is filled.
         RaiseEvent PopulatePhrases()
     End Sub

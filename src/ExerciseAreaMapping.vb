@@ -54,6 +54,7 @@ Public Class ExerciseAreaMapping
                  " where a.treatment_area_id = " & _TreatmentAreaId.ToString() & _
                  " and a.exercise_id = b.exercise_id order by sequence_no"
         reader = ExecuteReader(gDBConnection1, CommandType.Text, strSQL)
+        Try
 
         While reader.Read
             lvwtm = New ListViewItem(CStr(reader(0)))
@@ -61,7 +62,9 @@ Public Class ExerciseAreaMapping
             lvwtm.SubItems.Add(CStr(intNullToEmpty(reader(2))))
             Me.lvSelected.AddRow(lvwtm)
         End While
-        reader.Close()
+        Finally
+            reader.Close()
+        End Try
 
     End Sub
 
@@ -80,13 +83,16 @@ Public Class ExerciseAreaMapping
 
 
         reader = ExecuteReader(gDBConnection1, CommandType.Text, strSQL)
+        Try
 
         While reader.Read
             lvwtm = New ListViewItem(CStr(reader(0)))
             lvwtm.SubItems.Add(CStr(reader(1)))
             Me.lvAvailable.AddRow(lvwtm)
         End While
-        reader.Close()
+        Finally
+            reader.Close()
+        End Try
 
     End Sub
 

@@ -48,6 +48,7 @@ Public Class ImageArea
         Dim strSQL As String
         strSQL = "select image_areas_id, description from image_areas where image_id = " & _ImageId.ToString & " order by 2"
         dr = dbHelper.ExecuteReader(gDBConnection1, CommandType.Text, strSQL)
+        Try
         While dr.Read = True
             ' The id goes in the first, zero-width column. Edit, Area Options and Lang read it
             ' back from SubItems(0).
@@ -59,7 +60,9 @@ Public Class ImageArea
                 lvi.BackColor = Color.LightGray
             End If
         End While
-        dr.Close()
+        Finally
+            dr.Close()
+        End Try
     End Sub
     Private Sub pbNew_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pbNew.Click
         Dim ImageAreaEdit As New ImageAreaEdit(_ImageId, 0, _Discipline, Nothing, 1, Nothing)

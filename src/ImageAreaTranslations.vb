@@ -75,6 +75,7 @@ Public Class ImageAreaTranslations
 
         sSql = "select language_id, description from language where language_id <> 1 order By description ASC"
         dr1 = ExecuteReader(gDBConnection1, CommandType.Text, sSql)
+        Try
 
         Do While dr1.Read()
             sTranslated = "N"
@@ -102,7 +103,9 @@ Public Class ImageAreaTranslations
             lvItem.SubItems.Add(sTranslated)
             lvLanguages.AddRow(lvItem)
         Loop
-        dr1.Close()
+        Finally
+            dr1.Close()
+        End Try
         lvLanguages.SelectedIndices.Clear()
     End Sub
 

@@ -28,13 +28,16 @@ Public Class ImageDiscipline
         Me.lvImage.Items.Clear()
         Dim strSQL As String = "select image_id, description from image_discipline order by 2"
         Dim dr As SqlClient.SqlDataReader = melralin.solutions.swdbhelper.dbHelper.ExecuteReader(melralin.solutions.globals.swglobals.gDBConnection1, CommandType.Text, strSQL)
+        Try
         While (dr.Read)
             ' The id goes in a zero-width column, hidden but readable when a row is opened.
             Dim li As New ListViewItem(CType(dr.Item("image_id"), String))
             li.SubItems.Add(dr.Item("description"))
             Me.lvImage.AddRow(li)
         End While
-        dr.Close()
+        Finally
+            dr.Close()
+        End Try
     End Sub
     Private Sub pbNew_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles pbNew.Click
         Dim f As New ImageDisciplineEdit(0)

@@ -39,6 +39,7 @@ Public Class IntroductionPhrases
         sSQL &= "order by 2"
 
         dr = melralin.solutions.swdbhelper.dbHelper.ExecuteReader(globals.swglobals.gDBConnection1, Data.CommandType.Text, sSQL)
+        Try
 
         While dr.Read()
             ' The id and type id columns have zero width, so only the description shows.
@@ -47,7 +48,9 @@ Public Class IntroductionPhrases
             objLV.SubItems.Add(dr("description"))
             lvIntroductionPhrases.AddRow(objLV)
         End While
-        dr.Close()
+        Finally
+            dr.Close()
+        End Try
     End Sub
 
     Private Sub pbEdit_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles pbEdit.Click

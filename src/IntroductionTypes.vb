@@ -40,6 +40,7 @@ Public Class IntroductionTypes
         strSQLif = "select introduction_type_id, description from introduction_types order by 2"
 
         dr = dbHelper.ExecuteReader(swglobals.gDBConnection1, CommandType.Text, strSQLif)
+        Try
         Do While dr.Read()
             ' Column 0 holds the id in a zero-width column. pbEdit_Click parses it back with CInt,
             ' so the id must stay first and numeric.
@@ -49,7 +50,9 @@ Public Class IntroductionTypes
             lvIntroductionTypes.AddRow(li)
         Loop
 
-        dr.Close()
+        Finally
+            dr.Close()
+        End Try
 
         RaiseEvent PopulatePhrases()
 

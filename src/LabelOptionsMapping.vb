@@ -50,6 +50,7 @@ Public Class LabelOptionsMapping
         strSelected = "select label_mapping_id, label_id, description, seq_no from label_options_mapping a where a.label_id = " & _labelId.ToString & _
         " and a.label_option_id = " & _labelOptionId.ToString & " order by seq_no"
         drSelected = dbHelper.ExecuteReader(swglobals.gDBConnection1, CommandType.Text, strSelected)
+        Try
         While drSelected.Read
 
             ' Columns are 0 label_mapping_id, 1 label_id, 2 description, 3 seq_no; move and remove
@@ -61,7 +62,9 @@ Public Class LabelOptionsMapping
             lvSelected.AddRow(lvi)
         End While
 
-        drSelected.Close()
+        Finally
+            drSelected.Close()
+        End Try
 
 
     End Sub

@@ -29,13 +29,16 @@ Public Class Letters
         ' order and read letter_id and sequence_no back from the two zero-width columns.
         Dim SQL As String = "select letter_id, description, sequence_no from letters order by 3"
         Dim dr As SqlDataReader = swdbhelper.dbHelper.ExecuteReader(globals.swglobals.gDBConnection1, CommandType.Text, SQL)
+        Try
         Do While dr.Read()
             Dim lvi As New ListViewItem(CStr(dr("letter_id")))
             lvi.SubItems.Add(dr("description"))
             lvi.SubItems.Add(CStr(dr("sequence_no")))
             Me.lvLetters.AddRow(lvi)
         Loop
-        dr.Close()
+        Finally
+            dr.Close()
+        End Try
     End Sub
 
     Private Sub pbNew_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pbNew.Click

@@ -36,6 +36,7 @@ Public Class PrognosisPhrases
         sSQL &= "order by 2"
 
         dr = melralin.solutions.swdbhelper.dbHelper.ExecuteReader(globals.swglobals.gDBConnection1, Data.CommandType.Text, sSQL)
+        Try
 
         While dr.Read()
             objLV = New ListViewItem(CStr(globals.swglobals.intNullToEmpty(dr.Item("prognosis_id"))))
@@ -43,7 +44,9 @@ Public Class PrognosisPhrases
             objLV.SubItems.Add(CStr(dr("description")))
             lvPrognosisPhrases.AddRow(objLV)
         End While
-        dr.Close()
+        Finally
+            dr.Close()
+        End Try
     End Sub
 
     Private Sub pbEdit_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles pbEdit.Click

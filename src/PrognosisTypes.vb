@@ -39,6 +39,7 @@ Partial Public Class PrognosisTypes
         ' width, and Edit reads it back from SubItems(0).
         mySQL = "select prognosis_type_id, description from prognosis_types order by 2"
         dr = ExecuteReader(gDBConnection1, CommandType.Text, mySQL)
+        Try
 
         While dr.Read
             LI = New ListViewItem(CStr(dr("prognosis_type_id")))
@@ -46,7 +47,9 @@ Partial Public Class PrognosisTypes
             lvPrognosisTypes.AddRow(LI)
         End While
         ' The reader is closed before PopulatePhrases handlers run.
-        dr.Close()
+        Finally
+            dr.Close()
+        End Try
         RaiseEvent PopulatePhrases()
 
     End Sub

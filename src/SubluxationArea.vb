@@ -49,6 +49,7 @@ Public Class SubluxationArea
 
         Dim drSubluxationhArea As SqlClient.SqlDataReader
         drSubluxationhArea = dbHelper.ExecuteReader(gDBConnection1, CommandType.Text, strSQL)
+        Try
 
         Dim itemX As ListViewItem
         While drSubluxationhArea.Read
@@ -61,7 +62,9 @@ Public Class SubluxationArea
             Me.lvSubluxationArea.AddRow(itemX)
         End While
 
-        drSubluxationhArea.Close()
+        Finally
+            drSubluxationhArea.Close()
+        End Try
     End Sub
 
     Private Sub pbNew_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pbNew.Click

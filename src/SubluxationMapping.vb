@@ -49,6 +49,7 @@ Public Class SubluxationMapping
         sql = "select a.subluxation_listing_id, listing, seq_no from subluxation_area_listings a, subluxation_listings b " & _
          "where a.subluxation_area_id = " & CInt(Me.txtSubluxationAreaId.Text).ToString & "  and a.subluxation_listing_id = b.subluxation_listing_id order by 3"
         rdr = ExecuteReader(gDBConnection1, CommandType.Text, sql)
+        Try
         While rdr.Read
             ' Column 0 (zero width) holds the listing id and SubItems(2) holds seq_no; Up, Down
             ' and UnSelect read them by these positions.
@@ -58,7 +59,9 @@ Public Class SubluxationMapping
             Me.lvSubluxationListingsSelected.AddRow(item)
 
         End While
-        rdr.Close()
+        Finally
+            rdr.Close()
+        End Try
     End Sub
     Public Sub PopulateAvailable()
         Dim rdr As SqlDataReader
@@ -72,13 +75,16 @@ Public Class SubluxationMapping
         sql = "select subluxation_listing_id, listing from subluxation_listings a " & _
          " where status = 'Active' and not exists (select * from subluxation_area_listings b where subluxation_area_id =  " & CInt(Me.txtSubluxationAreaId.Text).ToString & " and a.subluxation_listing_id = b.subluxation_listing_id) order by 2"
         rdr = ExecuteReader(gDBConnection1, CommandType.Text, sql)
+        Try
         While rdr.Read
             item = New ListViewItem(CStr(rdr("subluxation_listing_id")))
             item.SubItems.Add(CStr(rdr("listing")))
             Me.lvSubluxationListingsAvailable.AddRow(item)
 
         End While
-        rdr.Close()
+        Finally
+            rdr.Close()
+        End Try
     End Sub
 
 
