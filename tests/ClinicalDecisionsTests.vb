@@ -351,6 +351,20 @@ Public Class ClinicalDecisionsTests
         Assert.AreEqual("21", Scalar("SELECT criteria FROM clinical_decisions_where WHERE decision_id = 9121"))
         Assert.AreEqual("patients.age < 21", Scalar("SELECT decision_sql FROM clinical_decisions WHERE decision_id = 9121"))
         Assert.AreEqual(",age,<,18", Scalar("SELECT old_value FROM audit_log WHERE description = 'CD Edit Rule - trigger'"))
+        InDesigner(Sub() e.pbConfigure.PerformClick(), Sub(dlg)
+                                                            Field(Of ListView)(dlg, "lvWhere").Items(0).Selected = True
+                                                            Field(Of TextBox)(dlg, "txtCriteria").Text = "30"
+                                                            Field(Of Button)(dlg, "btnUpdate").PerformClick()
+                                                        End Sub, "btnOK")
+        Assert.IsEmpty(SaveForm(e))
+        Assert.AreEqual(",age,<,21|,age,<,30", Scalar("SELECT old_value || '|' || new_value FROM audit_log WHERE description = 'CD Edit Rule - trigger' ORDER BY audit_id DESC LIMIT 1"))
+        ' Removing every trigger leaves none in the grid, so the rule can't be saved without one.
+        InDesigner(Sub() e.pbConfigure.PerformClick(), Sub(dlg)
+                                                            Field(Of ListView)(dlg, "lvWhere").Items(0).Selected = True
+                                                            Field(Of Button)(dlg, "btnRemove").PerformClick()
+                                                        End Sub, "btnOK")
+        Assert.AreEqual(1, e.fgWhere.Rows.Count)
+        StringAssert.Contains("You must enter trigger(s)", SaveForm(e).Single())
         e.Close()
     End Sub
 
@@ -411,6 +425,9 @@ Public Class ClinicalDecisionsTests
         Assert.IsEmpty(SaveForm(a))
         Assert.AreEqual("5", CStr(Scalar("SELECT group_concat(security_id) FROM clinical_decisions_assign WHERE decision_id = 9131")))
         Assert.AreEqual("Doctors|Billing", Scalar("SELECT old_value || '|' || new_value FROM audit_log WHERE description = 'Assign Clinical Decisions' ORDER BY audit_id DESC LIMIT 1"))
+        a.fgSecurityAssign(doctors, 1) = True
+        Assert.IsEmpty(SaveForm(a))
+        Assert.AreEqual("Billing|Billing" & vbCrLf & "Doctors", Scalar("SELECT old_value || '|' || new_value FROM audit_log WHERE description = 'Assign Clinical Decisions' ORDER BY audit_id DESC LIMIT 1"))
         a.Close()
     End Sub
 

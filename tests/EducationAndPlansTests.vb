@@ -607,6 +607,15 @@ Public Class EducationAndPlansTests
             End Sub)
         Assert.AreEqual(DialogResult.OK, result)
         Assert.AreEqual("Onset on " & picked.ToShortDateString() & ".", gTempString1)
+
+        ' Start over drops the picked date too.
+        Substitute("~~Onset", "Onset on ~~Onset.", _
+            Sub(f)
+                Raise(f.C1Calendar1.Controls.OfType(Of MonthCalendar)().First(), "OnDateSelected", New DateRangeEventArgs(picked, picked))
+                f.btnStartOver.PerformClick()
+                Answering(DialogResult.Yes, Sub() f.btnFinished.PerformClick())
+            End Sub)
+        Assert.AreEqual("Onset on .", gTempString1)
     End Sub
 
 #End Region

@@ -205,6 +205,7 @@ Public Class LevelTreeTests
         Dim f As DuressLevels = OpenDuress(1)
         Dim shown As List(Of String) = Answering(DialogResult.OK, Sub() ClickOn(f.fgDuressLevels, "h8 Typing", f.pbRemove))
         StringAssert.Contains("already in use", shown.Single())
+        CollectionAssert.AreEqual({"You can not remove an item that is already in use."}, Answering(DialogResult.OK, Sub() ClickOn(f.fgDuressLevels, "h8 Typing B", f.pbRemove)))
         Assert.AreEqual(1L, CLng(Scalar("select count(*) from duress_loss_levels where duress_loss_item_id = 8700")))
         Assert.AreEqual(2L, CLng(Scalar("select count(*) from duress_loss_items where duress_loss_level_id = 8700")))
         ' The item that is not used goes.
@@ -373,6 +374,12 @@ Public Class LevelTreeTests
         Assert.AreEqual(0L, CLng(Scalar("select count(*) from functional_items where functional_level_id = 9500")))
         Assert.AreEqual(-1, RowOf(g, "h8 Stairs S"))
         Assert.Greater(RowOf(g, "h8 Ladders"), 1)
+
+        ' The root row holds every level: Remove asks, and No keeps them all.
+        Exec("delete from phys_exam_function_prior where functional_item_id = 9513")
+        g.Row = 1
+        StringAssert.Contains("Continue?", Answering(DialogResult.No, Sub() f.pbRemove.PerformClick()).Single())
+        Assert.AreEqual(1L, CLng(Scalar("select count(*) from functional_levels where functional_level_id = 9510")))
         f.Close()
     End Sub
 

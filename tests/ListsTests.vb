@@ -20,6 +20,11 @@ Public Class ListsTests
         f.btnDown.PerformClick()
         Assert.AreEqual(932, Scalar("SELECT sequence_no FROM language WHERE language_id = 932"))
         f.Close()
+        Scalar("UPDATE language SET iso2_code = NULL WHERE language_id = 931")
+        f = OpenFromMenu(Of Languages)(TestHost.Main.miLanguages)
+        SelectId(f.lvLanguages, 931)
+        Assert.AreEqual("", f.lvLanguages.SelectedItems(0).SubItems(2).Text)
+        f.Close()
         Scalar("DELETE FROM language WHERE language_id IN (931, 932)")
     End Sub
 

@@ -98,6 +98,12 @@ Public Class PracticeSettingsTests
         CollectionAssert.AreEqual({"PSR-A", "PSR-B", "PSR-C"}, codes)
         Assert.AreEqual("9103", RoomItem(list, "PSR-A").SubItems(0).Text)
         list.Close()
+
+        ' A row the list cannot show stops it loading, but leaves the connection usable.
+        Scalar("insert into rooms (room_id, room_code, description) values (9104, 'PSR-D', NULL)")
+        Assert.Catch(Sub() OpenFromMenu(Of Rooms)(TestHost.Main.miRooms))
+        Assert.AreEqual(1, CInt(Scalar("select count(*) from rooms where room_id = 9104")))
+        Scalar("delete from rooms where room_id = 9104")
     End Sub
 
     <Test>
