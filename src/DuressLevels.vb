@@ -71,12 +71,12 @@ Public Class DuressLevels
         Dim nNewNode As C1.Win.C1FlexGrid.Node
         Dim nItemNode As C1.Win.C1FlexGrid.Node
 
-        Dim objrowUserDataFunctionaLEvelData As swglobals.NodeData
-        Dim objrowUserDataFunctionaLEvelData1 As swglobals.NodeData
-        Dim objrowUserDataFunctionaLEvelData2 As swglobals.NodeData
-        Dim objrowUserDataFunctionaLEvelData3 As swglobals.NodeData
-        Dim objrowUserDataFunctionaLEvelData4 As swglobals.NodeData
-        Dim objrowUserDataFunctionaLEvelData5 As swglobals.NodeData
+        Dim objrowUserDataDuressLevelData As swglobals.NodeData
+        Dim objrowUserDataDuressLevelData1 As swglobals.NodeData
+        Dim objrowUserDataDuressLevelData2 As swglobals.NodeData
+        Dim objrowUserDataDuressLevelData3 As swglobals.NodeData
+        Dim objrowUserDataDuressLevelData4 As swglobals.NodeData
+        Dim objrowUserDataDuressLevelData5 As swglobals.NodeData
         Dim NodeData As swglobals.NodeData
         Dim prowNode As C1.Win.C1FlexGrid.Row
 
@@ -92,8 +92,8 @@ Public Class DuressLevels
         Dim ndurress_loss_item_id As Integer
 
 
-        'Functional Levels node.
-        Dim objFunctionalLevelsStyle As C1.Win.C1FlexGrid.CellStyle
+        'Duress levels node.
+        Dim objDuressLevelsStyle As C1.Win.C1FlexGrid.CellStyle
         Dim objChildLevelStyle As C1.Win.C1FlexGrid.CellStyle
         Dim objChildItemStyle As C1.Win.C1FlexGrid.CellStyle
 
@@ -130,9 +130,9 @@ Public Class DuressLevels
 
         fgDuressLevels.DrawMode = C1.Win.C1FlexGrid.DrawModeEnum.OwnerDraw
 
-        objFunctionalLevelsStyle = fgDuressLevels.Styles.Add("Node")
-        objFunctionalLevelsStyle.Font = New Font(Me.Font, FontStyle.Bold Or FontStyle.Italic)
-        objFunctionalLevelsStyle.ForeColor = Color.Black
+        objDuressLevelsStyle = fgDuressLevels.Styles.Add("Node")
+        objDuressLevelsStyle.Font = New Font(Me.Font, FontStyle.Bold Or FontStyle.Italic)
+        objDuressLevelsStyle.ForeColor = Color.Black
 
         objChildLevelStyle = fgDuressLevels.Styles.Add("DetailNode")
         objChildLevelStyle.Font = New Font(Me.Font, FontStyle.Bold)
@@ -239,22 +239,22 @@ Public Class DuressLevels
                 Continue For
             End If
 
-            objrowUserDataFunctionaLEvelData = CType(CType(rRow, C1.Win.C1FlexGrid.RowCol).UserData, swglobals.NodeData)
+            objrowUserDataDuressLevelData = CType(CType(rRow, C1.Win.C1FlexGrid.RowCol).UserData, swglobals.NodeData)
 
             If aCollapsedRows.Count > 0 Then
                 If rRow.Node.Level > 0 Then
-                    For Each objrowUserDataFunctionaLEvelData1 In aCollapsedRows
+                    For Each objrowUserDataDuressLevelData1 In aCollapsedRows
                         ' A row is re-expanded when its LevelId, SubLevelId and ItemLevelId all
                         ' match a saved row. Row indexes are not used, because a reorder or insert
                         ' shifts them.
-                        If objrowUserDataFunctionaLEvelData.LevelId = objrowUserDataFunctionaLEvelData1.LevelId And objrowUserDataFunctionaLEvelData.SubLevelId = objrowUserDataFunctionaLEvelData1.SubLevelId And objrowUserDataFunctionaLEvelData.ItemLevelId = objrowUserDataFunctionaLEvelData1.ItemLevelId Then
+                        If objrowUserDataDuressLevelData.LevelId = objrowUserDataDuressLevelData1.LevelId And objrowUserDataDuressLevelData.SubLevelId = objrowUserDataDuressLevelData1.SubLevelId And objrowUserDataDuressLevelData.ItemLevelId = objrowUserDataDuressLevelData1.ItemLevelId Then
                             rRow.Node.Collapsed = False
                         End If
                     Next
                 End If
             End If
 
-            If objrowUserDataFunctionaLEvelData.LevelId = SelectedNodeData.LevelId And objrowUserDataFunctionaLEvelData.SubLevelId = SelectedNodeData.SubLevelId And objrowUserDataFunctionaLEvelData.ItemLevelId = SelectedNodeData.ItemLevelId Then
+            If objrowUserDataDuressLevelData.LevelId = SelectedNodeData.LevelId And objrowUserDataDuressLevelData.SubLevelId = SelectedNodeData.SubLevelId And objrowUserDataDuressLevelData.ItemLevelId = SelectedNodeData.ItemLevelId Then
                 fgDuressLevels.Row = rRow.Index
             End If
         Next
@@ -310,7 +310,7 @@ Public Class DuressLevels
 
         Dim nFirstIndex, nSecondIndex As Integer
         Dim sFirstSQLQuery, sSecondSQLQuery As String
-        Dim objrowUserDataFunctionaLEvelData, objrowUserDataFunctionaLEvelData1 As swglobals.NodeData
+        Dim objrowUserDataDuressLevelData, objrowUserDataDuressLevelData1 As swglobals.NodeData
 
         If fgDuressLevels.Row <= 0 Then Exit Sub
 
@@ -329,33 +329,33 @@ Public Class DuressLevels
             End If
 
 
-            objrowUserDataFunctionaLEvelData1 = CType(CType(fgDuressLevels.Rows(nSecondIndex).Node.PrevNode.Row, C1.Win.C1FlexGrid.RowCol).UserData, swglobals.NodeData)
-            nSecondlevel_id = objrowUserDataFunctionaLEvelData1.LevelId
+            objrowUserDataDuressLevelData1 = CType(CType(fgDuressLevels.Rows(nSecondIndex).Node.PrevNode.Row, C1.Win.C1FlexGrid.RowCol).UserData, swglobals.NodeData)
+            nSecondlevel_id = objrowUserDataDuressLevelData1.LevelId
 
-            objrowUserDataFunctionaLEvelData1 = CType(CType(fgDuressLevels.Rows(nSecondIndex).Node.PrevNode.Row, C1.Win.C1FlexGrid.RowCol).UserData, swglobals.NodeData)
-            nSecondsublevel_id = objrowUserDataFunctionaLEvelData1.SubLevelId
+            objrowUserDataDuressLevelData1 = CType(CType(fgDuressLevels.Rows(nSecondIndex).Node.PrevNode.Row, C1.Win.C1FlexGrid.RowCol).UserData, swglobals.NodeData)
+            nSecondsublevel_id = objrowUserDataDuressLevelData1.SubLevelId
 
-            objrowUserDataFunctionaLEvelData1 = CType(CType(fgDuressLevels.Rows(nSecondIndex).Node.PrevNode.Row, C1.Win.C1FlexGrid.RowCol).UserData, swglobals.NodeData)
-            nSecondduress_loss_id = objrowUserDataFunctionaLEvelData1.ItemLevelId
+            objrowUserDataDuressLevelData1 = CType(CType(fgDuressLevels.Rows(nSecondIndex).Node.PrevNode.Row, C1.Win.C1FlexGrid.RowCol).UserData, swglobals.NodeData)
+            nSecondduress_loss_id = objrowUserDataDuressLevelData1.ItemLevelId
 
-            objrowUserDataFunctionaLEvelData1 = CType(CType(fgDuressLevels.Rows(nSecondIndex).Node.PrevNode.Row, C1.Win.C1FlexGrid.RowCol).UserData, swglobals.NodeData)
-            nSecondsequence_no = objrowUserDataFunctionaLEvelData1.SeqNo
+            objrowUserDataDuressLevelData1 = CType(CType(fgDuressLevels.Rows(nSecondIndex).Node.PrevNode.Row, C1.Win.C1FlexGrid.RowCol).UserData, swglobals.NodeData)
+            nSecondsequence_no = objrowUserDataDuressLevelData1.SeqNo
 
-            objrowUserDataFunctionaLEvelData = CType(CType(fgDuressLevels.Rows(nSecondIndex), C1.Win.C1FlexGrid.RowCol).UserData, swglobals.NodeData)
-            nFirstlevel_id = objrowUserDataFunctionaLEvelData.LevelId
+            objrowUserDataDuressLevelData = CType(CType(fgDuressLevels.Rows(nSecondIndex), C1.Win.C1FlexGrid.RowCol).UserData, swglobals.NodeData)
+            nFirstlevel_id = objrowUserDataDuressLevelData.LevelId
 
-            objrowUserDataFunctionaLEvelData = CType(CType(fgDuressLevels.Rows(nSecondIndex), C1.Win.C1FlexGrid.RowCol).UserData, swglobals.NodeData)
-            nFirstsublevel_id = objrowUserDataFunctionaLEvelData.SubLevelId
+            objrowUserDataDuressLevelData = CType(CType(fgDuressLevels.Rows(nSecondIndex), C1.Win.C1FlexGrid.RowCol).UserData, swglobals.NodeData)
+            nFirstsublevel_id = objrowUserDataDuressLevelData.SubLevelId
 
-            objrowUserDataFunctionaLEvelData = CType(CType(fgDuressLevels.Rows(nSecondIndex), C1.Win.C1FlexGrid.RowCol).UserData, swglobals.NodeData)
-            nFirstduress_loss_id = objrowUserDataFunctionaLEvelData.ItemLevelId
+            objrowUserDataDuressLevelData = CType(CType(fgDuressLevels.Rows(nSecondIndex), C1.Win.C1FlexGrid.RowCol).UserData, swglobals.NodeData)
+            nFirstduress_loss_id = objrowUserDataDuressLevelData.ItemLevelId
 
-            objrowUserDataFunctionaLEvelData = CType(CType(fgDuressLevels.Rows(nSecondIndex), C1.Win.C1FlexGrid.RowCol).UserData, swglobals.NodeData)
-            nFirstsequence_no = objrowUserDataFunctionaLEvelData.SeqNo
+            objrowUserDataDuressLevelData = CType(CType(fgDuressLevels.Rows(nSecondIndex), C1.Win.C1FlexGrid.RowCol).UserData, swglobals.NodeData)
+            nFirstsequence_no = objrowUserDataDuressLevelData.SeqNo
 
             ' Holds the moved row's own data, so the rebuild reselects the row at its new
             ' position.
-            objrowUserDataFunctionaLEvelData1 = CType(CType(fgDuressLevels.Rows(nSecondIndex), C1.Win.C1FlexGrid.RowCol).UserData, swglobals.NodeData)
+            objrowUserDataDuressLevelData1 = CType(CType(fgDuressLevels.Rows(nSecondIndex), C1.Win.C1FlexGrid.RowCol).UserData, swglobals.NodeData)
 
             ' Level rows update duress_loss_levels by level id. Item rows update duress_loss_items
             ' by item id within their level.
@@ -379,7 +379,7 @@ Public Class DuressLevels
             Catch ex As System.Exception
                 swglobals.GlobalErrorHandler(ex)
             End Try
-            PopulateTree(CType(objrowUserDataFunctionaLEvelData1, swglobals.NodeData))
+            PopulateTree(CType(objrowUserDataDuressLevelData1, swglobals.NodeData))
 
             If aCollapsedRows.Count > 0 Then
                 For Each rRow As C1.Win.C1FlexGrid.Row In fgDuressLevels.Rows
@@ -387,7 +387,7 @@ Public Class DuressLevels
                         Continue For
                     End If
 
-                    objrowUserDataFunctionaLEvelData = CType(CType(rRow, C1.Win.C1FlexGrid.RowCol).UserData, swglobals.NodeData)
+                    objrowUserDataDuressLevelData = CType(CType(rRow, C1.Win.C1FlexGrid.RowCol).UserData, swglobals.NodeData)
                 Next
             End If
             fgDuressLevels.Focus()
@@ -404,7 +404,7 @@ Public Class DuressLevels
         Dim nFirstsublevel_id, nSecondsublevel_id As Integer
         Dim nFirstIndex, nSecondIndex As Integer
         Dim sFirstSQLQuery, sSecondSQLQuery As String
-        Dim objrowUserDataFunctionaLEvelData, objrowUserDataFunctionaLEvelData1 As swglobals.NodeData
+        Dim objrowUserDataDuressLevelData, objrowUserDataDuressLevelData1 As swglobals.NodeData
 
         If fgDuressLevels.Row <= 0 Then Exit Sub
 
@@ -422,31 +422,31 @@ Public Class DuressLevels
                 Exit Sub
             End If
 
-            objrowUserDataFunctionaLEvelData1 = CType(CType(fgDuressLevels.Rows(nSecondIndex).Node.NextNode.Row, C1.Win.C1FlexGrid.RowCol).UserData, swglobals.NodeData)
-            nSecondlevel_id = objrowUserDataFunctionaLEvelData1.LevelId
+            objrowUserDataDuressLevelData1 = CType(CType(fgDuressLevels.Rows(nSecondIndex).Node.NextNode.Row, C1.Win.C1FlexGrid.RowCol).UserData, swglobals.NodeData)
+            nSecondlevel_id = objrowUserDataDuressLevelData1.LevelId
 
-            objrowUserDataFunctionaLEvelData1 = CType(CType(fgDuressLevels.Rows(nSecondIndex).Node.NextNode.Row, C1.Win.C1FlexGrid.RowCol).UserData, swglobals.NodeData)
-            nSecondsublevel_id = objrowUserDataFunctionaLEvelData1.SubLevelId
+            objrowUserDataDuressLevelData1 = CType(CType(fgDuressLevels.Rows(nSecondIndex).Node.NextNode.Row, C1.Win.C1FlexGrid.RowCol).UserData, swglobals.NodeData)
+            nSecondsublevel_id = objrowUserDataDuressLevelData1.SubLevelId
 
-            objrowUserDataFunctionaLEvelData1 = CType(CType(fgDuressLevels.Rows(nSecondIndex).Node.NextNode.Row, C1.Win.C1FlexGrid.RowCol).UserData, swglobals.NodeData)
-            nSecondduress_loss_id = objrowUserDataFunctionaLEvelData1.ItemLevelId
+            objrowUserDataDuressLevelData1 = CType(CType(fgDuressLevels.Rows(nSecondIndex).Node.NextNode.Row, C1.Win.C1FlexGrid.RowCol).UserData, swglobals.NodeData)
+            nSecondduress_loss_id = objrowUserDataDuressLevelData1.ItemLevelId
 
-            objrowUserDataFunctionaLEvelData1 = CType(CType(fgDuressLevels.Rows(nSecondIndex).Node.NextNode.Row, C1.Win.C1FlexGrid.RowCol).UserData, swglobals.NodeData)
-            nSecondsequence_no = objrowUserDataFunctionaLEvelData1.SeqNo
+            objrowUserDataDuressLevelData1 = CType(CType(fgDuressLevels.Rows(nSecondIndex).Node.NextNode.Row, C1.Win.C1FlexGrid.RowCol).UserData, swglobals.NodeData)
+            nSecondsequence_no = objrowUserDataDuressLevelData1.SeqNo
 
-            objrowUserDataFunctionaLEvelData = CType(CType(fgDuressLevels.Rows(nSecondIndex), C1.Win.C1FlexGrid.RowCol).UserData, swglobals.NodeData)
-            nFirstlevel_id = objrowUserDataFunctionaLEvelData.LevelId
+            objrowUserDataDuressLevelData = CType(CType(fgDuressLevels.Rows(nSecondIndex), C1.Win.C1FlexGrid.RowCol).UserData, swglobals.NodeData)
+            nFirstlevel_id = objrowUserDataDuressLevelData.LevelId
 
-            objrowUserDataFunctionaLEvelData = CType(CType(fgDuressLevels.Rows(nSecondIndex), C1.Win.C1FlexGrid.RowCol).UserData, swglobals.NodeData)
-            nFirstsublevel_id = objrowUserDataFunctionaLEvelData.SubLevelId
+            objrowUserDataDuressLevelData = CType(CType(fgDuressLevels.Rows(nSecondIndex), C1.Win.C1FlexGrid.RowCol).UserData, swglobals.NodeData)
+            nFirstsublevel_id = objrowUserDataDuressLevelData.SubLevelId
 
-            objrowUserDataFunctionaLEvelData = CType(CType(fgDuressLevels.Rows(nSecondIndex), C1.Win.C1FlexGrid.RowCol).UserData, swglobals.NodeData)
-            nFirstduress_loss_id = objrowUserDataFunctionaLEvelData.ItemLevelId
+            objrowUserDataDuressLevelData = CType(CType(fgDuressLevels.Rows(nSecondIndex), C1.Win.C1FlexGrid.RowCol).UserData, swglobals.NodeData)
+            nFirstduress_loss_id = objrowUserDataDuressLevelData.ItemLevelId
 
-            objrowUserDataFunctionaLEvelData = CType(CType(fgDuressLevels.Rows(nSecondIndex), C1.Win.C1FlexGrid.RowCol).UserData, swglobals.NodeData)
-            nFirstsequence_no = objrowUserDataFunctionaLEvelData.SeqNo
+            objrowUserDataDuressLevelData = CType(CType(fgDuressLevels.Rows(nSecondIndex), C1.Win.C1FlexGrid.RowCol).UserData, swglobals.NodeData)
+            nFirstsequence_no = objrowUserDataDuressLevelData.SeqNo
 
-            objrowUserDataFunctionaLEvelData1 = CType(CType(fgDuressLevels.Rows(nSecondIndex), C1.Win.C1FlexGrid.RowCol).UserData, swglobals.NodeData)
+            objrowUserDataDuressLevelData1 = CType(CType(fgDuressLevels.Rows(nSecondIndex), C1.Win.C1FlexGrid.RowCol).UserData, swglobals.NodeData)
 
             If fgDuressLevels.Rows(nSecondIndex).Node.Level = 1 Then
                 sFirstSQLQuery = "update duress_loss_levels set sequence_no = " + nSecondsequence_no.ToString + " where duress_loss_item_id = " + nFirstlevel_id.ToString
@@ -467,7 +467,7 @@ Public Class DuressLevels
             Catch ex As System.Exception
                 swglobals.GlobalErrorHandler(ex)
             End Try
-            PopulateTree(CType(objrowUserDataFunctionaLEvelData1, swglobals.NodeData))
+            PopulateTree(CType(objrowUserDataDuressLevelData1, swglobals.NodeData))
 
             If aCollapsedRows.Count > 0 Then
                 For Each rRow As C1.Win.C1FlexGrid.Row In fgDuressLevels.Rows
@@ -475,7 +475,7 @@ Public Class DuressLevels
                         Continue For
                     End If
 
-                    objrowUserDataFunctionaLEvelData = CType(CType(rRow, C1.Win.C1FlexGrid.RowCol).UserData, swglobals.NodeData)
+                    objrowUserDataDuressLevelData = CType(CType(rRow, C1.Win.C1FlexGrid.RowCol).UserData, swglobals.NodeData)
                 Next
             End If
             fgDuressLevels.Focus()
@@ -488,7 +488,7 @@ Public Class DuressLevels
     ''' row opens a new-item dialog under that level, so selecting an item adds a sibling item.
     ''' </summary>
     Private Sub pbNew_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles pbNew.Click
-        Dim objrowUserDataFunctionaLEvelData As swglobals.NodeData
+        Dim objrowUserDataDuressLevelData As swglobals.NodeData
         Dim formAddLevel As DuressLevelsEdit
         Dim formAddChildLevel, formAddChildItem As DuressItemsEdit
 
@@ -496,9 +496,9 @@ Public Class DuressLevels
             MessageBox.Show("Please select a row before trying to add an item.")
             Exit Sub
         End If
-        objrowUserDataFunctionaLEvelData = CType(CType(fgDuressLevels.Rows(fgDuressLevels.Row), C1.Win.C1FlexGrid.RowCol).UserData, swglobals.NodeData)
+        objrowUserDataDuressLevelData = CType(CType(fgDuressLevels.Rows(fgDuressLevels.Row), C1.Win.C1FlexGrid.RowCol).UserData, swglobals.NodeData)
 
-        If objrowUserDataFunctionaLEvelData.LevelId = 0 And objrowUserDataFunctionaLEvelData.SubLevelId = 0 And objrowUserDataFunctionaLEvelData.ItemLevelId = 0 Then
+        If objrowUserDataDuressLevelData.LevelId = 0 And objrowUserDataDuressLevelData.SubLevelId = 0 And objrowUserDataDuressLevelData.ItemLevelId = 0 Then
             ' Passes 0 in the argument where pbEdit passes an existing id.
             formAddLevel = New DuressLevelsEdit(Me.LevelTypeId, Me.LevelTypeDesc, 0)
             ' The dialog raises Populate after saving, which rebuilds this tree. Dialogs are shown
@@ -507,13 +507,13 @@ Public Class DuressLevels
             swglobals.CenterMdiWindow(formAddLevel)
             formAddLevel.Show()
             Exit Sub
-        ElseIf objrowUserDataFunctionaLEvelData.LevelId > 0 And objrowUserDataFunctionaLEvelData.SubLevelId = 0 And objrowUserDataFunctionaLEvelData.ItemLevelId >= 0 Then
-            formAddChildLevel = New DuressItemsEdit(objrowUserDataFunctionaLEvelData.LevelId, objrowUserDataFunctionaLEvelData.LevelDesc, Me.LevelTypeDesc, 0)
+        ElseIf objrowUserDataDuressLevelData.LevelId > 0 And objrowUserDataDuressLevelData.SubLevelId = 0 And objrowUserDataDuressLevelData.ItemLevelId >= 0 Then
+            formAddChildLevel = New DuressItemsEdit(objrowUserDataDuressLevelData.LevelId, objrowUserDataDuressLevelData.LevelDesc, Me.LevelTypeDesc, 0)
             AddHandler formAddChildLevel.Populate, AddressOf PopulateTree
             swglobals.CenterMdiWindow(formAddChildLevel)
             formAddChildLevel.Show()
-        ElseIf objrowUserDataFunctionaLEvelData.LevelId > 0 And objrowUserDataFunctionaLEvelData.SubLevelId > 0 And objrowUserDataFunctionaLEvelData.ItemLevelId >= 0 Then
-            formAddChildItem = New DuressItemsEdit(objrowUserDataFunctionaLEvelData.SubLevelId, objrowUserDataFunctionaLEvelData.SubLevelDesc, Me.LevelTypeDesc, 0)
+        ElseIf objrowUserDataDuressLevelData.LevelId > 0 And objrowUserDataDuressLevelData.SubLevelId > 0 And objrowUserDataDuressLevelData.ItemLevelId >= 0 Then
+            formAddChildItem = New DuressItemsEdit(objrowUserDataDuressLevelData.SubLevelId, objrowUserDataDuressLevelData.SubLevelDesc, Me.LevelTypeDesc, 0)
             AddHandler formAddChildItem.Populate, AddressOf PopulateTree
             swglobals.CenterMdiWindow(formAddChildItem)
             formAddChildItem.Show()
@@ -526,7 +526,7 @@ Public Class DuressLevels
     ''' root row matches neither branch and opens nothing.
     ''' </summary>
     Private Sub pbEdit_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles pbEdit.Click
-        Dim objrowUserDataFunctionaLEvelData As swglobals.NodeData
+        Dim objrowUserDataDuressLevelData As swglobals.NodeData
         Dim formEditLevel As DuressLevelsEdit
         Dim formEditChildLevel As DuressItemsEdit
 
@@ -535,14 +535,14 @@ Public Class DuressLevels
             Exit Sub
         End If
 
-        objrowUserDataFunctionaLEvelData = CType(CType(fgDuressLevels.Rows(fgDuressLevels.Row), C1.Win.C1FlexGrid.RowCol).UserData, swglobals.NodeData)
-        If objrowUserDataFunctionaLEvelData.LevelId > 0 And objrowUserDataFunctionaLEvelData.SubLevelId = 0 And objrowUserDataFunctionaLEvelData.ItemLevelId = 0 Then
-            formEditLevel = New DuressLevelsEdit(Me.LevelTypeId, Me.LevelTypeDesc, objrowUserDataFunctionaLEvelData.LevelId)
+        objrowUserDataDuressLevelData = CType(CType(fgDuressLevels.Rows(fgDuressLevels.Row), C1.Win.C1FlexGrid.RowCol).UserData, swglobals.NodeData)
+        If objrowUserDataDuressLevelData.LevelId > 0 And objrowUserDataDuressLevelData.SubLevelId = 0 And objrowUserDataDuressLevelData.ItemLevelId = 0 Then
+            formEditLevel = New DuressLevelsEdit(Me.LevelTypeId, Me.LevelTypeDesc, objrowUserDataDuressLevelData.LevelId)
             AddHandler formEditLevel.Populate, AddressOf PopulateTree
             swglobals.CenterMdiWindow(formEditLevel)
             formEditLevel.Show()
-        ElseIf objrowUserDataFunctionaLEvelData.LevelId > 0 And objrowUserDataFunctionaLEvelData.SubLevelId = 0 And objrowUserDataFunctionaLEvelData.ItemLevelId > 0 Then
-            formEditChildLevel = New DuressItemsEdit(objrowUserDataFunctionaLEvelData.LevelId, objrowUserDataFunctionaLEvelData.LevelDesc, Me.LevelTypeDesc, objrowUserDataFunctionaLEvelData.ItemLevelId)
+        ElseIf objrowUserDataDuressLevelData.LevelId > 0 And objrowUserDataDuressLevelData.SubLevelId = 0 And objrowUserDataDuressLevelData.ItemLevelId > 0 Then
+            formEditChildLevel = New DuressItemsEdit(objrowUserDataDuressLevelData.LevelId, objrowUserDataDuressLevelData.LevelDesc, Me.LevelTypeDesc, objrowUserDataDuressLevelData.ItemLevelId)
             AddHandler formEditChildLevel.Populate, AddressOf PopulateTree
             swglobals.CenterMdiWindow(formEditChildLevel)
             formEditChildLevel.Show()
@@ -556,7 +556,7 @@ Public Class DuressLevels
     Private Sub pbRemove_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles pbRemove.Click
         Dim aNode As C1.Win.C1FlexGrid.Node
         Dim iRow As Integer
-        Dim objrowUserDataFunctionaLEvelData As swglobals.NodeData
+        Dim objrowUserDataDuressLevelData As swglobals.NodeData
 
         If fgDuressLevels.Row <= 0 Then
             MessageBox.Show("Please select a row before trying to add an item.")
@@ -579,11 +579,11 @@ Public Class DuressLevels
                 Exit Sub
             End If
             DeleteRowFromDb(aNode)
-            PopulateTree(objrowUserDataFunctionaLEvelData)
+            PopulateTree(objrowUserDataDuressLevelData)
         End If
     End Sub
 
-    Private Sub fgFunctionalLevels_AfterCollapse(ByVal sender As Object, ByVal e As C1.Win.C1FlexGrid.RowColEventArgs) Handles fgDuressLevels.AfterCollapse
+    Private Sub fgDuressLevels_AfterCollapse(ByVal sender As Object, ByVal e As C1.Win.C1FlexGrid.RowColEventArgs) Handles fgDuressLevels.AfterCollapse
         If bLoadComplete And Not bIsPopulating Then
         End If
     End Sub
@@ -597,10 +597,10 @@ Public Class DuressLevels
         Dim eDataReaderItem As System.Data.SqlClient.SqlDataReader
         Dim sSQLChild As String
         Dim sSQLSubChild As String
-        Dim sSQLFunctionalItem As String
+        Dim sSQLDuressItem As String
 
 
-        sSQLFunctionalItem = String.Empty
+        sSQLDuressItem = String.Empty
         IsAlreadyUse = False
 
         sSQLChild = "select duress_loss_item_id From phys_exam_duties_duress where duress_loss_item_id  IN ( "
@@ -610,16 +610,16 @@ Public Class DuressLevels
 
         ' Collects ids children first. For a level with items 7 and 9, this yields "7,9,", which
         ' trims to "7,9", giving "IN ( 7,9)".
-        sSQLFunctionalItem = Me.GetChildsFunctionalItemId(nNode)
+        sSQLDuressItem = Me.GetChildsDuressItemId(nNode)
         ' A node with no items gives an empty list. It returns False without querying, since "IN
         ' ()" would not be valid SQL.
-        If sSQLFunctionalItem = String.Empty Then
+        If sSQLDuressItem = String.Empty Then
             Exit Function
         Else
-            sSQLFunctionalItem = sSQLFunctionalItem.TrimEnd(","c)
+            sSQLDuressItem = sSQLDuressItem.TrimEnd(","c)
         End If
-        sSQLChild = sSQLChild + sSQLFunctionalItem + ")"
-        sSQLSubChild = sSQLSubChild + sSQLFunctionalItem + ")"
+        sSQLChild = sSQLChild + sSQLDuressItem + ")"
+        sSQLSubChild = sSQLSubChild + sSQLDuressItem + ")"
 
         eDataReaderItem = dbHelper.ExecuteReader(swglobals.gDBConnection1, _
             CommandType.Text, sSQLChild)
@@ -676,23 +676,23 @@ Public Class DuressLevels
     ''' Returns a comma-terminated list of ItemLevelId values for the node and all descendants. Rows
     ''' without an item id, such as the root and level rows, add nothing.
     ''' </summary>
-    Private Function GetChildsFunctionalItemId(ByVal nNode As C1.Win.C1FlexGrid.Node) As String
+    Private Function GetChildsDuressItemId(ByVal nNode As C1.Win.C1FlexGrid.Node) As String
         Dim nChild As C1.Win.C1FlexGrid.Node
-        Dim objrowUserDataFunctionaLEvelData As swglobals.NodeData
-        Dim strFunctionalIDlList As String
+        Dim objrowUserDataDuressLevelData As swglobals.NodeData
+        Dim strDuressIdList As String
 
-        strFunctionalIDlList = String.Empty
-        GetChildsFunctionalItemId = String.Empty
+        strDuressIdList = String.Empty
+        GetChildsDuressItemId = String.Empty
 
         For Each nChild In nNode.Nodes
-            GetChildsFunctionalItemId = GetChildsFunctionalItemId + Me.GetChildsFunctionalItemId(nChild)
+            GetChildsDuressItemId = GetChildsDuressItemId + Me.GetChildsDuressItemId(nChild)
         Next
-        objrowUserDataFunctionaLEvelData = CType(CType(nNode.Row, C1.Win.C1FlexGrid.RowCol).UserData, swglobals.NodeData)
-        If objrowUserDataFunctionaLEvelData.ItemLevelId > 0 Then
-            strFunctionalIDlList = objrowUserDataFunctionaLEvelData.ItemLevelId.ToString + ","
+        objrowUserDataDuressLevelData = CType(CType(nNode.Row, C1.Win.C1FlexGrid.RowCol).UserData, swglobals.NodeData)
+        If objrowUserDataDuressLevelData.ItemLevelId > 0 Then
+            strDuressIdList = objrowUserDataDuressLevelData.ItemLevelId.ToString + ","
         End If
 
-        Return strFunctionalIDlList + GetChildsFunctionalItemId
+        Return strDuressIdList + GetChildsDuressItemId
     End Function
 
     ''' <summary>
@@ -702,7 +702,7 @@ Public Class DuressLevels
         Dim nLevel, nSubLevel, nDescItem As Integer
         Dim nChild As C1.Win.C1FlexGrid.Node
         Dim sSQL As String
-        Dim objrowUserDataFunctionaLEvelData As swglobals.NodeData
+        Dim objrowUserDataDuressLevelData As swglobals.NodeData
 
         For Each nChild In nNode.Nodes
             Me.DeleteRowFromDb(nChild)
@@ -711,19 +711,19 @@ Public Class DuressLevels
         sSQL = String.Empty
 
         If nNode.Level = 1 Then
-            objrowUserDataFunctionaLEvelData = CType(CType(nNode.Row, C1.Win.C1FlexGrid.RowCol).UserData, swglobals.NodeData)
-            nLevel = objrowUserDataFunctionaLEvelData.LevelId
+            objrowUserDataDuressLevelData = CType(CType(nNode.Row, C1.Win.C1FlexGrid.RowCol).UserData, swglobals.NodeData)
+            nLevel = objrowUserDataDuressLevelData.LevelId
             ' Level deletes are limited to this form's type id as well as the level id.
             sSQL = "delete from duress_loss_levels where duress_loss_item_id = " + nLevel.ToString + " and duress_loss_type_id=" + Me.LevelTypeId.ToString
         ElseIf nNode.Level = 2 Then
-            objrowUserDataFunctionaLEvelData = CType(CType(nNode.Row, C1.Win.C1FlexGrid.RowCol).UserData, swglobals.NodeData)
-            nLevel = objrowUserDataFunctionaLEvelData.LevelId
+            objrowUserDataDuressLevelData = CType(CType(nNode.Row, C1.Win.C1FlexGrid.RowCol).UserData, swglobals.NodeData)
+            nLevel = objrowUserDataDuressLevelData.LevelId
 
-            objrowUserDataFunctionaLEvelData = CType(CType(nNode.Row, C1.Win.C1FlexGrid.RowCol).UserData, swglobals.NodeData)
-            nSubLevel = objrowUserDataFunctionaLEvelData.SubLevelId
+            objrowUserDataDuressLevelData = CType(CType(nNode.Row, C1.Win.C1FlexGrid.RowCol).UserData, swglobals.NodeData)
+            nSubLevel = objrowUserDataDuressLevelData.SubLevelId
 
-            objrowUserDataFunctionaLEvelData = CType(CType(nNode.Row, C1.Win.C1FlexGrid.RowCol).UserData, swglobals.NodeData)
-            nDescItem = objrowUserDataFunctionaLEvelData.ItemLevelId
+            objrowUserDataDuressLevelData = CType(CType(nNode.Row, C1.Win.C1FlexGrid.RowCol).UserData, swglobals.NodeData)
+            nDescItem = objrowUserDataDuressLevelData.ItemLevelId
             sSQL = "delete from duress_loss_items where duress_loss_item_id = " + nDescItem.ToString + "and duress_loss_level_id = " + nLevel.ToString
         End If
 
@@ -737,7 +737,7 @@ Public Class DuressLevels
         End Try
     End Sub
 
-    Private Sub fgFunctionalLevels_BeforeMouseDown(ByVal sender As Object, ByVal e As C1.Win.C1FlexGrid.BeforeMouseDownEventArgs) Handles fgDuressLevels.BeforeMouseDown
+    Private Sub fgDuressLevels_BeforeMouseDown(ByVal sender As Object, ByVal e As C1.Win.C1FlexGrid.BeforeMouseDownEventArgs) Handles fgDuressLevels.BeforeMouseDown
         'this code sets the cursor position to the row the user right clicks on
         If e.Button = MouseButtons.Right Then
             Dim bIsInFixedArea As Boolean
