@@ -137,7 +137,7 @@ Partial Public Class ClinicalDecisionsEdit
         End If
     End Sub
 
-    Private Sub ddFromDate_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles dtpFromDate.ValueChanged
+    Private Sub dtpFromDate_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles dtpFromDate.ValueChanged
         ' Sets the earliest date the To picker accepts to the chosen From date, so the range
         ' cannot end before it starts. A To value already earlier than the new minimum is raised
         ' to it by the date picker.

@@ -80,7 +80,7 @@ Public Class Education
         End If
     End Sub
 
-    Private Sub lvNoteType_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles lvEducation.DoubleClick
+    Private Sub lvEducation_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles lvEducation.DoubleClick
         Me.pbEdit.PerformClick()
     End Sub
 

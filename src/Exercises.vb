@@ -80,7 +80,7 @@ Public Class Exercises
 
     End Sub
 
-    Private Sub lvNoteType_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles lvExercises.DoubleClick
+    Private Sub lvExercises_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles lvExercises.DoubleClick
         ' Double-click goes through the Edit button so it gets the same selection check.
         pbEdit.PerformClick()
     End Sub

@@ -78,7 +78,7 @@ Public Class ImageOptionTypes
     ''' <summary>
     ''' Double-click goes through Edit so the same no-selection check applies.
     ''' </summary>
-    Private Sub lvAreaOptions_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles lvOptionTypes.DoubleClick
+    Private Sub lvOptionTypes_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles lvOptionTypes.DoubleClick
         Me.pbEdit.PerformClick()
     End Sub
 

@@ -72,7 +72,7 @@ Public Class LabelOptions
         End If
     End Sub
 
-    Private Sub lvNoteType_DoubleClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lvLabels.DoubleClick
+    Private Sub lvLabels_DoubleClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lvLabels.DoubleClick
         ' Double-click goes through the Edit button, so it also shows the no-selection message.
         pbEdit.PerformClick()
     End Sub

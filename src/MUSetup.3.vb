@@ -36,7 +36,7 @@ Partial Public Class MUSetup
         Return True
     End Function
 
-    Sub pasover()
+    Sub PassOverTabs()
         Dim xTabControl As TabControl
         Dim xIndex As Integer
         Dim xControlIndex As Integer = 0
