@@ -1,4 +1,4 @@
-' Clinical decision rules and patient reminders (jobs 5-22): both lists opened from the main menu, their edit forms
+' Clinical decision rules and patient reminders: both lists opened from the main menu, their edit forms
 ' opened by the lists' buttons, triggers set through the report designer dialog, rules assigned to security groups.
 Public Class ClinicalDecisionsTests
 
@@ -87,7 +87,7 @@ Public Class ClinicalDecisionsTests
         Return Newest(Of ClinicalDecisionsEdit2)()
     End Function
 
-    ' --- ClinicalDecisions list (jobs 5-8) ---
+    ' --- ClinicalDecisions list ---
 
     <Test>
     Public Sub ListsShowDecisionRulesOrRemindersByMenu()
@@ -119,7 +119,7 @@ Public Class ClinicalDecisionsTests
         d.Close()
     End Sub
 
-    ' --- Patient reminders: ClinicalDecisionsEdit (jobs 11-18) ---
+    ' --- Patient reminders: ClinicalDecisionsEdit ---
 
     <Test>
     Public Sub ReminderCodeSearchFiltersByCategoryTextAndCode()
@@ -292,7 +292,7 @@ Public Class ClinicalDecisionsTests
         e.Close()
     End Sub
 
-    ' --- Decision rules: ClinicalDecisionsEdit2 and the report designer (jobs 19-22) ---
+    ' --- Decision rules: ClinicalDecisionsEdit2 and the report designer ---
 
     <Test>
     Public Sub NewDecisionRuleWithTriggersFromDesignerSaves()
@@ -403,7 +403,7 @@ Public Class ClinicalDecisionsTests
         e.Close()
     End Sub
 
-    ' --- ClinicalDecisionsAssign (jobs 8-10) ---
+    ' --- ClinicalDecisionsAssign ---
 
     <Test>
     Public Sub AssignTicksGroupsAndSavesWithAudit()

@@ -7,7 +7,7 @@ Public Class ExamSetupTests
         Return lv.Items.Cast(Of ListViewItem)().First(Function(i) i.Text = CStr(id))
     End Function
 
-#Region " Exercises (jobs 74-79) "
+#Region " Exercises "
 
     <Test>
     Public Sub ExercisesListByDescriptionWithUnitsAndStatus()
@@ -84,7 +84,7 @@ Public Class ExamSetupTests
 
 #End Region
 
-#Region " Protocol areas and their exercises (jobs 67-73) "
+#Region " Protocol areas and their exercises "
 
     ' Two areas mapped (seq_no_activity 901, 902), one not; exercises 1411-1413.
     Private Shared Sub SeedAreas()
@@ -181,7 +181,7 @@ Public Class ExamSetupTests
 
 #End Region
 
-#Region " Subluxation areas, listings and their mapping (jobs 214-228) "
+#Region " Subluxation areas, listings and their mapping "
 
     <Test>
     Public Sub NewSubluxationAreaTakesNextSequenceAndListsIt()
@@ -319,7 +319,7 @@ Public Class ExamSetupTests
 
 #End Region
 
-#Region " Ortho areas and their tests (jobs 229-230, 45-47) "
+#Region " Ortho areas and their tests "
 
     Private Shared Function OpenTests(ByVal areaId As Integer) As EditTests
         Dim v As ViewTests = OpenFromMenu(Of ViewTests)(TestHost.Main.miViewTests)

@@ -2,7 +2,7 @@
 ' form opened the way the list opens it, saved with the base Save, and the rows read back.
 Public Class ListsTests
 
-    ' --- Languages (jobs 156-160) ---
+    ' --- Languages ---
 
     <Test>
     Public Sub LanguagesListBySequenceAndUpSwapsSequence()
@@ -58,7 +58,7 @@ Public Class ListsTests
         f.Close()
     End Sub
 
-    ' --- Note types (jobs 180-184) ---
+    ' --- Note types ---
 
     <Test>
     Public Sub NoteTypesListIdZeroAndFromHundredByDescription()
@@ -122,7 +122,7 @@ Public Class ListsTests
         f.Close()
     End Sub
 
-    ' --- Medications (jobs 169-173) ---
+    ' --- Medications ---
 
     Private Shared Function GridRowOf(ByVal grid As C1.Win.C1FlexGrid.C1FlexGrid, ByVal id As Integer) As Integer
         For r As Integer = 1 To grid.Rows.Count - 1
@@ -200,7 +200,7 @@ Public Class ListsTests
         f.Close()
     End Sub
 
-    ' --- Letters (jobs 161-168) ---
+    ' --- Letters ---
 
     ' Clicks the first-column cell of a grid row as the mouse does: the move sets MouseRow/MouseCol, then Click.
     Private Shared Sub ClickTag(ByVal grid As C1.Win.C1FlexGrid.C1FlexGrid, ByVal row As Integer)
@@ -292,7 +292,7 @@ Public Class ListsTests
         f.Close()
     End Sub
 
-    ' --- Label options (jobs 146-155) ---
+    ' --- Label options ---
 
     <Test>
     Public Sub NewLabelOptionSavesTypeAndSequence()
