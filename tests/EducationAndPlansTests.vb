@@ -43,22 +43,22 @@ Public Class EducationAndPlansTests
         Dim list As Alerts = OpenFromMenu(Of Alerts)(TestHost.Main.miAlerts)
         list.pbNew.PerformClick()
         Dim frm As AlertsEdit = Newest(Of AlertsEdit)()
-        frm.txtDescription.Text = "h15 Birthday"
+        frm.txtDescription.Text = "Test Birthday"
         frm.cmbOccurs.Text = "Every Visit"
         frm.txtMessage.Text = "Happy birthday"
         frm.rbVisitStarted.Checked = True
         Assert.IsEmpty(ClickSave(frm))
-        Dim id As Integer = CInt(Scalar("select alert_type_id from alert_types where description = 'h15 Birthday'"))
+        Dim id As Integer = CInt(Scalar("select alert_type_id from alert_types where description = 'Test Birthday'"))
         Assert.AreEqual("Scheduled Alert", Scalar("select message_type from alert_types where alert_type_id = @id", P("@id", id)))
         Assert.AreEqual("Visit Started", Scalar("select show_when from alert_types where alert_type_id = @id", P("@id", id)))
         Assert.AreEqual("Every Visit", Scalar("select occurs from alert_types where alert_type_id = @id", P("@id", id)))
         Assert.AreEqual("Happy birthday", Scalar("select message_text from alert_types where status = 'Active' and alert_type_id = @id", P("@id", id)))
         Assert.IsNotNull(Scalar("select sequence_no from alert_types where alert_type_id = @id", P("@id", id)))
-        Assert.Contains("h15 Birthday", ListTexts(list.lvAlerts, 1))
+        Assert.Contains("Test Birthday", ListTexts(list.lvAlerts, 1))
         frm.Close()
 
         ' Edit: the list opens the saved row and a change is written back.
-        SelectRow(list.lvAlerts, "h15 Birthday")
+        SelectRow(list.lvAlerts, "Test Birthday")
         list.pbEdit.PerformClick()
         frm = Newest(Of AlertsEdit)()
         Assert.AreEqual("Happy birthday", frm.txtMessage.Text)
@@ -118,21 +118,21 @@ Public Class EducationAndPlansTests
         list.pbNew.PerformClick()
         Dim frm As ReactionsEdit = Newest(Of ReactionsEdit)()
         Assert.AreEqual("Active", frm.cmbStatus.Text)
-        frm.txtDescription.Text = "h15 Hives"
+        frm.txtDescription.Text = "Test Hives"
         Assert.IsEmpty(ClickSave(frm))
-        Assert.AreEqual("Active", Scalar("select status from reactions where description = 'h15 Hives'"))
-        Assert.Contains("h15 Hives", ListTexts(list.lvReactions, 1))
+        Assert.AreEqual("Active", Scalar("select status from reactions where description = 'Test Hives'"))
+        Assert.Contains("Test Hives", ListTexts(list.lvReactions, 1))
         frm.Close()
 
-        SelectRow(list.lvReactions, "h15 Hives")
+        SelectRow(list.lvReactions, "Test Hives")
         list.lvReactions.Focus()
         Raise(list.lvReactions, "OnDoubleClick", EventArgs.Empty)
         frm = Newest(Of ReactionsEdit)()
-        Assert.AreEqual("h15 Hives", frm.txtDescription.Text)
-        frm.txtDescription.Text = "h15 Hives, severe"
+        Assert.AreEqual("Test Hives", frm.txtDescription.Text)
+        frm.txtDescription.Text = "Test Hives, severe"
         Assert.IsEmpty(ClickSave(frm))
-        Assert.AreEqual(1, CInt(Scalar("select count(*) from reactions where description = 'h15 Hives, severe'")))
-        Assert.Contains("h15 Hives, severe", ListTexts(list.lvReactions, 1))
+        Assert.AreEqual(1, CInt(Scalar("select count(*) from reactions where description = 'Test Hives, severe'")))
+        Assert.Contains("Test Hives, severe", ListTexts(list.lvReactions, 1))
         frm.Close()
         list.Close()
     End Sub
@@ -158,31 +158,31 @@ Public Class EducationAndPlansTests
         Dim frm As EducationEdit = Newest(Of EducationEdit)()
         Assert.AreEqual("Active", frm.cmbStatus.Text)
         Assert.IsTrue(frm.SwFileOpen1.AllFiles)
-        frm.txtDescription.Text = "h15 Back care"
-        frm.txtLaunchPath.Text = "/tmp/h15-backcare.pdf"
+        frm.txtDescription.Text = "Test Back care"
+        frm.txtLaunchPath.Text = "/tmp/test-backcare.pdf"
         Assert.IsEmpty(ClickSave(frm))
-        Dim id As Integer = CInt(Scalar("select education_id from education where description = 'h15 Back care'"))
+        Dim id As Integer = CInt(Scalar("select education_id from education where description = 'Test Back care'"))
         Assert.Greater(id, 1)
         Assert.AreEqual("Active", Scalar("select status from education where education_id = @id", P("@id", id)))
-        Assert.Contains("h15 Back care", ListTexts(list.lvEducation, 1))
+        Assert.Contains("Test Back care", ListTexts(list.lvEducation, 1))
         frm.Close()
 
         ' Edit opens the selected row; the change is written to the same row.
-        SelectRow(list.lvEducation, "h15 Back care")
+        SelectRow(list.lvEducation, "Test Back care")
         list.pbEdit.PerformClick()
         frm = Newest(Of EducationEdit)()
-        Assert.AreEqual("/tmp/h15-backcare.pdf", frm.txtLaunchPath.Text)
-        frm.txtDescription.Text = "h15 Back care at home"
+        Assert.AreEqual("/tmp/test-backcare.pdf", frm.txtLaunchPath.Text)
+        frm.txtDescription.Text = "Test Back care at home"
         Assert.IsEmpty(ClickSave(frm))
-        Assert.AreEqual("h15 Back care at home", Scalar("select description from education where education_id = @id", P("@id", id)))
-        Assert.Contains("h15 Back care at home", ListTexts(list.lvEducation, 1))
+        Assert.AreEqual("Test Back care at home", Scalar("select description from education where education_id = @id", P("@id", id)))
+        Assert.Contains("Test Back care at home", ListTexts(list.lvEducation, 1))
         frm.Close()
         list.Close()
     End Sub
 
     <Test>
     Public Sub EducationFilePickerFillsLink()
-        Dim leaflet As String = IO.Path.Combine(IO.Path.GetTempPath(), "h15-leaflet.pdf")
+        Dim leaflet As String = IO.Path.Combine(IO.Path.GetTempPath(), "test-leaflet.pdf")
         IO.File.WriteAllText(leaflet, "leaflet")
         Dim frm As New EducationEdit(0)
         frm.Show()
@@ -215,21 +215,21 @@ Public Class EducationAndPlansTests
     Public Sub EducationWithoutLinkIsRefused()
         Dim frm As New EducationEdit(0)
         frm.Show()
-        frm.txtDescription.Text = "h15 No link"
+        frm.txtDescription.Text = "Test No link"
         Assert.That(ClickSave(frm)(0), Does.Contain("Please enter a value for the Link/Path field."))
-        Assert.AreEqual(0, CInt(Scalar("select count(*) from education where description = 'h15 No link'")))
+        Assert.AreEqual(0, CInt(Scalar("select count(*) from education where description = 'Test No link'")))
         frm.Close()
     End Sub
 
     <Test>
     Public Sub EducationLaunchStartsTheLink()
-        Dim marker As String = IO.Path.Combine(IO.Path.GetTempPath(), "h15-launched-" & Process.GetCurrentProcess().Id)
+        Dim marker As String = IO.Path.Combine(IO.Path.GetTempPath(), "test-launched-" & Process.GetCurrentProcess().Id)
         Dim script As String = marker & ".sh"
         IO.File.WriteAllText(script, "#!/bin/sh" & vbLf & "touch " & marker & vbLf)
         Process.Start("chmod", "+x " & script).WaitForExit()
-        Scalar("insert into education (education_id, description, status, launch_path) values (@id, 'h15 Launch me', 'Active', @path)", P("@id", GetKey("education", "education_id")), P("@path", script))
+        Scalar("insert into education (education_id, description, status, launch_path) values (@id, 'Test Launch me', 'Active', @path)", P("@id", GetKey("education", "education_id")), P("@path", script))
         Dim list As Education = OpenFromMenu(Of Education)(TestHost.Main.miEducation)
-        SelectRow(list.lvEducation, "h15 Launch me")
+        SelectRow(list.lvEducation, "Test Launch me")
         list.pbLaunch.PerformClick()
         Dim waited As Integer = 0
         While Not IO.File.Exists(marker) AndAlso waited < 100
@@ -245,23 +245,23 @@ Public Class EducationAndPlansTests
     <Test>
     Public Sub ExternalButtonListsExternalResourcesOnly()
         Dim id As Integer = GetKey("education", "education_id")
-        Scalar("insert into education (education_id, description, status, launch_path, external_source) values (@id, 'h15 Vendor video', 'Active', 'https://example.org/h15-video', 'Y')", P("@id", id))
+        Scalar("insert into education (education_id, description, status, launch_path, external_source) values (@id, 'Test Vendor video', 'Active', 'https://example.org/test-video', 'Y')", P("@id", id))
         Dim list As Education = OpenFromMenu(Of Education)(TestHost.Main.miEducation)
-        Assert.IsFalse(ListTexts(list.lvEducation, 1).Contains("h15 Vendor video"))
+        Assert.IsFalse(ListTexts(list.lvEducation, 1).Contains("Test Vendor video"))
         list.pbExternal.PerformClick()
         Dim ext As melralin.solutions.chirowrite.administration.EducationResources = Newest(Of melralin.solutions.chirowrite.administration.EducationResources)()
-        Assert.Contains("h15 Vendor video", ListTexts(ext.lvEducation, 1))
-        Assert.IsFalse(ListTexts(ext.lvEducation, 1).Any(Function(t) t.StartsWith("h15 Back care")))
+        Assert.Contains("Test Vendor video", ListTexts(ext.lvEducation, 1))
+        Assert.IsFalse(ListTexts(ext.lvEducation, 1).Any(Function(t) t.StartsWith("Test Back care")))
 
         ' Edit goes through EducationEdit and the external list reloads.
-        SelectRow(ext.lvEducation, "h15 Vendor video")
+        SelectRow(ext.lvEducation, "Test Vendor video")
         ext.pbEdit.PerformClick()
         Dim frm As EducationEdit = Newest(Of EducationEdit)()
-        Assert.AreEqual("h15 Vendor video", frm.txtDescription.Text)
-        frm.txtDescription.Text = "h15 Vendor video 2"
+        Assert.AreEqual("Test Vendor video", frm.txtDescription.Text)
+        frm.txtDescription.Text = "Test Vendor video 2"
         Assert.IsEmpty(ClickSave(frm))
         Assert.AreEqual("Y", Scalar("select external_source from education where education_id = @id", P("@id", id)))
-        Assert.Contains("h15 Vendor video 2", ListTexts(ext.lvEducation, 1))
+        Assert.Contains("Test Vendor video 2", ListTexts(ext.lvEducation, 1))
         frm.Close()
         ext.Close()
         list.Close()
@@ -274,21 +274,21 @@ Public Class EducationAndPlansTests
     <Test>
     Public Sub RolandMorrisSavesStatementsAndLoadsThem()
         Dim frm As RolandMorrisEdit = OpenFromMenu(Of RolandMorrisEdit)(TestHost.Main.miRolandMorris)
-        frm.txt1.Text = "h15 I stay at home most of the time."
-        frm.txt24.Text = "h15 I'm in bed most of the time."
+        frm.txt1.Text = "Test I stay at home most of the time."
+        frm.txt24.Text = "Test I'm in bed most of the time."
         Assert.IsEmpty(ClickSave(frm))
-        Assert.AreEqual("h15 I stay at home most of the time.", Scalar("select description from roland_morris_text where roland_morris_id = 1 and language_id = 1"))
-        Assert.AreEqual("h15 I'm in bed most of the time.", Scalar("select description from roland_morris_text where roland_morris_id = 24 and language_id = 1"))
+        Assert.AreEqual("Test I stay at home most of the time.", Scalar("select description from roland_morris_text where roland_morris_id = 1 and language_id = 1"))
+        Assert.AreEqual("Test I'm in bed most of the time.", Scalar("select description from roland_morris_text where roland_morris_id = 24 and language_id = 1"))
         Assert.AreEqual(24, CInt(Scalar("select count(*) from roland_morris_text where language_id = 1")))
         frm.Close()
 
         ' Saving again updates the rows in place; a new screen loads them.
         frm = OpenFromMenu(Of RolandMorrisEdit)(TestHost.Main.miRolandMorris)
-        Assert.AreEqual("h15 I'm in bed most of the time.", frm.txt24.Text)
-        frm.txt2.Text = "h15 I change position frequently."
+        Assert.AreEqual("Test I'm in bed most of the time.", frm.txt24.Text)
+        frm.txt2.Text = "Test I change position frequently."
         Assert.IsEmpty(ClickSave(frm))
         Assert.AreEqual(24, CInt(Scalar("select count(*) from roland_morris_text where language_id = 1")))
-        Assert.AreEqual("h15 I change position frequently.", Scalar("select description from roland_morris_text where roland_morris_id = 2 and language_id = 1"))
+        Assert.AreEqual("Test I change position frequently.", Scalar("select description from roland_morris_text where roland_morris_id = 2 and language_id = 1"))
         frm.Close()
     End Sub
 
@@ -456,7 +456,7 @@ Public Class EducationAndPlansTests
         Finally
             gnCurrentPatientId = 0
         End Try
-        frm.txtDescription.Text = "h15 Acute neck"
+        frm.txtDescription.Text = "Test Acute neck"
         AvailableItem(frm, "Spinal Manipulation 1-2 Regions").Selected = True
         frm.rbCount3.Checked = True
         frm.rbFreqWeek.Checked = True
@@ -467,25 +467,25 @@ Public Class EducationAndPlansTests
         frm.pbAdd.PerformClick()
         Assert.That(CStr(frm.fgSelectedTreatments(0, 0)), Does.Contain("for diagnosis M54.2 - Cervicalgia"))
         Assert.IsEmpty(ClickSave(frm))
-        Dim id As Integer = CInt(Scalar("select plan_id from plans where description = 'h15 Acute neck'"))
+        Dim id As Integer = CInt(Scalar("select plan_id from plans where description = 'Test Acute neck'"))
         Assert.AreEqual(id.ToString(), frm.txtPlanId.Text)
         Assert.AreEqual("Active", Scalar("select status from plans where plan_id = @id", P("@id", id)))
         Assert.AreEqual(CInt(Scalar("select max(sequence_no) from plans")), CInt(Scalar("select sequence_no from plans where plan_id = @id", P("@id", id))))
         Assert.AreEqual(1, CInt(Scalar("select diagnostic_id from plan_treatments where plan_id = @id and treatment_id = 1", P("@id", id))))
         Assert.AreEqual("week", Scalar("select freq from plan_treatments where freq_count = '3' and plan_id = @id and treatment_id = 1", P("@id", id)))
         Assert.IsInstanceOf(Of DBNull)(Scalar("select diagnostic_id from plan_treatments where plan_id = @id and treatment_id = 6", P("@id", id)))
-        Assert.Contains("h15 Acute neck", ListTexts(list.lvPlans, 1))
+        Assert.Contains("Test Acute neck", ListTexts(list.lvPlans, 1))
         frm.Close()
 
         ' Reopen, change the description and save: the treatments keep their diagnosis link.
-        SelectRow(list.lvPlans, "h15 Acute neck")
+        SelectRow(list.lvPlans, "Test Acute neck")
         list.pbEdit.PerformClick()
         frm = Newest(Of PlanEdit)()
         Assert.AreEqual(2, frm.fgSelectedTreatments.Rows.Count)
         Assert.That(CStr(frm.fgSelectedTreatments(1, 0)), Does.Contain("for diagnosis M54.2 - Cervicalgia"))
-        frm.txtDescription.Text = "h15 Acute neck pain"
+        frm.txtDescription.Text = "Test Acute neck pain"
         Assert.IsEmpty(ClickSave(frm))
-        Assert.AreEqual("h15 Acute neck pain", Scalar("select description from plans where plan_id = @id", P("@id", id)))
+        Assert.AreEqual("Test Acute neck pain", Scalar("select description from plans where plan_id = @id", P("@id", id)))
         Assert.AreEqual(2, CInt(Scalar("select count(*) from plan_treatments where plan_id = @id", P("@id", id))))
         Assert.AreEqual(1, CInt(Scalar("select diagnostic_id from plan_treatments where plan_id = @id and treatment_id = 1", P("@id", id))))
         frm.Close()

@@ -11,12 +11,12 @@ Public Class ExamSetupTests
 
     <Test>
     Public Sub ExercisesListByDescriptionWithUnitsAndStatus()
-        Scalar("INSERT INTO exercises (exercise_id, description, status, units) VALUES (1402, 'h14 Zeta stretch', 'Active', 'Sets'), (1401, 'h14 Alpha curl', 'InActive', NULL)")
+        Scalar("INSERT INTO exercises (exercise_id, description, status, units) VALUES (1402, 'Test Zeta stretch', 'Active', 'Sets'), (1401, 'Test Alpha curl', 'InActive', NULL)")
         Dim f As Exercises = OpenFromMenu(Of Exercises)(TestHost.Main.miExercises)
         Dim order As List(Of String) = Ids(f.lvExercises)
         Assert.Less(order.IndexOf("1401"), order.IndexOf("1402"))
         Dim z As ListViewItem = Row(f.lvExercises, 1402)
-        Assert.AreEqual({"h14 Zeta stretch", "Sets", "Active"}, {z.SubItems(1).Text, z.SubItems(2).Text, z.SubItems(3).Text})
+        Assert.AreEqual({"Test Zeta stretch", "Sets", "Active"}, {z.SubItems(1).Text, z.SubItems(2).Text, z.SubItems(3).Text})
         Assert.AreEqual("", Row(f.lvExercises, 1401).SubItems(2).Text)
         f.Close()
     End Sub
@@ -29,10 +29,10 @@ Public Class ExamSetupTests
         Assert.AreEqual("Add New Exercise", e.Text)
         Assert.AreEqual("Active", e.cmbStatus.Text)
         Assert.AreEqual(ComboBoxStyle.DropDown, e.cmbUnits.DropDownStyle)
-        e.txtDescription.Text = "h14 Wall push"
+        e.txtDescription.Text = "Test Wall push"
         e.cmbUnits.Text = "Breaths"
         Assert.IsEmpty(SaveForm(e))
-        Dim id As Object = Scalar("SELECT exercise_id FROM exercises WHERE description = 'h14 Wall push'")
+        Dim id As Object = Scalar("SELECT exercise_id FROM exercises WHERE description = 'Test Wall push'")
         Assert.IsNotNull(id)
         Assert.AreEqual("Breaths", Scalar("SELECT units FROM exercises WHERE exercise_id = @id", P("@id", id)))
         Assert.AreEqual("Active", Scalar("SELECT status FROM exercises WHERE exercise_id = @id", P("@id", id)))
@@ -44,13 +44,13 @@ Public Class ExamSetupTests
 
     <Test>
     Public Sub EditExerciseRestoresStoredUnitAndSaves()
-        Scalar("INSERT INTO exercises (exercise_id, description, status, units) VALUES (1403, 'h14 Bridge', 'Active', 'Holds')")
+        Scalar("INSERT INTO exercises (exercise_id, description, status, units) VALUES (1403, 'Test Bridge', 'Active', 'Holds')")
         Dim f As Exercises = OpenFromMenu(Of Exercises)(TestHost.Main.miExercises)
         SelectId(f.lvExercises, 1403)
         f.pbEdit.PerformClick()
         Dim e As ExercisesEdit = Newest(Of ExercisesEdit)()
         Assert.AreEqual("Edit Existing Exercise ", e.Text)
-        Assert.AreEqual("h14 Bridge", e.txtDescription.Text)
+        Assert.AreEqual("Test Bridge", e.txtDescription.Text)
         Assert.AreEqual("Holds", e.cmbUnits.Text)
         e.cmbUnits.Text = "Minutes"
         e.cmbStatus.Text = "InActive"
@@ -67,9 +67,9 @@ Public Class ExamSetupTests
         Dim f As Exercises = OpenFromMenu(Of Exercises)(TestHost.Main.miExercises)
         f.pbNew.PerformClick()
         Dim e As ExercisesEdit = Newest(Of ExercisesEdit)()
-        e.cmbUnits.Text = "h14 none"
+        e.cmbUnits.Text = "Test none"
         CollectionAssert.AreEqual({"Please enter a value for the Description field."}, SaveForm(e))
-        Assert.AreEqual(0, Scalar("SELECT COUNT(*) FROM exercises WHERE units = 'h14 none'"))
+        Assert.AreEqual(0, Scalar("SELECT COUNT(*) FROM exercises WHERE units = 'Test none'"))
         e.Close()
         f.Close()
     End Sub
@@ -91,8 +91,8 @@ Public Class ExamSetupTests
         Scalar("DELETE FROM exercises_area_mapping WHERE treatment_area_id BETWEEN 1411 AND 1413")
         Scalar("DELETE FROM treatment_area WHERE treatment_area_id BETWEEN 1411 AND 1413")
         Scalar("DELETE FROM exercises WHERE exercise_id BETWEEN 1411 AND 1413")
-        Scalar("INSERT INTO treatment_area (treatment_area_id, area, treatment_area_cat_id, seq_no, seq_no_activity) VALUES (1411, 'h14 Neck', 1, 11, 901), (1412, 'h14 Back', 1, 12, 902), (1413, 'h14 Toe', 2, 13, 903)")
-        Scalar("INSERT INTO exercises (exercise_id, description, status) VALUES (1411, 'h14 Chin tuck', 'Active'), (1412, 'h14 Neck roll', 'Active'), (1413, 'h14 Shrug', 'Active')")
+        Scalar("INSERT INTO treatment_area (treatment_area_id, area, treatment_area_cat_id, seq_no, seq_no_activity) VALUES (1411, 'Test Neck', 1, 11, 901), (1412, 'Test Back', 1, 12, 902), (1413, 'Test Toe', 2, 13, 903)")
+        Scalar("INSERT INTO exercises (exercise_id, description, status) VALUES (1411, 'Test Chin tuck', 'Active'), (1412, 'Test Neck roll', 'Active'), (1413, 'Test Shrug', 'Active')")
         Scalar("INSERT INTO exercises_area_mapping (treatment_area_id, exercise_id, sequence_no) VALUES (1411, 1411, 1), (1412, 1411, 1)")
     End Sub
 
@@ -147,7 +147,7 @@ Public Class ExamSetupTests
         SelectId(a.lvProtocolArea, 1413)
         a.pbMapping.PerformClick()
         Dim m As ExerciseAreaMapping = Newest(Of ExerciseAreaMapping)()
-        Assert.AreEqual("h14 Toe", m.txtCategory.Text)
+        Assert.AreEqual("Test Toe", m.txtCategory.Text)
         Assert.AreEqual(0, m.lvSelected.Items.Count)
         Assert.Contains("1412", Ids(m.lvAvailable))
         ' Map two at once: they follow one another (1, 2) and leave the available list.
@@ -190,15 +190,15 @@ Public Class ExamSetupTests
         Dim e As SubluxationAreaEdit = Newest(Of SubluxationAreaEdit)()
         Assert.AreEqual("Add New Subluxation Area", e.Text)
         Dim maxSeq As Integer = CInt(Scalar("SELECT COALESCE(MAX(seq_no), 0) FROM subluxation_areas"))
-        e.txtArea.Text = "h14 C9"
-        e.SwTextBox1.Text = "h14 ninth"
+        e.txtArea.Text = "Test C9"
+        e.SwTextBox1.Text = "Test ninth"
         e.cmbStatus.Text = "Active"
         Assert.IsEmpty(SaveForm(e))
-        Dim id As Object = Scalar("SELECT subluxation_area_id FROM subluxation_areas WHERE area = 'h14 C9'")
+        Dim id As Object = Scalar("SELECT subluxation_area_id FROM subluxation_areas WHERE area = 'Test C9'")
         Assert.AreEqual(maxSeq + 1, Scalar("SELECT seq_no FROM subluxation_areas WHERE subluxation_area_id = @id", P("@id", id)))
-        Assert.AreEqual("h14 ninth", Scalar("SELECT default_desc FROM subluxation_areas WHERE subluxation_area_id = @id", P("@id", id)))
+        Assert.AreEqual("Test ninth", Scalar("SELECT default_desc FROM subluxation_areas WHERE subluxation_area_id = @id", P("@id", id)))
         Dim r As ListViewItem = Row(f.lvSubluxationArea, id)
-        Assert.AreEqual({"h14 C9", "h14 ninth", CStr(maxSeq + 1)}, {r.SubItems(1).Text, r.SubItems(2).Text, r.SubItems(3).Text})
+        Assert.AreEqual({"Test C9", "Test ninth", CStr(maxSeq + 1)}, {r.SubItems(1).Text, r.SubItems(2).Text, r.SubItems(3).Text})
         Assert.AreEqual(f.lvSubluxationArea.Items.Count - 1, r.Index)
         e.Close()
         f.Close()
@@ -217,7 +217,7 @@ Public Class ExamSetupTests
 
     <Test>
     Public Sub SubluxationAreaEditAndReorder()
-        Scalar("INSERT INTO subluxation_areas (subluxation_area_id, area, default_desc, seq_no, status) VALUES (1421, 'h14 L1', 'first', 1421, 'Active'), (1422, 'h14 L2', 'second', 1422, 'Active')")
+        Scalar("INSERT INTO subluxation_areas (subluxation_area_id, area, default_desc, seq_no, status) VALUES (1421, 'Test L1', 'first', 1421, 'Active'), (1422, 'Test L2', 'second', 1422, 'Active')")
         Dim f As SubluxationArea = OpenFromMenu(Of SubluxationArea)(TestHost.Main.miSubluxationAreas)
         SelectId(f.lvSubluxationArea, 1422)
         f.btnUp.PerformClick()
@@ -230,12 +230,12 @@ Public Class ExamSetupTests
         f.pbEdit.PerformClick()
         Dim e As SubluxationAreaEdit = Newest(Of SubluxationAreaEdit)()
         Assert.AreEqual("Edit Existing Subluxation Area ", e.Text)
-        Assert.AreEqual("h14 L2", e.txtArea.Text)
-        e.txtArea.Text = "h14 L2b"
+        Assert.AreEqual("Test L2", e.txtArea.Text)
+        e.txtArea.Text = "Test L2b"
         Assert.IsEmpty(SaveForm(e))
-        Assert.AreEqual("h14 L2b", Scalar("SELECT area FROM subluxation_areas WHERE subluxation_area_id = 1422"))
+        Assert.AreEqual("Test L2b", Scalar("SELECT area FROM subluxation_areas WHERE subluxation_area_id = 1422"))
         Assert.AreEqual(1422, Scalar("SELECT seq_no FROM subluxation_areas WHERE subluxation_area_id = 1422"))
-        Assert.AreEqual("h14 L2b", Row(f.lvSubluxationArea, 1422).SubItems(1).Text)
+        Assert.AreEqual("Test L2b", Row(f.lvSubluxationArea, 1422).SubItems(1).Text)
         e.Close()
         f.Close()
     End Sub
@@ -247,9 +247,9 @@ Public Class ExamSetupTests
         Dim e As SubluxationListingEdit = Newest(Of SubluxationListingEdit)()
         Assert.AreEqual("Add New Subluxation Listing", e.Text)
         Assert.AreEqual(0, e.cmbStatus.SelectedIndex)
-        e.txtListing.Text = "h14 PRS"
+        e.txtListing.Text = "Test PRS"
         Assert.IsEmpty(SaveForm(e))
-        Dim id As Object = Scalar("SELECT subluxation_listing_id FROM subluxation_listings WHERE listing = 'h14 PRS'")
+        Dim id As Object = Scalar("SELECT subluxation_listing_id FROM subluxation_listings WHERE listing = 'Test PRS'")
         Assert.AreEqual("Active", Scalar("SELECT status FROM subluxation_listings WHERE subluxation_listing_id = @id", P("@id", id)))
         Assert.AreEqual("Active", Row(f.lvSubluxationListing, id).SubItems(2).Text)
         e.Close()
@@ -257,12 +257,12 @@ Public Class ExamSetupTests
         f.pbEdit.PerformClick()
         e = Newest(Of SubluxationListingEdit)()
         Assert.AreEqual("Edit Existing Subluxation Listing ", e.Text)
-        Assert.AreEqual("h14 PRS", e.txtListing.Text)
-        e.txtListing.Text = "h14 AAS"
+        Assert.AreEqual("Test PRS", e.txtListing.Text)
+        e.txtListing.Text = "Test AAS"
         e.cmbStatus.Text = "InActive"
         Assert.IsEmpty(SaveForm(e))
         Assert.AreEqual("InActive", Scalar("SELECT status FROM subluxation_listings WHERE subluxation_listing_id = @id", P("@id", id)))
-        Assert.AreEqual("h14 AAS", Row(f.lvSubluxationListing, id).SubItems(1).Text)
+        Assert.AreEqual("Test AAS", Row(f.lvSubluxationListing, id).SubItems(1).Text)
         e.Close()
         f.Close()
     End Sub
@@ -279,8 +279,8 @@ Public Class ExamSetupTests
 
     <Test>
     Public Sub MappingListsMapsReordersUnmapsAndRefreshesAreas()
-        Scalar("INSERT INTO subluxation_areas (subluxation_area_id, area, seq_no, status) VALUES (1431, 'h14 T1', 1431, 'Active'), (1432, 'h14 T2', 1432, 'Active')")
-        Scalar("INSERT INTO subluxation_listings (subluxation_listing_id, listing, status) VALUES (1431, 'h14 Lst A', 'Active'), (1432, 'h14 Lst B', 'Active'), (1433, 'h14 Lst C', 'InActive')")
+        Scalar("INSERT INTO subluxation_areas (subluxation_area_id, area, seq_no, status) VALUES (1431, 'Test T1', 1431, 'Active'), (1432, 'Test T2', 1432, 'Active')")
+        Scalar("INSERT INTO subluxation_listings (subluxation_listing_id, listing, status) VALUES (1431, 'Test Lst A', 'Active'), (1432, 'Test Lst B', 'Active'), (1433, 'Test Lst C', 'InActive')")
         Scalar("INSERT INTO subluxation_area_listings (subluxation_area_id, subluxation_listing_id, seq_no) VALUES (1432, 1431, 1)")
         Dim f As SubluxationArea = OpenFromMenu(Of SubluxationArea)(TestHost.Main.miSubluxationAreas)
         SelectId(f.lvSubluxationArea, 1431)
@@ -288,7 +288,7 @@ Public Class ExamSetupTests
         Dim m As SubluxationMapping = Newest(Of SubluxationMapping)()
         Dim refreshed As Integer = 0
         AddHandler m.Populate, Sub() refreshed += 1
-        Assert.AreEqual("h14 T1", m.cmbAreas.Text)
+        Assert.AreEqual("Test T1", m.cmbAreas.Text)
         Assert.AreEqual(0, m.lvSubluxationListingsSelected.Items.Count)
         Assert.Contains("1431", Ids(m.lvSubluxationListingsAvailable))
         Assert.IsFalse(Ids(m.lvSubluxationListingsAvailable).Contains("1433"))
@@ -310,7 +310,7 @@ Public Class ExamSetupTests
         Assert.AreEqual(1, Scalar("SELECT seq_no FROM subluxation_area_listings WHERE subluxation_area_id = 1431 AND subluxation_listing_id = 1432"))
         Assert.AreEqual(1, Scalar("SELECT COUNT(*) FROM subluxation_area_listings WHERE subluxation_area_id = 1431"))
         ' Switching the area shows that area's listings.
-        m.cmbAreas.Text = "h14 T2"
+        m.cmbAreas.Text = "Test T2"
         CollectionAssert.AreEqual({"1431"}, Ids(m.lvSubluxationListingsSelected))
         Assert.AreEqual("1432", m.txtSubluxationAreaId.Text)
         m.Close()
@@ -339,16 +339,16 @@ Public Class ExamSetupTests
 
     <Test>
     Public Sub ViewTestsListsAreasAndOpensTheirTests()
-        Scalar("INSERT INTO ortho_areas (ortho_area_id, description) VALUES (1441, 'h14 Jaw')")
-        Scalar("INSERT INTO ortho_areas_tests (ortho_area_test_id, ortho_area_id, sequence_no, description, status) VALUES (1442, 1441, 2, 'h14 Bite', 'InActive'), (1441, 1441, 1, 'h14 Open', 'Active')")
+        Scalar("INSERT INTO ortho_areas (ortho_area_id, description) VALUES (1441, 'Test Jaw')")
+        Scalar("INSERT INTO ortho_areas_tests (ortho_area_test_id, ortho_area_id, sequence_no, description, status) VALUES (1442, 1441, 2, 'Test Bite', 'InActive'), (1441, 1441, 1, 'Test Open', 'Active')")
         Dim v As ViewTests = OpenFromMenu(Of ViewTests)(TestHost.Main.miViewTests)
-        Assert.AreEqual("h14 Jaw", Row(v.lvOrthoAreas, 1441).SubItems(1).Text)
+        Assert.AreEqual("Test Jaw", Row(v.lvOrthoAreas, 1441).SubItems(1).Text)
         Dim order As List(Of String) = Ids(v.lvOrthoAreas)
         Assert.Less(order.IndexOf("1"), order.IndexOf("1441"))
         v.Close()
         Dim t As EditTests = OpenTests(1441)
-        Assert.AreEqual("h14 Jaw", t.SwLabelOrthoArea.Text)
-        CollectionAssert.AreEqual({"h14 Open", "h14 Bite"}, Column(t.fgEditTests, 2))
+        Assert.AreEqual("Test Jaw", t.SwLabelOrthoArea.Text)
+        CollectionAssert.AreEqual({"Test Open", "Test Bite"}, Column(t.fgEditTests, 2))
         Assert.AreEqual(True, t.fgEditTests(1, 3))
         Assert.AreNotEqual(True, t.fgEditTests(2, 3))
         t.Close()
@@ -364,18 +364,18 @@ Public Class ExamSetupTests
 
     <Test>
     Public Sub EditTestsReorderAndSaveActiveTicks()
-        Scalar("INSERT INTO ortho_areas (ortho_area_id, description) VALUES (1451, 'h14 Hip')")
-        Scalar("INSERT INTO ortho_areas_tests (ortho_area_test_id, ortho_area_id, sequence_no, description, status) VALUES (1451, 1451, 1, 'h14 Patrick', 'Active'), (1452, 1451, 2, 'h14 Thomas', 'Active'), (1453, 1451, 3, 'h14 Ober', 'InActive')")
+        Scalar("INSERT INTO ortho_areas (ortho_area_id, description) VALUES (1451, 'Test Hip')")
+        Scalar("INSERT INTO ortho_areas_tests (ortho_area_test_id, ortho_area_id, sequence_no, description, status) VALUES (1451, 1451, 1, 'Test Patrick', 'Active'), (1452, 1451, 2, 'Test Thomas', 'Active'), (1453, 1451, 3, 'Test Ober', 'InActive')")
         Dim t As EditTests = OpenTests(1451)
         Dim g As C1.Win.C1FlexGrid.C1FlexGrid = t.fgEditTests
         g.Row = 3
         t.btnUp.PerformClick()
-        CollectionAssert.AreEqual({"h14 Patrick", "h14 Ober", "h14 Thomas"}, Column(g, 2))
+        CollectionAssert.AreEqual({"Test Patrick", "Test Ober", "Test Thomas"}, Column(g, 2))
         Assert.AreEqual(2, Scalar("SELECT sequence_no FROM ortho_areas_tests WHERE ortho_area_test_id = 1453"))
         Assert.AreEqual(3, Scalar("SELECT sequence_no FROM ortho_areas_tests WHERE ortho_area_test_id = 1452"))
         Assert.AreEqual(2, g.Row)
         t.btnDown.PerformClick()
-        CollectionAssert.AreEqual({"h14 Patrick", "h14 Thomas", "h14 Ober"}, Column(g, 2))
+        CollectionAssert.AreEqual({"Test Patrick", "Test Thomas", "Test Ober"}, Column(g, 2))
         Assert.AreEqual(3, g.Row)
         ' The first row cannot move up; the last cannot move down.
         g.Row = 1

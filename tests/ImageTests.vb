@@ -111,10 +111,10 @@ Public Class ImageTests
         Dim edit As ImageDisciplineEdit = Newest(Of ImageDisciplineEdit)()
         Assert.AreEqual("2", edit.txtImageId.Text)
         Assert.AreEqual("Physical Therapy", edit.txtDescription.Text)
-        edit.txtDescription.Text = "Physical Therapy h9"
+        edit.txtDescription.Text = "Physical Therapy Test"
         edit.Save()
-        Assert.AreEqual("Physical Therapy h9", Scalar("select description from image_discipline where image_id = 2"))
-        Assert.That(Texts(list.lvImage, 1), Has.Member("Physical Therapy h9"))
+        Assert.AreEqual("Physical Therapy Test", Scalar("select description from image_discipline where image_id = 2"))
+        Assert.That(Texts(list.lvImage, 1), Has.Member("Physical Therapy Test"))
     End Sub
 
     <Test>
@@ -129,7 +129,7 @@ Public Class ImageTests
 
     <Test>
     Public Sub PickedImageFileIsSavedAsTheDisciplinesFile()
-        Dim file As String = IO.Path.Combine(IO.Path.GetTempPath(), "h9-spine.png")
+        Dim file As String = IO.Path.Combine(IO.Path.GetTempPath(), "test-spine.png")
         IO.File.WriteAllBytes(file, New Byte() {0})
         OpenDisciplines("Chiropractic").pbEdit.PerformClick()
         Dim edit As ImageDisciplineEdit = Newest(Of ImageDisciplineEdit)()
@@ -156,26 +156,26 @@ Public Class ImageTests
         areas.pbNew.PerformClick()
         Dim edit As ImageAreaEdit = Newest(Of ImageAreaEdit)()
         Assert.AreEqual("Add New Custom Complaint", edit.Text)
-        edit.txtDescription.Text = "h9 Left Wrist"
+        edit.txtDescription.Text = "Test Left Wrist"
         edit.txtToolTip.Text = "Wrist"
         edit.Save()
-        Dim id As Integer = CInt(Scalar("select image_areas_id from image_areas where description = 'h9 Left Wrist'"))
+        Dim id As Integer = CInt(Scalar("select image_areas_id from image_areas where description = 'Test Left Wrist'"))
         Assert.Less(id, 0)
         Assert.AreEqual("1", Scalar("select coordinates from image_areas where image_areas_id = @id", P("@id", id)))
         Assert.AreEqual(-1, Scalar("select selected_color from image_areas where image_areas_id = @id", P("@id", id)))
-        Dim row As ListViewItem = areas.lvImageArea.Items.Cast(Of ListViewItem)().Single(Function(i) i.SubItems(1).Text = "h9 Left Wrist")
+        Dim row As ListViewItem = areas.lvImageArea.Items.Cast(Of ListViewItem)().Single(Function(i) i.SubItems(1).Text = "Test Left Wrist")
         Assert.AreEqual(id.ToString, row.Text)
         Assert.AreEqual(Color.LightGray, row.BackColor)
     End Sub
 
     <Test>
     Public Sub EditAreaShowsColourAndSavesUserAreaAsInActive()
-        Scalar("insert into image_areas (image_id, image_areas_id, description, coordinates, selected_color, status) values (1, -9101, 'h9 Elbow', '1', @c, 'Active')", P("@c", Color.Red.ToArgb))
+        Scalar("insert into image_areas (image_id, image_areas_id, description, coordinates, selected_color, status) values (1, -9101, 'Test Elbow', '1', @c, 'Active')", P("@c", Color.Red.ToArgb))
         Dim areas As ImageArea = OpenAreas()
-        SelectRows(areas.lvImageArea, 1, "h9 Elbow")
+        SelectRows(areas.lvImageArea, 1, "Test Elbow")
         DoubleClick(areas.lvImageArea)
         Dim edit As ImageAreaEdit = Newest(Of ImageAreaEdit)()
-        Assert.AreEqual("h9 Elbow", edit.txtDescription.Text)
+        Assert.AreEqual("Test Elbow", edit.txtDescription.Text)
         Assert.AreEqual(Color.Red.ToArgb, edit.txtSelectedColor.BackColor.ToArgb)
         edit.txtToolTip.Text = "Elbow tip"
         edit.cmbStatus.SelectedValue = "InActive"
@@ -213,22 +213,22 @@ Public Class ImageTests
 
     <Test>
     Public Sub AreaTranslationIsSavedAndFlagged()
-        AddArea(9201, "h9 Ankle")
+        AddArea(9201, "Test Ankle")
         gEnableKioskLanguageSelect = True
         Dim areas As ImageArea = OpenAreas()
         Assert.IsTrue(areas.pbLanguage.Visible)
-        SelectRows(areas.lvImageArea, 1, "h9 Ankle")
+        SelectRows(areas.lvImageArea, 1, "Test Ankle")
         areas.pbLanguage.PerformClick()
         Dim langs As ImageAreaTranslations = Newest(Of ImageAreaTranslations)()
         Assert.AreEqual(New List(Of String) From {"N"}, Texts(langs.lvLanguages, 2))
         DoubleClick(langs.lvLanguages)
         Dim edit As ImageAreaEdit = Newest(Of ImageAreaEdit)()
         Assert.IsTrue(edit.txtTranslation.Visible)
-        Assert.AreEqual("h9 Ankle", edit.txtDescription.Text)
-        edit.txtTranslation.Text = "h9 Tobillo"
+        Assert.AreEqual("Test Ankle", edit.txtDescription.Text)
+        edit.txtTranslation.Text = "Test Tobillo"
         edit.Save()
-        Assert.AreEqual("h9 Tobillo", Scalar("select description from image_areas_translations where image_id = 1 and image_areas_id = 9201 and language_id = 2"))
-        Assert.AreEqual("h9 Ankle", Scalar("select description from image_areas where image_areas_id = 9201"))
+        Assert.AreEqual("Test Tobillo", Scalar("select description from image_areas_translations where image_id = 1 and image_areas_id = 9201 and language_id = 2"))
+        Assert.AreEqual("Test Ankle", Scalar("select description from image_areas where image_areas_id = 9201"))
         Assert.AreEqual(New List(Of String) From {"Y"}, Texts(langs.lvLanguages, 2))
     End Sub
 
@@ -238,9 +238,9 @@ Public Class ImageTests
 
     <Test>
     Public Sub NewAreaOptionTakesItsTypeAsNameAndIsListed()
-        AddArea(9301, "h9 Hand")
-        Dim options As ImageAreaOptions = OpenAreaOptions("h9 Hand")
-        Assert.AreEqual("h9 Hand", options.txtImageArea.Text)
+        AddArea(9301, "Test Hand")
+        Dim options As ImageAreaOptions = OpenAreaOptions("Test Hand")
+        Assert.AreEqual("Test Hand", options.txtImageArea.Text)
         options.pbNew.PerformClick()
         Dim edit As ImageAreaOptionsEdit = Newest(Of ImageAreaOptionsEdit)()
         edit.cmbOptionType.SelectedValue = "Severity"
@@ -253,8 +253,8 @@ Public Class ImageTests
 
     <Test>
     Public Sub AreaOptionWithoutNameOrTypeIsNotSaved()
-        AddArea(9302, "h9 Foot")
-        Dim options As ImageAreaOptions = OpenAreaOptions("h9 Foot")
+        AddArea(9302, "Test Foot")
+        Dim options As ImageAreaOptions = OpenAreaOptions("Test Foot")
         options.pbNew.PerformClick()
         Dim edit As ImageAreaOptionsEdit = Newest(Of ImageAreaOptionsEdit)()
         edit.cmbOptionType.SelectedIndex = -1
@@ -265,28 +265,28 @@ Public Class ImageTests
 
     <Test>
     Public Sub EditAreaOptionSavesName()
-        AddArea(9303, "h9 Thumb")
-        AddOption(9303, 93031, "h9 Thumb pain", "Symptom")
-        Dim options As ImageAreaOptions = OpenAreaOptions("h9 Thumb")
+        AddArea(9303, "Test Thumb")
+        AddOption(9303, 93031, "Test Thumb pain", "Symptom")
+        Dim options As ImageAreaOptions = OpenAreaOptions("Test Thumb")
         DoubleClick(options.lvAreaOptions)
         Dim edit As ImageAreaOptionsEdit = Newest(Of ImageAreaOptionsEdit)()
-        Assert.AreEqual("h9 Thumb pain", edit.txtDescription.Text)
-        edit.txtDescription.Text = "h9 Thumb ache"
+        Assert.AreEqual("Test Thumb pain", edit.txtDescription.Text)
+        edit.txtDescription.Text = "Test Thumb ache"
         edit.Save()
-        Assert.AreEqual("h9 Thumb ache", Scalar("select description from image_areas_options where option_id = 93031"))
-        Assert.AreEqual(New List(Of String) From {"h9 Thumb ache"}, Texts(options.lvAreaOptions, 1))
+        Assert.AreEqual("Test Thumb ache", Scalar("select description from image_areas_options where option_id = 93031"))
+        Assert.AreEqual(New List(Of String) From {"Test Thumb ache"}, Texts(options.lvAreaOptions, 1))
     End Sub
 
     <Test>
     Public Sub OptionTypesAreMappedOrderedAndUnmapped()
-        AddArea(9401, "h9 Calf")
-        AddOption(9401, 94011, "h9 Calf quality", "Quality")
-        AddOption(9401, 94012, "h9 Calf symptom", "Symptom")
-        Dim options As ImageAreaOptions = OpenAreaOptions("h9 Calf")
-        SelectRows(options.lvAreaOptions, 1, "h9 Calf symptom")
+        AddArea(9401, "Test Calf")
+        AddOption(9401, 94011, "Test Calf quality", "Quality")
+        AddOption(9401, 94012, "Test Calf symptom", "Symptom")
+        Dim options As ImageAreaOptions = OpenAreaOptions("Test Calf")
+        SelectRows(options.lvAreaOptions, 1, "Test Calf symptom")
         options.pbAreaOptions.PerformClick()
         Dim types As ImageAreaOptionTypes = Newest(Of ImageAreaOptionTypes)()
-        Assert.AreEqual("h9 Calf symptom", types.cmbOptions.Text)
+        Assert.AreEqual("Test Calf symptom", types.cmbOptions.Text)
         Assert.AreEqual(New List(Of String) From {"Numbness", "Pain", "Stiffness"}, Texts(types.lvOptionTypesAvailable, 1))
         ' Map all three: sequence 1, 2, 3 in list order.
         SelectRows(types.lvOptionTypesAvailable, 1, "Numbness", "Pain", "Stiffness")
@@ -308,7 +308,7 @@ Public Class ImageTests
         Assert.AreEqual(0, Scalar("select count(*) from image_areas_options_types where option_id = 94012 and option_type_id = 5"))
         Assert.AreEqual(New List(Of String) From {"Stiffness"}, Texts(types.lvOptionTypesAvailable, 1))
         ' Switching option lists that option's types.
-        types.cmbOptions.SelectedIndex = types.cmbOptions.Items.IndexOf("h9 Calf quality")
+        types.cmbOptions.SelectedIndex = types.cmbOptions.Items.IndexOf("Test Calf quality")
         Assert.AreEqual(0, types.lvOptionTypesSelected.Items.Count)
         Assert.AreEqual(New List(Of String) From {"Burning", "Dull", "Sharp"}, Texts(types.lvOptionTypesAvailable, 1))
     End Sub
@@ -324,14 +324,14 @@ Public Class ImageTests
         list.pbNew.PerformClick()
         Dim edit As ImageOptionTypesEdit = Newest(Of ImageOptionTypesEdit)()
         edit.cmbOptions.SelectedValue = "Severity"
-        edit.txtDescription.Text = "h9 Extreme"
+        edit.txtDescription.Text = "Test Extreme"
         edit.txtPrint1.Text = "extreme"
         edit.txtPrint2.Text = "extreme in severity"
         edit.txtPrint3.Text = "extreme"
         edit.Save()
-        Assert.AreEqual("Severity", Scalar("select option_type from image_option_types where description = 'h9 Extreme'"))
-        Assert.Greater(CInt(Scalar("select option_type_id from image_option_types where description = 'h9 Extreme'")), 17)
-        Assert.That(Texts(list.lvOptionTypes, 2), Has.Member("h9 Extreme"))
+        Assert.AreEqual("Severity", Scalar("select option_type from image_option_types where description = 'Test Extreme'"))
+        Assert.Greater(CInt(Scalar("select option_type_id from image_option_types where description = 'Test Extreme'")), 17)
+        Assert.That(Texts(list.lvOptionTypes, 2), Has.Member("Test Extreme"))
     End Sub
 
     <Test>
@@ -339,10 +339,10 @@ Public Class ImageTests
         OpenOptionTypes().pbNew.PerformClick()
         Dim edit As ImageOptionTypesEdit = Newest(Of ImageOptionTypesEdit)()
         edit.cmbOptions.SelectedValue = "Severity"
-        edit.txtDescription.Text = "h9 Unprinted"
+        edit.txtDescription.Text = "Test Unprinted"
         Dim shown As List(Of String) = Answering(DialogResult.OK, Sub() edit.Save())
         Assert.That(shown.Single(), Does.Contain("Print 1").And.Contain("Print 2").And.Contain("Print 3"))
-        Assert.AreEqual(0, Scalar("select count(*) from image_option_types where description = 'h9 Unprinted'"))
+        Assert.AreEqual(0, Scalar("select count(*) from image_option_types where description = 'Test Unprinted'"))
     End Sub
 
     <Test>
@@ -371,17 +371,17 @@ Public Class ImageTests
         Dim edit As ImageOptionTypesEdit = Newest(Of ImageOptionTypesEdit)()
         Assert.IsFalse(edit.txtPrint1.Visible)
         Assert.AreEqual("Radiation", edit.cmbOptions.Text)
-        edit.txtTranslation.Text = "h9 sin irradiacion"
+        edit.txtTranslation.Text = "Test sin irradiacion"
         edit.Save()
-        Assert.AreEqual("h9 sin irradiacion", Scalar("select description from image_option_translations where option_type_id = 17 and language_id = 2"))
+        Assert.AreEqual("Test sin irradiacion", Scalar("select description from image_option_translations where option_type_id = 17 and language_id = 2"))
         Assert.AreEqual(New List(Of String) From {"Y"}, Texts(langs.lvLanguages, 2))
     End Sub
 
     <Test>
     Public Sub CopyToLinksSelectedTypesToAreasThatHaveAnOptionOfTheirType()
-        AddArea(9501, "h9 Copy has")
-        AddArea(9502, "h9 Copy lacks")
-        AddOption(9501, 95011, "h9 Copy quality", "Quality")
+        AddArea(9501, "Test Copy has")
+        AddArea(9502, "Test Copy lacks")
+        AddOption(9501, 95011, "Test Copy quality", "Quality")
         AddLink(95011, 9, 1)
         Dim list As ImageOptionTypes = OpenOptionTypes()
         SelectRows(list.lvOptionTypes, 2, "Sharp", "Dull")
@@ -390,7 +390,7 @@ Public Class ImageTests
         Assert.AreEqual("Chiropractic", areas.txtDiscipline.Text)
         Assert.IsTrue(areas.pbCopy.Visible)
         Assert.IsFalse(areas.pbEdit.Visible)
-        SelectRows(areas.lvImageArea, 1, "h9 Copy lacks", "h9 Copy has")
+        SelectRows(areas.lvImageArea, 1, "Test Copy lacks", "Test Copy has")
         Dim shown As List(Of String) = Answering(DialogResult.OK, Sub() areas.pbCopy.PerformClick())
         Assert.IsEmpty(shown)
         ' Dull (8) comes before Sharp (7) in the list, so it is linked first.
@@ -405,19 +405,19 @@ Public Class ImageTests
 
     <Test>
     Public Sub CopyAreaOptionsCopiesOptionsWithTheirTypes()
-        AddArea(9601, "h9 From area")
-        AddArea(9602, "h9 To area")
-        AddOption(9601, 96011, "h9 Burn", "Quality")
+        AddArea(9601, "Test From area")
+        AddArea(9602, "Test To area")
+        AddOption(9601, 96011, "Test Burn", "Quality")
         AddLink(96011, 9, 1)
         AddLink(96011, 7, 2)
         Dim f As ImageAreaOptionCopy = OpenFromMenu(Of ImageAreaOptionCopy)(TestHost.Main.miImageAreaOptionCopy)
-        Assert.That(f.cmbFrom.Items, Has.Member("Left - h9 From area").And.Member("Center - Head"))
+        Assert.That(f.cmbFrom.Items, Has.Member("Left - Test From area").And.Member("Center - Head"))
         Assert.AreEqual(f.cmbFrom.Items.Count, f.cmbTo.Items.Count)
-        f.cmbFrom.SelectedIndex = f.cmbFrom.Items.IndexOf("Left - h9 From area")
-        f.cmbTo.SelectedIndex = f.cmbTo.Items.IndexOf("Left - h9 To area")
+        f.cmbFrom.SelectedIndex = f.cmbFrom.Items.IndexOf("Left - Test From area")
+        f.cmbTo.SelectedIndex = f.cmbTo.Items.IndexOf("Left - Test To area")
         Dim shown As List(Of String) = Answering(DialogResult.OK, Sub() f.pbCopy.PerformClick())
         Assert.AreEqual(New List(Of String) From {"1 option(s) copied."}, shown)
-        Dim newId As Integer = CInt(Scalar("select option_id from image_areas_options where image_id = 1 and image_areas_id = 9602 and description = 'h9 Burn' and option_type = 'Quality'"))
+        Dim newId As Integer = CInt(Scalar("select option_id from image_areas_options where image_id = 1 and image_areas_id = 9602 and description = 'Test Burn' and option_type = 'Quality'"))
         Assert.AreNotEqual(96011, newId)
         Assert.AreEqual(1, Scalar("select sequence_no from image_areas_options_types where option_id = @o and option_type_id = 9", P("@o", newId)))
         Assert.AreEqual(2, Scalar("select sequence_no from image_areas_options_types where option_id = @o and option_type_id = 7", P("@o", newId)))

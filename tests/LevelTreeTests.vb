@@ -68,25 +68,25 @@ Public Class LevelTreeTests
 
     <Test>
     Public Sub DuressTreeShowsTypeLevelsAndItems()
-        SeedDuress(8100, "h8 Lifting")
-        Exec("insert into duress_loss_levels (duress_loss_item_id, duress_loss_type_id, description, status, sequence_no) values (8110, 2, 'h8 Hobbies', 'Active', 1)")
+        SeedDuress(8100, "Test Lifting")
+        Exec("insert into duress_loss_levels (duress_loss_item_id, duress_loss_type_id, description, status, sequence_no) values (8110, 2, 'Test Hobbies', 'Active', 1)")
         Dim f As DuressLevels = OpenDuress(1)
         Dim g As C1FlexGrid = f.fgDuressLevels
         Assert.AreEqual("Duties Under Duress", f.Text)
         Assert.AreEqual("Duties Under Duress", g(1, 0))
-        Dim r As Integer = RowOf(g, "h8 Lifting")
+        Dim r As Integer = RowOf(g, "Test Lifting")
         Assert.AreEqual(1, g.Rows(r).Node.Level)
         Assert.IsTrue(g.Rows(r).Node.Collapsed)
-        Assert.AreEqual("h8 Lifting A", g(r + 1, 0))
-        Assert.AreEqual("h8 Lifting B", g(r + 2, 0))
+        Assert.AreEqual("Test Lifting A", g(r + 1, 0))
+        Assert.AreEqual("Test Lifting B", g(r + 2, 0))
         Assert.AreEqual(2, g.Rows(r + 2).Node.Level)
         Assert.AreEqual(8102, Data(g, r + 2).ItemLevelId)
-        Assert.AreEqual(-1, RowOf(g, "h8 Hobbies"))
+        Assert.AreEqual(-1, RowOf(g, "Test Hobbies"))
         f.Close()
 
         f = OpenDuress(2)
         Assert.AreEqual("Loss Of Enjoyment", f.fgDuressLevels(1, 0))
-        Assert.Greater(RowOf(f.fgDuressLevels, "h8 Hobbies"), 1)
+        Assert.Greater(RowOf(f.fgDuressLevels, "Test Hobbies"), 1)
         f.Close()
     End Sub
 
@@ -98,45 +98,45 @@ Public Class LevelTreeTests
         Assert.AreEqual("Add New Level", edit.Text)
         Assert.AreEqual("Duties Under Duress", edit.txtDuressLevelDescription.Text)
         Assert.AreEqual("Active", edit.cmbStatus.Text)
-        edit.txtDescription.Text = "h8 Reaching"
+        edit.txtDescription.Text = "Test Reaching"
         edit.Save()
-        Assert.AreEqual(1L, CLng(Scalar("select count(*) from duress_loss_levels where description = 'h8 Reaching' and duress_loss_type_id = 1 and status = 'Active' and sequence_no > 0")))
-        Dim r As Integer = RowOf(f.fgDuressLevels, "h8 Reaching")
+        Assert.AreEqual(1L, CLng(Scalar("select count(*) from duress_loss_levels where description = 'Test Reaching' and duress_loss_type_id = 1 and status = 'Active' and sequence_no > 0")))
+        Dim r As Integer = RowOf(f.fgDuressLevels, "Test Reaching")
         Assert.AreEqual(r, f.fgDuressLevels.Row)
-        Assert.AreEqual(CInt(Scalar("select duress_loss_item_id from duress_loss_levels where description = 'h8 Reaching'")), Data(f.fgDuressLevels, r).LevelId)
+        Assert.AreEqual(CInt(Scalar("select duress_loss_item_id from duress_loss_levels where description = 'Test Reaching'")), Data(f.fgDuressLevels, r).LevelId)
         edit.Close()
         f.Close()
     End Sub
 
     <Test>
     Public Sub DuressNewItemOnLevelSavesItemAndKeepsLevelOpen()
-        SeedDuress(8200, "h8 Driving")
+        SeedDuress(8200, "Test Driving")
         Dim f As DuressLevels = OpenDuress(1)
         Dim g As C1FlexGrid = f.fgDuressLevels
-        g.Rows(RowOf(g, "h8 Driving")).Node.Collapsed = False
-        ClickOn(g, "h8 Driving", f.pbNew)
+        g.Rows(RowOf(g, "Test Driving")).Node.Collapsed = False
+        ClickOn(g, "Test Driving", f.pbNew)
         Dim edit As DuressItemsEdit = Newest(Of DuressItemsEdit)()
         Assert.AreEqual("Add New Item", edit.Text)
         Assert.AreEqual("Duties Under Duress", edit.txtTypeDescription.Text)
-        Assert.AreEqual("h8 Driving", edit.txtLevelDescription.Text)
+        Assert.AreEqual("Test Driving", edit.txtLevelDescription.Text)
         Assert.AreEqual("Active", edit.cmbStatus.Text)
-        edit.txtDescription.Text = "h8 Driving C"
+        edit.txtDescription.Text = "Test Driving C"
         edit.Save()
-        Dim id As Integer = CInt(Scalar("select duress_loss_item_id from duress_loss_items where duress_loss_level_id = 8200 and description = 'h8 Driving C' and status = 'Active'"))
+        Dim id As Integer = CInt(Scalar("select duress_loss_item_id from duress_loss_items where duress_loss_level_id = 8200 and description = 'Test Driving C' and status = 'Active'"))
         Assert.Greater(CInt(Scalar("select sequence_no from duress_loss_items where duress_loss_item_id = " & id)), 0)
-        Dim r As Integer = RowOf(g, "h8 Driving C")
+        Dim r As Integer = RowOf(g, "Test Driving C")
         Assert.AreEqual(r, g.Row)
         Assert.AreEqual(id, Data(g, r).ItemLevelId)
-        Assert.IsFalse(g.Rows(RowOf(g, "h8 Driving")).Node.Collapsed)
+        Assert.IsFalse(g.Rows(RowOf(g, "Test Driving")).Node.Collapsed)
         edit.Close()
         f.Close()
     End Sub
 
     <Test>
     Public Sub DuressItemWithoutDescriptionIsNotSaved()
-        SeedDuress(8300, "h8 Sitting")
+        SeedDuress(8300, "Test Sitting")
         Dim f As DuressLevels = OpenDuress(1)
-        ClickOn(f.fgDuressLevels, "h8 Sitting A", f.pbNew)
+        ClickOn(f.fgDuressLevels, "Test Sitting A", f.pbNew)
         Dim edit As DuressItemsEdit = Newest(Of DuressItemsEdit)()
         Assert.AreEqual("8300", edit.txtLevelId.Text)
         Dim shown As List(Of String) = Answering(DialogResult.OK, Sub() edit.Save())
@@ -148,86 +148,86 @@ Public Class LevelTreeTests
 
     <Test>
     Public Sub DuressEditOpensLevelOrItemAndSavesChange()
-        SeedDuress(8400, "h8 Walking")
+        SeedDuress(8400, "Test Walking")
         Dim f As DuressLevels = OpenDuress(1)
-        ClickOn(f.fgDuressLevels, "h8 Walking", f.pbEdit)
+        ClickOn(f.fgDuressLevels, "Test Walking", f.pbEdit)
         Dim level As DuressLevelsEdit = Newest(Of DuressLevelsEdit)()
-        Assert.AreEqual("h8 Walking", level.txtDescription.Text)
+        Assert.AreEqual("Test Walking", level.txtDescription.Text)
         Assert.AreEqual("Edit Existing Level ", level.Text)
         level.Close()
 
-        ClickOn(f.fgDuressLevels, "h8 Walking B", f.pbEdit)
+        ClickOn(f.fgDuressLevels, "Test Walking B", f.pbEdit)
         Dim edit As DuressItemsEdit = Newest(Of DuressItemsEdit)()
         Assert.AreEqual("Edit Existing Item", edit.Text)
-        Assert.AreEqual("h8 Walking B", edit.txtDescription.Text)
-        edit.txtDescription.Text = "h8 Walking uphill"
+        Assert.AreEqual("Test Walking B", edit.txtDescription.Text)
+        edit.txtDescription.Text = "Test Walking uphill"
         edit.Save()
-        Assert.AreEqual("h8 Walking uphill", Scalar("select description from duress_loss_items where duress_loss_item_id = 8402"))
-        Assert.AreEqual(RowOf(f.fgDuressLevels, "h8 Walking uphill"), f.fgDuressLevels.Row)
+        Assert.AreEqual("Test Walking uphill", Scalar("select description from duress_loss_items where duress_loss_item_id = 8402"))
+        Assert.AreEqual(RowOf(f.fgDuressLevels, "Test Walking uphill"), f.fgDuressLevels.Row)
         edit.Close()
         f.Close()
     End Sub
 
     <Test>
     Public Sub DuressUpAndDownSwapSiblingSequence()
-        SeedDuress(8500, "h8 Bending")
+        SeedDuress(8500, "Test Bending")
         Dim f As DuressLevels = OpenDuress(1)
         Dim g As C1FlexGrid = f.fgDuressLevels
-        ClickOn(g, "h8 Bending B", f.btnUp)
+        ClickOn(g, "Test Bending B", f.btnUp)
         Assert.AreEqual(1, CInt(Scalar("select sequence_no from duress_loss_items where duress_loss_item_id = 8502")))
         Assert.AreEqual(2, CInt(Scalar("select sequence_no from duress_loss_items where duress_loss_item_id = 8501")))
-        Assert.AreEqual(RowOf(g, "h8 Bending B") + 1, RowOf(g, "h8 Bending A"))
-        Assert.AreEqual(RowOf(g, "h8 Bending B"), g.Row)
+        Assert.AreEqual(RowOf(g, "Test Bending B") + 1, RowOf(g, "Test Bending A"))
+        Assert.AreEqual(RowOf(g, "Test Bending B"), g.Row)
         ' The first child has no sibling above: nothing changes.
         f.btnUp.PerformClick()
         Assert.AreEqual(1, CInt(Scalar("select sequence_no from duress_loss_items where duress_loss_item_id = 8502")))
         f.btnDown.PerformClick()
         Assert.AreEqual(2, CInt(Scalar("select sequence_no from duress_loss_items where duress_loss_item_id = 8502")))
-        Assert.AreEqual(RowOf(g, "h8 Bending A") + 1, RowOf(g, "h8 Bending B"))
+        Assert.AreEqual(RowOf(g, "Test Bending A") + 1, RowOf(g, "Test Bending B"))
         f.Close()
     End Sub
 
     <Test>
     Public Sub DuressRemoveLevelDeletesItsItems()
-        SeedDuress(8600, "h8 Kneeling")
+        SeedDuress(8600, "Test Kneeling")
         Dim f As DuressLevels = OpenDuress(1)
-        ClickOn(f.fgDuressLevels, "h8 Kneeling", f.pbRemove)
+        ClickOn(f.fgDuressLevels, "Test Kneeling", f.pbRemove)
         Assert.AreEqual(0L, CLng(Scalar("select count(*) from duress_loss_levels where duress_loss_item_id = 8600")))
         Assert.AreEqual(0L, CLng(Scalar("select count(*) from duress_loss_items where duress_loss_level_id = 8600")))
-        Assert.AreEqual(-1, RowOf(f.fgDuressLevels, "h8 Kneeling A"))
+        Assert.AreEqual(-1, RowOf(f.fgDuressLevels, "Test Kneeling A"))
         f.Close()
     End Sub
 
     <Test>
     Public Sub DuressRemoveRefusedWhenItemInUse()
-        SeedDuress(8700, "h8 Typing")
+        SeedDuress(8700, "Test Typing")
         Exec("insert into phys_exam_loss_enjoyment (duress_loss_item_id) values (8702)")
         Dim f As DuressLevels = OpenDuress(1)
-        Dim shown As List(Of String) = Answering(DialogResult.OK, Sub() ClickOn(f.fgDuressLevels, "h8 Typing", f.pbRemove))
+        Dim shown As List(Of String) = Answering(DialogResult.OK, Sub() ClickOn(f.fgDuressLevels, "Test Typing", f.pbRemove))
         StringAssert.Contains("already in use", shown.Single())
-        CollectionAssert.AreEqual({"You can not remove an item that is already in use."}, Answering(DialogResult.OK, Sub() ClickOn(f.fgDuressLevels, "h8 Typing B", f.pbRemove)))
+        CollectionAssert.AreEqual({"You can not remove an item that is already in use."}, Answering(DialogResult.OK, Sub() ClickOn(f.fgDuressLevels, "Test Typing B", f.pbRemove)))
         Assert.AreEqual(1L, CLng(Scalar("select count(*) from duress_loss_levels where duress_loss_item_id = 8700")))
         Assert.AreEqual(2L, CLng(Scalar("select count(*) from duress_loss_items where duress_loss_level_id = 8700")))
         ' The item that is not used goes.
-        ClickOn(f.fgDuressLevels, "h8 Typing A", f.pbRemove)
+        ClickOn(f.fgDuressLevels, "Test Typing A", f.pbRemove)
         Assert.AreEqual(1L, CLng(Scalar("select count(*) from duress_loss_items where duress_loss_level_id = 8700")))
         f.Close()
     End Sub
 
     <Test>
     Public Sub DuressRightClickTargetsRowForMenu()
-        SeedDuress(8800, "h8 Pushing")
+        SeedDuress(8800, "Test Pushing")
         Dim f As DuressLevels = OpenDuress(1)
         Dim g As C1FlexGrid = f.fgDuressLevels
-        g.Rows(RowOf(g, "h8 Pushing")).Node.Collapsed = False
+        g.Rows(RowOf(g, "Test Pushing")).Node.Collapsed = False
         g.Row = 1
-        RightClick(g, "h8 Pushing A")
-        Assert.AreEqual(RowOf(g, "h8 Pushing A"), g.Row)
+        RightClick(g, "Test Pushing A")
+        Assert.AreEqual(RowOf(g, "Test Pushing A"), g.Row)
         Assert.AreSame(f.ContextMenu1, g.ContextMenu)
         f.miEdit.PerformClick()
-        Assert.AreEqual("h8 Pushing A", Newest(Of DuressItemsEdit)().txtDescription.Text)
+        Assert.AreEqual("Test Pushing A", Newest(Of DuressItemsEdit)().txtDescription.Text)
         Newest(Of DuressItemsEdit)().Close()
-        RightClick(g, "h8 Pushing")
+        RightClick(g, "Test Pushing")
         f.miAddItem.PerformClick()
         Assert.AreEqual("8800", Newest(Of DuressItemsEdit)().txtLevelId.Text)
         Newest(Of DuressItemsEdit)().Close()
@@ -240,13 +240,13 @@ Public Class LevelTreeTests
 
     <Test>
     Public Sub FunctionalTreeShowsLevelsSubLevelsAndItems()
-        SeedFunctional(9100, "h8 Mobility")
+        SeedFunctional(9100, "Test Mobility")
         Dim f As FunctionalLevels = OpenFunctional()
         Dim g As C1FlexGrid = f.fgFunctionalLevels
         Assert.AreEqual("Functional Levels", g(1, 0))
-        Dim r As Integer = RowOf(g, "h8 Mobility")
+        Dim r As Integer = RowOf(g, "Test Mobility")
         Assert.AreEqual({1, 2, 3, 3}, Enumerable.Range(r, 4).Select(Function(i) g.Rows(i).Node.Level).ToArray())
-        Assert.AreEqual({"h8 Mobility S", "h8 Mobility A", "h8 Mobility B"}, Enumerable.Range(r + 1, 3).Select(Function(i) CStr(g(i, 0))).ToArray())
+        Assert.AreEqual({"Test Mobility S", "Test Mobility A", "Test Mobility B"}, Enumerable.Range(r + 1, 3).Select(Function(i) CStr(g(i, 0))).ToArray())
         Dim d As NodeData = Data(g, r + 3)
         Assert.AreEqual({9100, 9101, 9103}, {d.LevelId, d.SubLevelId, d.ItemLevelId})
         Assert.IsTrue(g.Rows(r).Node.Collapsed)
@@ -261,43 +261,43 @@ Public Class LevelTreeTests
         Dim level As FunctionalLevelsEdit = Newest(Of FunctionalLevelsEdit)()
         Assert.AreEqual("Add New Functional Level", level.Text)
         Assert.AreEqual("Active", level.cmbStatus.Text)
-        level.txtDescription.Text = "h8 Self care"
+        level.txtDescription.Text = "Test Self care"
         level.Save()
         level.Close()
-        Dim levelId As Integer = CInt(Scalar("select functional_level_id from functional_levels where description = 'h8 Self care' and status = 'Active' and sequence_no > 0"))
-        Assert.AreEqual(RowOf(g, "h8 Self care"), g.Row)
+        Dim levelId As Integer = CInt(Scalar("select functional_level_id from functional_levels where description = 'Test Self care' and status = 'Active' and sequence_no > 0"))
+        Assert.AreEqual(RowOf(g, "Test Self care"), g.Row)
 
-        ClickOn(g, "h8 Self care", f.pbNew)
+        ClickOn(g, "Test Self care", f.pbNew)
         Dim subLevel As FunctionalSubLevelsEdit = Newest(Of FunctionalSubLevelsEdit)()
         Assert.AreEqual("Add New Functional Sub Level", subLevel.Text)
-        Assert.AreEqual("h8 Self care", subLevel.txtFunctionalLevelDescription.Text)
-        subLevel.txtDescription.Text = "h8 Dressing"
+        Assert.AreEqual("Test Self care", subLevel.txtFunctionalLevelDescription.Text)
+        subLevel.txtDescription.Text = "Test Dressing"
         subLevel.Save()
         subLevel.Close()
-        Dim subId As Integer = CInt(Scalar("select functional_sub_level_id from functional_sub_levels where functional_level_id = " & levelId & " and description = 'h8 Dressing'"))
+        Dim subId As Integer = CInt(Scalar("select functional_sub_level_id from functional_sub_levels where functional_level_id = " & levelId & " and description = 'Test Dressing'"))
         Assert.AreEqual(subId, Data(g, g.Row).SubLevelId)
 
-        ClickOn(g, "h8 Dressing", f.pbNew)
+        ClickOn(g, "Test Dressing", f.pbNew)
         Dim item As FunctionalItemsEdit = Newest(Of FunctionalItemsEdit)()
         Assert.AreEqual("Add New Functional Item", item.Text)
-        Assert.AreEqual("h8 Self care", item.txtFunctionalLevelDescription.Text)
-        Assert.AreEqual("h8 Dressing", item.txtFunctionSubLevelDescription.Text)
+        Assert.AreEqual("Test Self care", item.txtFunctionalLevelDescription.Text)
+        Assert.AreEqual("Test Dressing", item.txtFunctionSubLevelDescription.Text)
         Assert.AreEqual("Active", item.cmbStatus.Text)
-        item.txtDescription.Text = "h8 Buttons"
+        item.txtDescription.Text = "Test Buttons"
         item.Save()
         item.Close()
-        Dim itemId As Integer = CInt(Scalar("select functional_item_id from functional_items where functional_level_id = " & levelId & " and functional_sub_level_id = " & subId & " and description = 'h8 Buttons' and status = 'Active'"))
+        Dim itemId As Integer = CInt(Scalar("select functional_item_id from functional_items where functional_level_id = " & levelId & " and functional_sub_level_id = " & subId & " and description = 'Test Buttons' and status = 'Active'"))
         Dim d As NodeData = Data(g, g.Row)
         Assert.AreEqual({levelId, subId, itemId}, {d.LevelId, d.SubLevelId, d.ItemLevelId})
-        Assert.AreEqual("h8 Buttons", g(g.Row, 0))
+        Assert.AreEqual("Test Buttons", g(g.Row, 0))
         f.Close()
     End Sub
 
     <Test>
     Public Sub FunctionalItemWithoutDescriptionIsNotSaved()
-        SeedFunctional(9200, "h8 Lifting")
+        SeedFunctional(9200, "Test Lifting")
         Dim f As FunctionalLevels = OpenFunctional()
-        ClickOn(f.fgFunctionalLevels, "h8 Lifting A", f.pbNew)
+        ClickOn(f.fgFunctionalLevels, "Test Lifting A", f.pbNew)
         Dim item As FunctionalItemsEdit = Newest(Of FunctionalItemsEdit)()
         Assert.AreEqual("9201", item.txtFunctionalSubLevelId.Text)
         Dim shown As List(Of String) = Answering(DialogResult.OK, Sub() item.Save())
@@ -309,71 +309,71 @@ Public Class LevelTreeTests
 
     <Test>
     Public Sub FunctionalEditOpensTheFormOfEachDepth()
-        SeedFunctional(9300, "h8 Household")
+        SeedFunctional(9300, "Test Household")
         Dim f As FunctionalLevels = OpenFunctional()
         Dim g As C1FlexGrid = f.fgFunctionalLevels
-        ClickOn(g, "h8 Household", f.pbEdit)
+        ClickOn(g, "Test Household", f.pbEdit)
         Dim level As FunctionalLevelsEdit = Newest(Of FunctionalLevelsEdit)()
-        Assert.AreEqual("h8 Household", level.txtDescription.Text)
-        level.txtDescription.Text = "h8 Housework"
+        Assert.AreEqual("Test Household", level.txtDescription.Text)
+        level.txtDescription.Text = "Test Housework"
         level.Save()
         level.Close()
-        Assert.AreEqual("h8 Housework", Scalar("select description from functional_levels where functional_level_id = 9300"))
+        Assert.AreEqual("Test Housework", Scalar("select description from functional_levels where functional_level_id = 9300"))
 
-        ClickOn(g, "h8 Household S", f.pbEdit)
+        ClickOn(g, "Test Household S", f.pbEdit)
         Dim subLevel As FunctionalSubLevelsEdit = Newest(Of FunctionalSubLevelsEdit)()
         Assert.AreEqual("Edit Existing Functional Sub Level ", subLevel.Text)
-        Assert.AreEqual("h8 Household S", subLevel.txtDescription.Text)
+        Assert.AreEqual("Test Household S", subLevel.txtDescription.Text)
         subLevel.Close()
 
-        ClickOn(g, "h8 Household B", f.pbEdit)
+        ClickOn(g, "Test Household B", f.pbEdit)
         Dim item As FunctionalItemsEdit = Newest(Of FunctionalItemsEdit)()
         Assert.AreEqual("Edit Existing Functional Item", item.Text)
-        item.txtDescription.Text = "h8 Vacuuming"
+        item.txtDescription.Text = "Test Vacuuming"
         item.Save()
         item.Close()
-        Assert.AreEqual("h8 Vacuuming", Scalar("select description from functional_items where functional_item_id = 9303"))
-        Assert.AreEqual(RowOf(g, "h8 Vacuuming"), g.Row)
+        Assert.AreEqual("Test Vacuuming", Scalar("select description from functional_items where functional_item_id = 9303"))
+        Assert.AreEqual(RowOf(g, "Test Vacuuming"), g.Row)
         f.Close()
     End Sub
 
     <Test>
     Public Sub FunctionalUpSwapsSiblingSequenceAndKeepsOpenRows()
-        SeedFunctional(9400, "h8 Sleep")
-        Exec("insert into functional_sub_levels (functional_sub_level_id, functional_level_id, description, status, sequence_no) values (9409, 9400, 'h8 Sleep T', 'Active', 2)")
+        SeedFunctional(9400, "Test Sleep")
+        Exec("insert into functional_sub_levels (functional_sub_level_id, functional_level_id, description, status, sequence_no) values (9409, 9400, 'Test Sleep T', 'Active', 2)")
         Dim f As FunctionalLevels = OpenFunctional()
         Dim g As C1FlexGrid = f.fgFunctionalLevels
-        g.Rows(RowOf(g, "h8 Sleep")).Node.Collapsed = False
-        g.Rows(RowOf(g, "h8 Sleep S")).Node.Collapsed = False
-        ClickOn(g, "h8 Sleep T", f.btnUp)
+        g.Rows(RowOf(g, "Test Sleep")).Node.Collapsed = False
+        g.Rows(RowOf(g, "Test Sleep S")).Node.Collapsed = False
+        ClickOn(g, "Test Sleep T", f.btnUp)
         Assert.AreEqual(1, CInt(Scalar("select sequence_no from functional_sub_levels where functional_sub_level_id = 9409")))
         Assert.AreEqual(2, CInt(Scalar("select sequence_no from functional_sub_levels where functional_sub_level_id = 9401")))
-        Assert.AreEqual(RowOf(g, "h8 Sleep") + 1, RowOf(g, "h8 Sleep T"))
-        Assert.AreEqual(RowOf(g, "h8 Sleep T"), g.Row)
-        Assert.IsFalse(g.Rows(RowOf(g, "h8 Sleep S")).Node.Collapsed)
-        ClickOn(g, "h8 Sleep A", f.btnDown)
+        Assert.AreEqual(RowOf(g, "Test Sleep") + 1, RowOf(g, "Test Sleep T"))
+        Assert.AreEqual(RowOf(g, "Test Sleep T"), g.Row)
+        Assert.IsFalse(g.Rows(RowOf(g, "Test Sleep S")).Node.Collapsed)
+        ClickOn(g, "Test Sleep A", f.btnDown)
         Assert.AreEqual(2, CInt(Scalar("select sequence_no from functional_items where functional_item_id = 9402")))
-        Assert.AreEqual(RowOf(g, "h8 Sleep B") + 1, RowOf(g, "h8 Sleep A"))
+        Assert.AreEqual(RowOf(g, "Test Sleep B") + 1, RowOf(g, "Test Sleep A"))
         f.Close()
     End Sub
 
     <Test>
     Public Sub FunctionalRemoveDeletesSubtreeUnlessInUse()
-        SeedFunctional(9500, "h8 Stairs")
-        SeedFunctional(9510, "h8 Ladders")
+        SeedFunctional(9500, "Test Stairs")
+        SeedFunctional(9510, "Test Ladders")
         Exec("insert into phys_exam_function_prior (functional_item_id) values (9513)")
         Dim f As FunctionalLevels = OpenFunctional()
         Dim g As C1FlexGrid = f.fgFunctionalLevels
-        Dim shown As List(Of String) = Answering(DialogResult.OK, Sub() ClickOn(g, "h8 Ladders S", f.pbRemove))
+        Dim shown As List(Of String) = Answering(DialogResult.OK, Sub() ClickOn(g, "Test Ladders S", f.pbRemove))
         StringAssert.Contains("already in use", shown.Single())
         Assert.AreEqual(2L, CLng(Scalar("select count(*) from functional_items where functional_sub_level_id = 9511")))
 
-        ClickOn(g, "h8 Stairs", f.pbRemove)
+        ClickOn(g, "Test Stairs", f.pbRemove)
         Assert.AreEqual(0L, CLng(Scalar("select count(*) from functional_levels where functional_level_id = 9500")))
         Assert.AreEqual(0L, CLng(Scalar("select count(*) from functional_sub_levels where functional_level_id = 9500")))
         Assert.AreEqual(0L, CLng(Scalar("select count(*) from functional_items where functional_level_id = 9500")))
-        Assert.AreEqual(-1, RowOf(g, "h8 Stairs S"))
-        Assert.Greater(RowOf(g, "h8 Ladders"), 1)
+        Assert.AreEqual(-1, RowOf(g, "Test Stairs S"))
+        Assert.Greater(RowOf(g, "Test Ladders"), 1)
 
         ' The root row holds every level: Remove asks, and No keeps them all.
         Exec("delete from phys_exam_function_prior where functional_item_id = 9513")
@@ -385,18 +385,18 @@ Public Class LevelTreeTests
 
     <Test>
     Public Sub FunctionalRightClickTargetsRowForMenu()
-        SeedFunctional(9600, "h8 Grip")
+        SeedFunctional(9600, "Test Grip")
         Dim f As FunctionalLevels = OpenFunctional()
         Dim g As C1FlexGrid = f.fgFunctionalLevels
         g.Row = 1
-        RightClick(g, "h8 Grip")
-        Assert.AreEqual(RowOf(g, "h8 Grip"), g.Row)
+        RightClick(g, "Test Grip")
+        Assert.AreEqual(RowOf(g, "Test Grip"), g.Row)
         f.miAddItem.PerformClick()
         Dim subLevel As FunctionalSubLevelsEdit = Newest(Of FunctionalSubLevelsEdit)()
         Assert.AreEqual("9600", subLevel.txtFunctionalLevelId.Text)
         subLevel.Close()
         f.miEdit.PerformClick()
-        Assert.AreEqual("h8 Grip", Newest(Of FunctionalLevelsEdit)().txtDescription.Text)
+        Assert.AreEqual("Test Grip", Newest(Of FunctionalLevelsEdit)().txtDescription.Text)
         Newest(Of FunctionalLevelsEdit)().Close()
         f.Close()
     End Sub
