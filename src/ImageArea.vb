@@ -33,7 +33,7 @@ Public Class ImageArea
         ' shown.
         If Origin = 1 Then
             pbCopy.Visible = False
-        ElseIf Origin = 2 Then
+        ElseIf Origin = FormMode.Copying Then
             pbEdit.Visible = False
             pbNew.Visible = False
             pbAreaOptions.Visible = False
