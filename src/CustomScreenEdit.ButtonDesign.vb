@@ -128,7 +128,7 @@ Partial Public Class CustomScreenEdit
             Catch ex As Exception
                 swglobals.GlobalErrorHandler(ex)
             Finally
-            rs.Close()
+            If Not rs Is Nothing Then rs.Close()
             End Try
 
     End Sub
@@ -274,7 +274,7 @@ Partial Public Class CustomScreenEdit
         End If
 
         If e.ClickedItem Is miPaste Then
-            ' The copied button's values are inserted under the clicked button's id. After the
+            ' The copied button's values replace the clicked button's row, under its id. After the
             ' reload, the button with that id is selected.
             PasteCustomButtom(_copyButton, button.MyButtonId)
             For Each ctl As Control In MyBase.Controls
@@ -303,6 +303,8 @@ Partial Public Class CustomScreenEdit
             ' Nothing is inserted when the source has no caption, but the Finally reload still
             ' runs.
             If Not customButton.Text = "" Then  'does button have text
+                swdbhelper.dbHelper.ExecuteNonQuery(swglobals.gDBConnection1, CommandType.Text, "delete from custom_screens where screen_id = @screenId and button_id = @buttonId", _
+                    New SqlParameter("@screenId", Me._ScreenId), New SqlParameter("@buttonId", buttonId))
 
                 Dim sSQL As String = "insert into custom_screens " & _
                 "(screen_id, button_id, button_text, button_phrase, button_color, button_color_name, category, allow_phrase_edit, row_version) " & _

@@ -254,6 +254,25 @@ Public Class CustomScreenTests
         Assert.AreEqual("Copied", ButtonText(167, 45))
         Assert.AreEqual("Copied", ButtonText(167, 4))
         Assert.AreEqual("Copied", Btn(editor, 45).Text)
+
+        ' Pasted onto a captioned button, the copy takes that button's row.
+        AddRow(167, 46, "Replaced")
+        Pick(editor, Btn(editor, 46), editor.miPaste)
+        Assert.AreEqual(1, CInt(Scalar("SELECT COUNT(*) FROM custom_screens WHERE screen_id = 167 AND button_id = 46")))
+        Assert.AreEqual("Copied", ButtonText(167, 46))
+
+        ' With the server out of reach, the paste and the reload each report their error, and nothing else escapes.
+        gDBConnection1.Close()
+        gDBConnection1.ConnectionString = TestHost.ConnectionString.Replace("," & TestHost.Port, ",1")
+        Dim seen As List(Of String)
+        Try
+            seen = Ui.Answering(DialogResult.OK, Sub() Pick(editor, Btn(editor, 47), editor.miPaste))
+        Finally
+            gDBConnection1.ConnectionString = TestHost.ConnectionString
+            gDBConnection1.Open()
+        End Try
+        Assert.AreEqual(2, seen.Count)
+        Assert.IsNull(ButtonText(167, 47))
         editor.Close()
     End Sub
 
